@@ -1,0 +1,417 @@
+Partial Public Class BELVIBEXDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class TBL116C9CDataTable
+        Inherits Global.System.Data.TypedTableBase(Of TBL116C9CRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TBL116FLD014Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTBL116FLD014
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TBL116FLD015Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTBL116FLD015
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TBL116FLD016Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTBL116FLD016
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TBL116FLD017Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTBL116FLD017
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TBL116FLD018Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTBL116FLD018
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TBL116FLD019Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTBL116FLD019
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TBL116FLD020Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTBL116FLD020
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TBL116FLD021Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTBL116FLD021
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TBL116FLD022Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTBL116FLD022
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TBL116FLD023Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTBL116FLD023
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TBL116FLD024Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTBL116FLD024
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TBL116FLD025Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTBL116FLD025
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As TBL116C9CRow
+            Get
+                Return CType(Me.Rows(index),TBL116C9CRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event TBL116C9CRowChanging As TBL116C9CRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event TBL116C9CRowChanged As TBL116C9CRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event TBL116C9CRowDeleting As TBL116C9CRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event TBL116C9CRowDeleted As TBL116C9CRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddTBL116C9CRow(ByVal row As TBL116C9CRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddTBL116C9CRow( _
+                    ByVal TBL116FLD001 As Integer,  _
+                    ByVal parentTBL114RowByFK_TBL114_TBL116C9C As TBL114Row,  _
+                    ByVal TBL116FLD004 As Integer,  _
+                    ByVal TBL116FLD005 As Integer,  _
+                    ByVal TBL116FLD006 As String,  _
+                    ByVal TBL116FLD007 As String,  _
+                    ByVal TBL116FLD008 As Date,  _
+                    ByVal TBL116FLD009 As Date,  _
+                    ByVal TBL116FLD010 As Date,  _
+                    ByVal TBL116FLD011 As Integer,  _
+                    ByVal TBL116FLD012 As Integer,  _
+                    ByVal TBL116FLD013 As Integer,  _
+                    ByVal TBL116FLD014 As Date,  _
+                    ByVal TBL116FLD015 As String,  _
+                    ByVal TBL116FLD016 As Boolean,  _
+                    ByVal TBL116FLD017 As Date,  _
+                    ByVal TBL116FLD018 As String,  _
+                    ByVal TBL116FLD019 As Boolean,  _
+                    ByVal TBL116FLD020 As String,  _
+                    ByVal TBL116FLD021 As Date,  _
+                    ByVal TBL116FLD022 As String,  _
+                    ByVal TBL116FLD023 As String,  _
+                    ByVal TBL116FLD024() As Byte,  _
+                    ByVal TBL116FLD025 As Integer) As TBL116C9CRow
+            Dim rowTBL116C9CRow As TBL116C9CRow = CType(Me.NewRow,TBL116C9CRow)
+            Dim columnValuesArray() As Object = New Object() {TBL116FLD001, Nothing, Nothing, TBL116FLD004, TBL116FLD005, TBL116FLD006, TBL116FLD007, TBL116FLD008, TBL116FLD009, TBL116FLD010, TBL116FLD011, TBL116FLD012, TBL116FLD013, TBL116FLD014, TBL116FLD015, TBL116FLD016, TBL116FLD017, TBL116FLD018, TBL116FLD019, TBL116FLD020, TBL116FLD021, TBL116FLD022, TBL116FLD023, TBL116FLD024, TBL116FLD025}
+            If (Not (parentTBL114RowByFK_TBL114_TBL116C9C) Is Nothing) Then
+                columnValuesArray(1) = parentTBL114RowByFK_TBL114_TBL116C9C(0)
+            End If
+            rowTBL116C9CRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowTBL116C9CRow)
+            Return rowTBL116C9CRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByTBL116FLD001TBL116FLD002TBL116FLD006(ByVal TBL116FLD001 As Integer, ByVal TBL116FLD002 As Integer, ByVal TBL116FLD006 As String) As TBL116C9CRow
+            Return CType(Me.Rows.Find(New Object() {TBL116FLD001, TBL116FLD002, TBL116FLD006}),TBL116C9CRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As TBL116C9CDataTable = CType(MyBase.Clone,TBL116C9CDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New TBL116C9CDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnTBL116FLD001 = MyBase.Columns("TBL116FLD001")
+            Me.columnTBL116FLD002 = MyBase.Columns("TBL116FLD002")
+            Me.columnTBL116FLD003 = MyBase.Columns("TBL116FLD003")
+            Me.columnTBL116FLD004 = MyBase.Columns("TBL116FLD004")
+            Me.columnTBL116FLD005 = MyBase.Columns("TBL116FLD005")
+            Me.columnTBL116FLD006 = MyBase.Columns("TBL116FLD006")
+            Me.columnTBL116FLD007 = MyBase.Columns("TBL116FLD007")
+            Me.columnTBL116FLD008 = MyBase.Columns("TBL116FLD008")
+            Me.columnTBL116FLD009 = MyBase.Columns("TBL116FLD009")
+            Me.columnTBL116FLD010 = MyBase.Columns("TBL116FLD010")
+            Me.columnTBL116FLD011 = MyBase.Columns("TBL116FLD011")
+            Me.columnTBL116FLD012 = MyBase.Columns("TBL116FLD012")
+            Me.columnTBL116FLD013 = MyBase.Columns("TBL116FLD013")
+            Me.columnTBL116FLD014 = MyBase.Columns("TBL116FLD014")
+            Me.columnTBL116FLD015 = MyBase.Columns("TBL116FLD015")
+            Me.columnTBL116FLD016 = MyBase.Columns("TBL116FLD016")
+            Me.columnTBL116FLD017 = MyBase.Columns("TBL116FLD017")
+            Me.columnTBL116FLD018 = MyBase.Columns("TBL116FLD018")
+            Me.columnTBL116FLD019 = MyBase.Columns("TBL116FLD019")
+            Me.columnTBL116FLD020 = MyBase.Columns("TBL116FLD020")
+            Me.columnTBL116FLD021 = MyBase.Columns("TBL116FLD021")
+            Me.columnTBL116FLD022 = MyBase.Columns("TBL116FLD022")
+            Me.columnTBL116FLD023 = MyBase.Columns("TBL116FLD023")
+            Me.columnTBL116FLD024 = MyBase.Columns("TBL116FLD024")
+            Me.columnTBL116FLD025 = MyBase.Columns("TBL116FLD025")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnTBL116FLD001 = New Global.System.Data.DataColumn("TBL116FLD001", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD001)
+            Me.columnTBL116FLD002 = New Global.System.Data.DataColumn("TBL116FLD002", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD002)
+            Me.columnTBL116FLD003 = New Global.System.Data.DataColumn("TBL116FLD003", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD003)
+            Me.columnTBL116FLD004 = New Global.System.Data.DataColumn("TBL116FLD004", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD004)
+            Me.columnTBL116FLD005 = New Global.System.Data.DataColumn("TBL116FLD005", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD005)
+            Me.columnTBL116FLD006 = New Global.System.Data.DataColumn("TBL116FLD006", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD006)
+            Me.columnTBL116FLD007 = New Global.System.Data.DataColumn("TBL116FLD007", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD007)
+            Me.columnTBL116FLD008 = New Global.System.Data.DataColumn("TBL116FLD008", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD008)
+            Me.columnTBL116FLD009 = New Global.System.Data.DataColumn("TBL116FLD009", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD009)
+            Me.columnTBL116FLD010 = New Global.System.Data.DataColumn("TBL116FLD010", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD010)
+            Me.columnTBL116FLD011 = New Global.System.Data.DataColumn("TBL116FLD011", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD011)
+            Me.columnTBL116FLD012 = New Global.System.Data.DataColumn("TBL116FLD012", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD012)
+            Me.columnTBL116FLD013 = New Global.System.Data.DataColumn("TBL116FLD013", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD013)
+            Me.columnTBL116FLD014 = New Global.System.Data.DataColumn("TBL116FLD014", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD014)
+            Me.columnTBL116FLD015 = New Global.System.Data.DataColumn("TBL116FLD015", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD015)
+            Me.columnTBL116FLD016 = New Global.System.Data.DataColumn("TBL116FLD016", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD016)
+            Me.columnTBL116FLD017 = New Global.System.Data.DataColumn("TBL116FLD017", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD017)
+            Me.columnTBL116FLD018 = New Global.System.Data.DataColumn("TBL116FLD018", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD018)
+            Me.columnTBL116FLD019 = New Global.System.Data.DataColumn("TBL116FLD019", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD019)
+            Me.columnTBL116FLD020 = New Global.System.Data.DataColumn("TBL116FLD020", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD020)
+            Me.columnTBL116FLD021 = New Global.System.Data.DataColumn("TBL116FLD021", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD021)
+            Me.columnTBL116FLD022 = New Global.System.Data.DataColumn("TBL116FLD022", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD022)
+            Me.columnTBL116FLD023 = New Global.System.Data.DataColumn("TBL116FLD023", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD023)
+            Me.columnTBL116FLD024 = New Global.System.Data.DataColumn("TBL116FLD024", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD024)
+            Me.columnTBL116FLD025 = New Global.System.Data.DataColumn("TBL116FLD025", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTBL116FLD025)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnTBL116FLD001, Me.columnTBL116FLD002, Me.columnTBL116FLD006}, true))
+            Me.columnTBL116FLD001.AllowDBNull = false
+            Me.columnTBL116FLD002.AllowDBNull = false
+            Me.columnTBL116FLD003.AutoIncrement = true
+            Me.columnTBL116FLD003.AutoIncrementSeed = -1
+            Me.columnTBL116FLD003.AutoIncrementStep = -1
+            Me.columnTBL116FLD003.AllowDBNull = false
+            Me.columnTBL116FLD003.ReadOnly = true
+            Me.columnTBL116FLD006.AllowDBNull = false
+            Me.columnTBL116FLD006.MaxLength = 100
+            Me.columnTBL116FLD007.MaxLength = 255
+            Me.columnTBL116FLD015.MaxLength = 50
+            Me.columnTBL116FLD016.AllowDBNull = false
+            Me.columnTBL116FLD018.MaxLength = 50
+            Me.columnTBL116FLD019.AllowDBNull = false
+            Me.columnTBL116FLD020.MaxLength = 50
+            Me.columnTBL116FLD022.MaxLength = 50
+            Me.columnTBL116FLD023.MaxLength = 1073741823
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function NewTBL116C9CRow() As TBL116C9CRow
+            Return CType(Me.NewRow,TBL116C9CRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New TBL116C9CRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(TBL116C9CRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent TBL116C9CRowChanged(Me, New TBL116C9CRowChangeEvent(CType(e.Row,TBL116C9CRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent TBL116C9CRowChanging(Me, New TBL116C9CRowChangeEvent(CType(e.Row,TBL116C9CRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent TBL116C9CRowDeleted(Me, New TBL116C9CRowChangeEvent(CType(e.Row,TBL116C9CRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent TBL116C9CRowDeleting(Me, New TBL116C9CRowChangeEvent(CType(e.Row,TBL116C9CRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub RemoveTBL116C9CRow(ByVal row As TBL116C9CRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As BELVIBEXDataSet = New BELVIBEXDataSet()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "TBL116C9CDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+End Class

@@ -1,0 +1,7 @@
+Partial Class Contribuales
+    Partial Class ContribuablesDataTable
+
+    End Class
+
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class belvibex_ToDoListManager
+    Inherits System.Windows.Forms.Form
+
+End Class
