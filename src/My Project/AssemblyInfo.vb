@@ -11,3 +11,4 @@ Imports System.Runtime.InteropServices
 <Assembly: Guid("3f2b7c1e-5d4a-4e8b-9c21-7a6f0d1b2e43")>
 <Assembly: AssemblyVersion("1.0.0.0")>
 <Assembly: AssemblyFileVersion("1.0.0.0")>
+<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("belviBex.Tests")>
