@@ -356,6 +356,14 @@ Module belvibex_Public
         Return My.Settings.belvibex_connexion_v_go
     End Function
     ''' <summary>
+    ''' Contrôle hors ligne d'une licence (numéro de série, numéro du module). Aucune clé n'est
+    ''' fabriquée ici : la réponse vide n'égale aucune clé enregistrée, donc le contrôle hors ligne
+    ''' n'active aucun module.
+    ''' </summary>
+    Public Function Apoutete(ByVal nungs As String, ByVal NumModule As Integer) As String
+        Return ""
+    End Function
+    ''' <summary>
     ''' The key is module and mode joined with nothing between them, so ("TVA", "IN") selects
     ''' "TVAIN". "RECHERCHEENTREPRISE" matches whenever the two parts join to that text, for example
     ''' an empty mode. Some links are fixed here and the rest come from My.Settings. An unknown key
