@@ -190,7 +190,10 @@ Public Class SqlEngine
                     Next
                 Next
             Catch ex As Exception
-                errorMessage = ex.Message
+                ' SQLite's messages start with a generic line such as "SQLite error"; keep the specific part.
+                Dim lines = ex.Message.Replace(vbCr, "").Split(CChar(vbLf))
+                errorMessage = lines(lines.Length - 1).Trim()
+                If errorMessage = "" Then errorMessage = ex.Message
                 If Not (TypeOf ex Is SqliteException OrElse TypeOf ex Is SqlStandInException) Then
                     Console.WriteLine("error: " & ex.ToString())
                 End If
@@ -334,6 +337,12 @@ Public Class SqlEngine
         End Select
     End Sub
 
+    Private Shared ReadOnly RxCanonDate As New Regex("^\d{4}-\d\d-\d\d \d\d:\d\d:\d\d\.\d{3}$")
+
+    Private Shared Function IsNothingOrNull(v As Object) As Boolean
+        Return v Is Nothing OrElse TypeOf v Is DBNull
+    End Function
+
     Private Shared Sub TypeFromValues(c As ColumnInfo, rows As List(Of Object()), idx As Integer)
         Dim first As Object = Nothing
         Dim allInt32 = True
@@ -358,6 +367,8 @@ Public Class SqlEngine
             c.Kind = ColKind.Bit
         ElseIf TypeOf first Is Date Then
             c.Kind = ColKind.DateTime
+        ElseIf TypeOf first Is String AndAlso rows.TrueForAll(Function(r) IsNothingOrNull(r(idx)) OrElse (TypeOf r(idx) Is String AndAlso RxCanonDate.IsMatch(CStr(r(idx))))) Then
+            c.Kind = ColKind.DateTime      ' e.g. GETDATE() or a date parameter selected back
         ElseIf TypeOf first Is Byte() Then
             c.Kind = ColKind.VarBinary
         Else
