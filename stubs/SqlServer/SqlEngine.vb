@@ -48,6 +48,7 @@ End Class
 Public Class SqlEngine
     Private ReadOnly _conn As SqliteConnection
     Private ReadOnly _functions As New Dictionary(Of String, UserFunction)(StringComparer.OrdinalIgnoreCase)
+    Private _afterCreate As String
     Private ReadOnly _defaults As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
     Public Const DateFormat As String = "yyyy-MM-dd HH:mm:ss.fff"
 
@@ -217,6 +218,7 @@ Public Class SqlEngine
 
     Private Function ExecuteStatement(raw As String, params As Dictionary(Of String, Object), schemaMode As Boolean) As StatementResult
         Dim sql = Rewrite(raw).Trim()
+        _afterCreate = Nothing
         If sql = "" OrElse RxSkip.IsMatch(sql) Then Return Nothing
         If schemaMode AndAlso RxSchemaSkip.IsMatch(sql) Then
             If Not Regex.IsMatch(sql, "^ALTER\s+TABLE", RegexOptions.IgnoreCase) Then Console.WriteLine("schema: not supported, skipped: " & Left1(sql))
@@ -249,7 +251,6 @@ Public Class SqlEngine
             Case "UPDATE" : res.CurCmd = &HC5 : res.HasCount = True
         End Select
 
-        Dim before = TotalChanges()
         Using cmd As New SqliteCommand(sql, _conn)
             BindParams(cmd, sql, params)
             Using r = cmd.ExecuteReader()
@@ -279,12 +280,17 @@ Public Class SqlEngine
                 End If
             End Using
         End Using
-        If res.Columns Is Nothing AndAlso res.HasCount Then res.RowCount = TotalChanges() - before
+        If res.Columns Is Nothing AndAlso res.HasCount Then res.RowCount = Changes()
+        If _afterCreate IsNot Nothing Then
+            Dim a = _afterCreate : _afterCreate = Nothing
+            Exec(a)
+        End If
         Return res
     End Function
 
-    Private Function TotalChanges() As Long
-        Using cmd As New SqliteCommand("SELECT total_changes()", _conn)
+    ' Rows changed by the last INSERT, UPDATE or DELETE itself (not by triggers).
+    Private Function Changes() As Long
+        Using cmd As New SqliteCommand("SELECT changes()", _conn)
             Return Convert.ToInt64(cmd.ExecuteScalar())
         End Using
     End Function
@@ -652,6 +658,7 @@ Public Class SqlEngine
         Next
         parts.Add(sql.Substring(start, close - start).Trim())
         Dim identityCol As String = Nothing
+        Dim identityDef As String = Nothing
         Dim outParts As New List(Of String)
         For Each p In parts
             If Regex.IsMatch(p, "^(CONSTRAINT|PRIMARY|UNIQUE|FOREIGN|CHECK|INDEX)\b", RO) Then
@@ -663,6 +670,7 @@ Public Class SqlEngine
             If Regex.IsMatch(rest, "\bIDENTITY\b", RO) Then
                 identityCol = Unq(name)
                 rest = Regex.Replace(rest, "\bIDENTITY\s*(\(\s*-?\d+\s*,\s*-?\d+\s*\))?", "", RO)
+                identityDef = name & " " & ty & " " & Regex.Replace(rest, "\bNOT\s+NULL\b", "", RO).Trim()
                 rest = Regex.Replace(rest, "\bPRIMARY\s+KEY\b", "", RO)
                 outParts.Add(name & " INTEGER PRIMARY KEY AUTOINCREMENT " & rest.Trim())
             Else
@@ -674,7 +682,15 @@ Public Class SqlEngine
             End If
         Next
         If identityCol IsNot Nothing Then
-            outParts.RemoveAll(Function(p) Regex.IsMatch(p, "^(CONSTRAINT\s+\S+\s+)?PRIMARY\s+KEY\s*\(\s*\[?" & Regex.Escape(identityCol) & "\]?\s*(ASC|DESC)?\s*\)\s*$", RO))
+            Dim n = outParts.RemoveAll(Function(p) Regex.IsMatch(p, "^(CONSTRAINT\s+\S+\s+)?PRIMARY\s+KEY\s*\(\s*\[?" & Regex.Escape(identityCol) & "\]?\s*(ASC|DESC)?\s*\)\s*$", RO))
+            If outParts.Exists(Function(p) Regex.IsMatch(p, "^(CONSTRAINT\s+\S+\s+)?PRIMARY\s+KEY\b", RO) OrElse
+                                   (Not p.Contains("AUTOINCREMENT") AndAlso Regex.IsMatch(p, "\bPRIMARY\s+KEY\b", RO) AndAlso Not Regex.IsMatch(p, "^(CONSTRAINT|UNIQUE|FOREIGN|CHECK)\b", RO))) Then
+                ' The primary key is another column: the identity column is filled from the rowid by a trigger.
+                Dim i = outParts.FindIndex(Function(p) p.Contains("AUTOINCREMENT"))
+                outParts(i) = identityDef
+                _afterCreate = "CREATE TRIGGER [__identity_" & table & "] AFTER INSERT ON [" & table & "] WHEN NEW.[" & identityCol &
+                    "] IS NULL BEGIN UPDATE [" & table & "] SET [" & identityCol & "] = NEW.rowid WHERE rowid = NEW.rowid; END"
+            End If
         End If
         Return sql.Substring(0, open + 1) & vbLf & "  " & String.Join("," & vbLf & "  ", outParts) & vbLf & ")"
     End Function
