@@ -48,5 +48,6 @@ Module Program
             t.IsBackground = True
             t.Start()
         End While
+        Return 0
     End Function
 End Module

@@ -1,5 +1,9 @@
 ' Stand-in for SQL Server: the SQL side (T-SQL rewritten for SQLite, run through Mono.Data.Sqlite).
 ' Development and test aid only; this is not the real product.
+' Rewritten: GO batches and statements without ';', [dbo]./dbo. prefixes, N'..' literals, IDENTITY columns,
+' SCOPE_IDENTITY()/@@IDENTITY, CAST(0x.. AS datetime), (max), TOP n, COLLATE, ON [PRIMARY], WITH (...) options,
+' ALTER TABLE .. DEFAULT .. FOR, scalar CREATE FUNCTION (inlined at each dbo.F(..) call); GETDATE(), ISNULL, LEN,
+' NEWID, YEAR/MONTH/DAY are SQLite functions. SET, USE, EXEC (schema only) and the like are ignored.
 Option Strict On
 Imports System.Collections.Generic
 Imports System.Globalization
