@@ -1,5 +1,3 @@
-Imports belviBex
-
 Public Class InscriptionTests
 
     ''' <summary>

@@ -1,5 +1,3 @@
-Imports belviBex
-
 Public Class LicencesTests
 
     Public Sub New()

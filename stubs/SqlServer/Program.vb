@@ -8,9 +8,6 @@
 ' Client: Data Source=127.0.0.1,1433;Initial Catalog=BELVIBEX;User ID=belvibex;Password=belvibex;Encrypt=False;Pooling=False
 '         Any user name and password are accepted; the connection is never encrypted.
 Option Strict On
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Threading
 
 Module Program
     Function Main(args As String()) As Integer

@@ -5,11 +5,6 @@
 ' ALTER TABLE .. DEFAULT .. FOR, scalar CREATE FUNCTION (inlined at each dbo.F(..) call); GETDATE(), ISNULL, LEN,
 ' NEWID, YEAR/MONTH/DAY are SQLite functions. SET, USE, EXEC (schema only) and the like are ignored.
 Option Strict On
-Imports System.Collections.Generic
-Imports System.Globalization
-Imports System.Text
-Imports System.Text.RegularExpressions
-Imports Mono.Data.Sqlite
 
 ' How a result column is sent on the wire.
 Public Enum ColKind

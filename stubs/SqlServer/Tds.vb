@@ -1,11 +1,6 @@
 ' Stand-in for SQL Server: the TDS 7.x wire protocol, as much of it as System.Data.SqlClient uses.
 ' Development and test aid only; this is not the real product.
 Option Strict On
-Imports System.Collections.Generic
-Imports System.Globalization
-Imports System.IO
-Imports System.Net.Sockets
-Imports System.Text
 
 Public Class Tds
     ' packet types
