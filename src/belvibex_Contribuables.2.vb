@@ -28,7 +28,7 @@ Partial Public Class belvibex_Contribuables
             ' its first 17 characters, giving 7 + 17 + 2 = 26 characters. Shorter values are
             ' appended with their spaces kept.
             If Len(Replace(string_ucsn, " ", "")) > 17 Then
-                tatouty = "CDNOQRZ" & Left(Replace(string_ucsn, " ", ""), 17) & "73"
+                tatouty = "CDNOQRZ" & Microsoft.VisualBasic.Left(Replace(string_ucsn, " ", ""), 17) & "73"
             Else
                 ' The "....." value yields just "73", with no prefix.
                 tatouty = IIf(string_ucsn = ".....", "", "CDNOQRZ" & string_ucsn) & "73"
@@ -39,7 +39,7 @@ Partial Public Class belvibex_Contribuables
         End Try
     End Sub
 
-    Private Sub belvibex_Contribuables_Load(sender As Object, e As EventArgs)
+    Private Sub belvibex_Contribuables_Load(sender As Object, e As EventArgs) Handles Me.Load
         WindowState = System.Windows.Forms.FormWindowState.Maximized
         ' The marking code is built before any data is read, even when the file is missing.
         affect_Tatouty()
@@ -47,9 +47,9 @@ Partial Public Class belvibex_Contribuables
         ' With no file, the grid stays empty and nothing is decrypted.
         If My.Computer.FileSystem.FileExists(belvibex_Public.xlmDataBaseData_Contribuables) = True Then
             Contribuables.ReadXml(belvibex_Public.xlmDataBaseData_Contribuables)
-            ' Runs right after ReadXml, while the binding source still points at the first record.
-            ' If that record has no IF_Num, its grid row is removed before decrypting.
-            If Len(ContribuablesBindingSource.Current("IF_Num").ToString) = 0 Then DataGridView1.Rows.RemoveAt(DataGridView1.CurrentRow.Index)
+            ' Runs right after ReadXml: the current record (under Mono, the grid's pending new row)
+            ' is removed before decrypting when it has no IF_Num.
+            If Len(ContribuablesBindingSource.Current("IF_Num").ToString) = 0 Then ContribuablesBindingSource.RemoveCurrent()
 
             ' From here on the table holds decrypted passwords in memory.
             For Each dr As DataRow In Contribuables.Contribuables.Rows

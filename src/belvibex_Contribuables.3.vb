@@ -219,6 +219,8 @@ Partial Public Class belvibex_Contribuables
         End If
     End Function
     Private Function Decrypt(cipherText As String) As String
+        ' Un mot de passe vide reste vide, comme dans Encrypt (sous Mono, un bloc vide ne se déchiffre pas)
+        If cipherText = "" Then Return cipherText
         Dim EncryptionKey As String = IIf(tatouty = "", "ENCRYPTION_KEY_PLACEHOLDER", tatouty)
         Dim cipherBytes As Byte() = Convert.FromBase64String(cipherText)
         Using encryptor As Aes = Aes.Create()
