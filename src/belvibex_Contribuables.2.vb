@@ -48,8 +48,8 @@ Partial Public Class belvibex_Contribuables
         If My.Computer.FileSystem.FileExists(belvibex_Public.xlmDataBaseData_Contribuables) = True Then
             Contribuables.ReadXml(belvibex_Public.xlmDataBaseData_Contribuables)
             ' Runs right after ReadXml: the current record (under Mono, the grid's pending new row)
-            ' is removed before decrypting when it has no IF_Num.
-            If Len(ContribuablesBindingSource.Current("IF_Num").ToString) = 0 Then ContribuablesBindingSource.RemoveCurrent()
+            ' is removed before decrypting when it has no IF_Num, and the grid is bound afresh.
+            If Len(ContribuablesBindingSource.Current("IF_Num").ToString) = 0 Then ContribuablesBindingSource.RemoveCurrent() : ContribuablesBindingSource.ResetBindings(True)
 
             ' From here on the table holds decrypted passwords in memory.
             For Each dr As DataRow In Contribuables.Contribuables.Rows

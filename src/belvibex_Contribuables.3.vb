@@ -193,7 +193,8 @@ Partial Public Class belvibex_Contribuables
         End Try
     End Function
     Private Sub BindingNavigatorDeleteItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorDeleteItem.Click
-        Me.DataGridView1.Rows.RemoveAt(Me.DataGridView1.CurrentRow.Index)
+        ' Par la source : sous Mono, retirer la ligne de la grille laisse l'enregistrement dans la table
+        Me.ContribuablesBindingSource.RemoveCurrent()
         IsDatasetModified_Contribuables = True
     End Sub
     Private Function Encrypt(clearText As String) As String

@@ -1,0 +1,118 @@
+Public Class ContribuablesTests
+
+    Private Const Dossiers As String = "C:\Users\Public\belviBex\Dossiers\"
+
+    ''' <summary>
+    ''' Runs Action while a timer answers each message box with the button named Answer (the first
+    ''' button when it has none), and returns the boxes' texts.
+    ''' </summary>
+    Private Shared Function Answering(Answer As String, Action As Action) As List(Of String)
+        Dim Texts As New List(Of String)
+        Dim Clock As New Timer With {.Interval = 100}
+        AddHandler Clock.Tick, Sub()
+                                   For Each Box As Form In Application.OpenForms.Cast(Of Form).Where(Function(F) F.GetType.Name = "MessageBoxForm").ToList
+                                       Texts.Add(Box.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box))
+                                       Dim Buttons = Box.Controls.OfType(Of Button)()
+                                       If Buttons.Any(Function(B) B.Text.Replace("&", "") = Answer) Then Buttons.First(Function(B) B.Text.Replace("&", "") = Answer).PerformClick() Else Buttons.First.PerformClick()
+                                   Next
+                               End Sub
+        Clock.Start()
+        Try
+            Action()
+        Finally
+            Clock.Dispose()
+        End Try
+        Return Texts
+    End Function
+
+    ''' <summary>
+    ''' Writes the taxpayers file with "00123" (no company name, folder "BelviBex") and "456"
+    ''' (folder "/data/decl"), both without password, then opens the form as the start does
+    ''' (its Load's machine id lookup shows a message box under Mono).
+    ''' </summary>
+    Private Shared Function Opened() As belviBex.belvibex_Contribuables
+        Dim Data As New belviBex.Contribuales
+        Dim Table As DataTable = Data.Tables("Contribuables")
+        Table.Rows.Add("00123", "Personne Physique", "", "Alami", "Sara")("Repertoire") = "BelviBex"
+        Table.Rows.Add("456", "Personne Morale", "Atlas SARL")("Repertoire") = "/data/decl"
+        Data.WriteXml(belviBex.xlmDataBaseData_Contribuables)
+        belviBex.IsDatasetModified_Contribuables = False
+        Dim Form = belviBex.My.MyProject.Forms.belvibex_Contribuables
+        Answering("OK", Sub() Form.Show())
+        Return Form
+    End Function
+
+    Private Shared Function Saved() As DataTable
+        Dim Data As New DataSet
+        Data.ReadXml(belviBex.xlmDataBaseData_Contribuables)
+        Return Data.Tables("Contribuables")
+    End Function
+
+    <Fact>
+    Public Sub Open_ShowsTheRowsOfTheFile()
+        Using Form = Opened()
+            Assert.Equal(2, Form.ContribuablesBindingSource.Count)
+            Assert.Equal("00123", Form.DataGridView1.Rows(0).Cells("IFNumDataGridViewTextBoxColumn1").Value)
+            Assert.IsType(Of belviBex.DataGridViewPasswordTextBoxColumn)(Form.DataGridView1.Columns("PasswordDataGridViewTextBoxColumn1"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Save_AppliesTheRulesAndWritesFoldersAndCfg()
+        Using Form = Opened()
+            Form.DataGridView1.Rows(0).Cells("PasswordDataGridViewTextBoxColumn1").Value = "secret"
+            Assert.True(belviBex.IsDatasetModified_Contribuables)
+            Form.BindingNavigatorSave.PerformClick()
+            Assert.False(belviBex.IsDatasetModified_Contribuables)
+            Assert.Equal("secret", Form.DataGridView1.Rows(0).Cells("PasswordDataGridViewTextBoxColumn1").Value)
+        End Using
+        Dim First = Saved.Select("IF_Num = '123'").Single
+        Assert.Equal("Alami Sara", First("RaisonSociale"))
+        Assert.NotEqual("secret", First("Password"))
+        Assert.Equal("belvibex", File.ReadAllText(Dossiers & "IF_123\Parameters\fullpath_belvibex_declaration.cfg"))
+        Assert.Equal("/data/decl\", File.ReadAllText(Dossiers & "IF_456\Parameters\fullpath_belvibex_declaration.cfg"))
+        Assert.True({"Parameters", "Declarations", "Reporting", "Recents"}.All(Function(D) Directory.Exists(Dossiers & "IF_456\" & D)))
+    End Sub
+
+    <Fact>
+    Public Sub Password_IsEncryptedInTheFileAndDecryptedOnOpen()
+        Using Form = Opened()
+            Form.DataGridView1.Rows(1).Cells("PasswordDataGridViewTextBoxColumn1").Value = "motdepasse"
+            Form.BindingNavigatorSave.PerformClick()
+        End Using
+        Assert.DoesNotContain("motdepasse", File.ReadAllText(belviBex.xlmDataBaseData_Contribuables))
+        ' The file just written is read again (Opened() would rewrite it).
+        Dim Form2 = belviBex.My.MyProject.Forms.belvibex_Contribuables
+        Answering("OK", Sub() Form2.Show())
+        Using Form2
+            Assert.Equal("motdepasse", Form2.DataGridView1.Rows(1).Cells("PasswordDataGridViewTextBoxColumn1").Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Delete_RemovesTheRowFromTheSavedFile()
+        Using Form = Opened()
+            Form.DataGridView1.CurrentCell = Form.DataGridView1.Rows(0).Cells(1)
+            Form.BindingNavigatorDeleteItem.PerformClick()
+            Assert.True(belviBex.IsDatasetModified_Contribuables)
+            Form.BindingNavigatorSave.PerformClick()
+        End Using
+        Assert.Equal({"456"}, Saved.Rows.Cast(Of DataRow).Select(Function(R) R("IF_Num").ToString))
+    End Sub
+
+    <Fact>
+    Public Sub Close_AsksToSaveAfterAnEditAndSavesOnYes()
+        Dim Form = Opened()
+        Form.DataGridView1.Rows(0).Cells("VilleDataGridViewTextBoxColumn1").Value = "Rabat"
+        Assert.Equal({"Enregistrer les modifications ?"}, Answering("Yes", Sub() Form.BindingNavigatorClose.PerformClick()))
+        Assert.True(Form.IsDisposed)
+        Assert.Equal("Rabat", Saved.Rows(0)("Ville"))
+    End Sub
+
+    <Fact>
+    Public Sub XmlFile_CallsTheWindowsExplorerWhichMonoCannotFind()
+        Using Form = Opened()
+            Assert.Throws(Of FileNotFoundException)(Sub() Form.BindingNavigatorAccessXmlFile.PerformClick())
+        End Using
+    End Sub
+End Class
