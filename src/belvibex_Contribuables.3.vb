@@ -193,7 +193,8 @@ Partial Public Class belvibex_Contribuables
         End Try
     End Function
     Private Sub BindingNavigatorDeleteItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorDeleteItem.Click
-        Me.DataGridView1.Rows.RemoveAt(Me.DataGridView1.CurrentRow.Index)
+        ' Par la source : sous Mono, retirer la ligne de la grille laisse l'enregistrement dans la table
+        Me.ContribuablesBindingSource.RemoveCurrent()
         IsDatasetModified_Contribuables = True
     End Sub
     Private Function Encrypt(clearText As String) As String
@@ -219,6 +220,8 @@ Partial Public Class belvibex_Contribuables
         End If
     End Function
     Private Function Decrypt(cipherText As String) As String
+        ' Un mot de passe vide reste vide, comme dans Encrypt (sous Mono, un bloc vide ne se déchiffre pas)
+        If cipherText = "" Then Return cipherText
         Dim EncryptionKey As String = IIf(tatouty = "", "ENCRYPTION_KEY_PLACEHOLDER", tatouty)
         Dim cipherBytes As Byte() = Convert.FromBase64String(cipherText)
         Using encryptor As Aes = Aes.Create()
