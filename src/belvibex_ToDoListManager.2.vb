@@ -8,7 +8,7 @@ Imports System.Security.Cryptography
 Partial Public Class belvibex_ToDoListManager
     Inherits Form
 
-    Private Sub belvibex_ToDoListManager_Load(sender As Object, e As EventArgs)
+    Private Sub belvibex_ToDoListManager_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'Chargement initial des définitions de colonnes de travail
         'Holidays

@@ -184,7 +184,7 @@ Partial Public Class belvibex_ToDoListManager
     End Sub
 
 
-    Private Sub ADGV_Clients_SelectionChanged(sender As Object, e As EventArgs)
+    Private Sub ADGV_Clients_SelectionChanged(sender As Object, e As EventArgs) Handles ADGV_Clients.SelectionChanged
     End Sub
 
     Private Sub ADGV_Clients_Periodes_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
@@ -298,7 +298,7 @@ Partial Public Class belvibex_ToDoListManager
         tabCaptionFormat.Dispose()
     End Sub
 
-    Private Sub belvibex_ToDoListManager_Resize(sender As Object, e As EventArgs)
+    Private Sub belvibex_ToDoListManager_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
 
         belvibex_ToDoListManager_Redimensionner()
 

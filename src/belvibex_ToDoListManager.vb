@@ -24,7 +24,7 @@ Partial Class belvibex_ToDoListManager
         End Try
     End Function
 
-    Private Sub belvibex_ToDoListManager_Shown(sender As Object, e As EventArgs)
+    Private Sub belvibex_ToDoListManager_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         ' on redimensionne suivant l'écran
         belvibex_ToDoListManager_Redimensionner()
     End Sub

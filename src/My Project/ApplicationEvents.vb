@@ -10,7 +10,7 @@ Namespace My
         ''' </summary>
         Private Function StartForm() As Global.System.Windows.Forms.Form
             Dim Args = Me.CommandLineArgs
-            If Args.Count = 0 Then Return Global.belviBex.belvibex_AboutBox
+            If Args.Count = 0 Then Return Global.belviBex.belvibex_ToDoListManager
             Dim StartedForm As Global.System.Windows.Forms.Form = CallByName(My.Forms, "belvibex_" & Args(0), CallType.Get)
             Select Case LCase(Args(0))
                 Case "envoyerdeclartva"
