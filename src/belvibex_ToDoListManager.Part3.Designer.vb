@@ -656,20 +656,6 @@ Partial Class belvibex_ToDoListManager
         '
         Me.TBL103_IDTYPETableAdapter.ClearBeforeFill = True
         '
-        'TableAdapterManager
-        '
-        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
-        Me.TableAdapterManager.TBL101TableAdapter = Me.TBL101TableAdapter
-        Me.TableAdapterManager.TBL102TableAdapter = Me.TBL102TableAdapter
-        Me.TableAdapterManager.TBL103TableAdapter = Me.TBL103TableAdapter
-        Me.TableAdapterManager.TBL105TableAdapter = Me.TBL105TableAdapter
-        Me.TableAdapterManager.TBL106TableAdapter = Me.TBL106TableAdapter
-        Me.TableAdapterManager.TBL110TableAdapter = Me.TBL110TableAdapter
-        Me.TableAdapterManager.TBL113TableAdapter = Me.TBL113TableAdapter
-        Me.TableAdapterManager.TBL114TableAdapter = Me.TBL114TableAdapter
-        Me.TableAdapterManager.TBL120TableAdapter = Me.TBL120TableAdapter
-        Me.TableAdapterManager.UpdateOrder = belviBex.BELVIBEXDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
-        '
         'TBL101TableAdapter
         '
         Me.TBL101TableAdapter.ClearBeforeFill = True
