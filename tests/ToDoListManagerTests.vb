@@ -1,0 +1,107 @@
+Imports belviBex
+Imports belviBex.BELVIBEXDataSetTableAdapters
+
+' Dossiers Manager (belvibex_ToDoListManager), the main window of the start, against the database
+' (the SQL Server stand-in started by tests/run).
+Public Class ToDoListManagerTests
+
+    ' The main window that the start opens when no form is named, shown and loaded.
+    Private Shared Function Opened() As belvibex_ToDoListManager
+        Dim Manager As New belvibex_ToDoListManager
+        Manager.Show()
+        Application.DoEvents()
+        Return Manager
+    End Function
+
+    Private Shared Sub Closed(Manager As belvibex_ToDoListManager)
+        Manager.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Load_FillsTheGridsListsAndCategoryTabs()
+        Dim ds As New BELVIBEXDataSet
+        Call New TBL102TableAdapter().Fill(ds.TBL102)
+        Dim Taxes = ds.TBL102.First(Function(r) r.TBL102FLD002 = "IMPOTTAXE")
+        For Code = 1 To 5
+            ds.TBL103.AddTBL103Row(Taxes, "Catégorie " & Code, Code.ToString, Nothing)
+        Next
+        Call New TBL103TableAdapter().Update(ds.TBL103)
+        Dim Client = ds.TBL110.NewTBL110Row()
+        Client.TBL110FLD002 = "Client chargé"
+        Client.TBL110FLD013 = False
+        Client.TBL110FLD018 = False
+        ds.TBL110.AddTBL110Row(Client)
+        Call New TBL110TableAdapter().Update(ds.TBL110)
+
+        Dim Manager = Opened()
+        Try
+            Assert.Contains(Manager.BELVIBEXDataSet.TBL110, Function(r) r.TBL110FLD002 = "Client chargé")
+            Assert.True(Manager.BELVIBEXDataSet.TBL103_IMPOTTAXE.Count >= 5)
+            Assert.True(Manager.TBL102BindingSource.Count >= 7)
+            Assert.Same(Manager.TBL101BindingSource, Manager.ADGV_Users.DataSource)
+            Assert.Equal("TBL103_PERTYPE", CType(Manager.TBL110FLD003Column.DataSource, BindingSource).DataMember)
+            Assert.Equal("TBL103FLD003", Manager.TBL110FLD003Column.DisplayMember)
+            Assert.Equal("TBL103_EXERCTYPE", CType(Manager.TBL105FLD005Column.DataSource, BindingSource).DataMember)
+            Dim Names As New QueriesTableAdapter
+            Assert.Matches("^" & Names.NameOfCategorie1() & " \d+/\d+$", Manager.TabControl_Periodes.TabPages(0).Text)
+            Assert.Equal(Names.NameOfCategorie5(), Manager.TabControl_Periodes.TabPages(4).Text)
+            Assert.Equal("Autres", Manager.TabControl_Periodes.TabPages(5).Text)
+        Finally
+            Closed(Manager)
+        End Try
+    End Sub
+
+    <Fact(Skip:="Mono 6.8's DataGridView adds a pending row to each grid's list when the grid is bound while empty; see the report")>
+    Public Sub NewPeriodRow_GetsTheWindowsUserAndTheServerClock()
+        Dim Manager = Opened()
+        Try
+            Dim Grid = Manager.ADGV_Periodes
+            Grid.CurrentCell = Grid.Rows(Grid.Rows.Count - 1).Cells("TBL114FLD002Column")
+            Dim Row = Grid.CurrentRow
+            Assert.Equal(Environment.UserName, Row.Cells("TBL114FLD003Column").Value)
+            Dim Stamp = CDate(Row.Cells("TBL114FLD004Column").Value)
+            Assert.True(Math.Abs((Stamp - Date.Now).TotalMinutes) < 5)
+        Finally
+            Closed(Manager)
+        End Try
+    End Sub
+
+    <Fact(Skip:="Mono 6.8's DataGridView adds a pending row to each grid's list when the grid is bound while empty; see the report")>
+    Public Sub Enregistrer_SendsNewAndChangedRowsToTheDatabase()
+        Dim Manager = Opened()
+        Dim Name = "Client " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Try
+            Dim Client = Manager.BELVIBEXDataSet.TBL110.NewTBL110Row()
+            Client.TBL110FLD002 = Name
+            Client.TBL110FLD013 = False
+            Client.TBL110FLD018 = False
+            Manager.BELVIBEXDataSet.TBL110.AddTBL110Row(Client)
+            Dim Group = Manager.BELVIBEXDataSet.TBL102.First(Function(r) r.TBL102FLD002 = "GRPDOS")
+            Group.TBL102FLD003 = "Groupes " & Name
+            Manager.ToDoList_MenuStrip_Enregistrer.PerformClick()
+        Finally
+            Closed(Manager)
+        End Try
+        Dim Saved As New BELVIBEXDataSet
+        Call New TBL110TableAdapter().Fill(Saved.TBL110)
+        Call New TBL102TableAdapter().Fill(Saved.TBL102)
+        Assert.Contains(Saved.TBL110, Function(r) r.TBL110FLD002 = Name)
+        Assert.Equal("Groupes " & Name, Saved.TBL102.First(Function(r) r.TBL102FLD002 = "GRPDOS").TBL102FLD003)
+    End Sub
+
+    <Fact>
+    Public Sub Resize_StretchesTheTabControlsAndTabsAreOwnerDrawn()
+        Dim Manager = Opened()
+        Try
+            Manager.WindowState = FormWindowState.Normal
+            Manager.Size = New System.Drawing.Size(900, 600)
+            Application.DoEvents()
+            Assert.Equal(Manager.SplitContainer_Main.Panel2.Size, Manager.TabControl_Main.Size)
+            Assert.Equal(Manager.SplitContainer_Main_Parameters.Panel2.Width, Manager.TabControl_Parameters.Width)
+            Assert.Equal(TabDrawMode.OwnerDrawFixed, Manager.TabControl_Periodes.DrawMode)
+            Assert.Equal(TabDrawMode.OwnerDrawFixed, Manager.TabControl_Parameters.DrawMode)
+        Finally
+            Closed(Manager)
+        End Try
+    End Sub
+End Class
