@@ -1,5 +1,9 @@
 ' Stand-in for SQL Server: the SQL side (T-SQL rewritten for SQLite, run through Mono.Data.Sqlite).
 ' Development and test aid only; this is not the real product.
+' Rewritten: GO batches and statements without ';', [dbo]./dbo. prefixes, N'..' literals, IDENTITY columns,
+' SCOPE_IDENTITY()/@@IDENTITY, CAST(0x.. AS datetime), (max), TOP n, COLLATE, ON [PRIMARY], WITH (...) options,
+' ALTER TABLE .. DEFAULT .. FOR, scalar CREATE FUNCTION (inlined at each dbo.F(..) call); GETDATE(), ISNULL, LEN,
+' NEWID, YEAR/MONTH/DAY are SQLite functions. SET, USE, EXEC (schema only) and the like are ignored.
 Option Strict On
 Imports System.Collections.Generic
 Imports System.Globalization
@@ -48,6 +52,7 @@ End Class
 Public Class SqlEngine
     Private ReadOnly _conn As SqliteConnection
     Private ReadOnly _functions As New Dictionary(Of String, UserFunction)(StringComparer.OrdinalIgnoreCase)
+    Private _afterCreate As String
     Private ReadOnly _defaults As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
     Public Const DateFormat As String = "yyyy-MM-dd HH:mm:ss.fff"
 
@@ -190,7 +195,10 @@ Public Class SqlEngine
                     Next
                 Next
             Catch ex As Exception
-                errorMessage = ex.Message
+                ' SQLite's messages start with a generic line such as "SQLite error"; keep the specific part.
+                Dim lines = ex.Message.Replace(vbCr, "").Split(CChar(vbLf))
+                errorMessage = lines(lines.Length - 1).Trim()
+                If errorMessage = "" Then errorMessage = ex.Message
                 If Not (TypeOf ex Is SqliteException OrElse TypeOf ex Is SqlStandInException) Then
                     Console.WriteLine("error: " & ex.ToString())
                 End If
@@ -214,6 +222,7 @@ Public Class SqlEngine
 
     Private Function ExecuteStatement(raw As String, params As Dictionary(Of String, Object), schemaMode As Boolean) As StatementResult
         Dim sql = Rewrite(raw).Trim()
+        _afterCreate = Nothing
         If sql = "" OrElse RxSkip.IsMatch(sql) Then Return Nothing
         If schemaMode AndAlso RxSchemaSkip.IsMatch(sql) Then
             If Not Regex.IsMatch(sql, "^ALTER\s+TABLE", RegexOptions.IgnoreCase) Then Console.WriteLine("schema: not supported, skipped: " & Left1(sql))
@@ -246,7 +255,6 @@ Public Class SqlEngine
             Case "UPDATE" : res.CurCmd = &HC5 : res.HasCount = True
         End Select
 
-        Dim before = TotalChanges()
         Using cmd As New SqliteCommand(sql, _conn)
             BindParams(cmd, sql, params)
             Using r = cmd.ExecuteReader()
@@ -276,12 +284,17 @@ Public Class SqlEngine
                 End If
             End Using
         End Using
-        If res.Columns Is Nothing AndAlso res.HasCount Then res.RowCount = TotalChanges() - before
+        If res.Columns Is Nothing AndAlso res.HasCount Then res.RowCount = Changes()
+        If _afterCreate IsNot Nothing Then
+            Dim a = _afterCreate : _afterCreate = Nothing
+            Exec(a)
+        End If
         Return res
     End Function
 
-    Private Function TotalChanges() As Long
-        Using cmd As New SqliteCommand("SELECT total_changes()", _conn)
+    ' Rows changed by the last INSERT, UPDATE or DELETE itself (not by triggers).
+    Private Function Changes() As Long
+        Using cmd As New SqliteCommand("SELECT changes()", _conn)
             Return Convert.ToInt64(cmd.ExecuteScalar())
         End Using
     End Function
@@ -334,6 +347,12 @@ Public Class SqlEngine
         End Select
     End Sub
 
+    Private Shared ReadOnly RxCanonDate As New Regex("^\d{4}-\d\d-\d\d \d\d:\d\d:\d\d\.\d{3}$")
+
+    Private Shared Function IsNothingOrNull(v As Object) As Boolean
+        Return v Is Nothing OrElse TypeOf v Is DBNull
+    End Function
+
     Private Shared Sub TypeFromValues(c As ColumnInfo, rows As List(Of Object()), idx As Integer)
         Dim first As Object = Nothing
         Dim allInt32 = True
@@ -358,6 +377,8 @@ Public Class SqlEngine
             c.Kind = ColKind.Bit
         ElseIf TypeOf first Is Date Then
             c.Kind = ColKind.DateTime
+        ElseIf TypeOf first Is String AndAlso rows.TrueForAll(Function(r) IsNothingOrNull(r(idx)) OrElse (TypeOf r(idx) Is String AndAlso RxCanonDate.IsMatch(CStr(r(idx))))) Then
+            c.Kind = ColKind.DateTime      ' e.g. GETDATE() or a date parameter selected back
         ElseIf TypeOf first Is Byte() Then
             c.Kind = ColKind.VarBinary
         Else
@@ -641,6 +662,7 @@ Public Class SqlEngine
         Next
         parts.Add(sql.Substring(start, close - start).Trim())
         Dim identityCol As String = Nothing
+        Dim identityDef As String = Nothing
         Dim outParts As New List(Of String)
         For Each p In parts
             If Regex.IsMatch(p, "^(CONSTRAINT|PRIMARY|UNIQUE|FOREIGN|CHECK|INDEX)\b", RO) Then
@@ -652,6 +674,7 @@ Public Class SqlEngine
             If Regex.IsMatch(rest, "\bIDENTITY\b", RO) Then
                 identityCol = Unq(name)
                 rest = Regex.Replace(rest, "\bIDENTITY\s*(\(\s*-?\d+\s*,\s*-?\d+\s*\))?", "", RO)
+                identityDef = name & " " & ty & " " & Regex.Replace(rest, "\bNOT\s+NULL\b", "", RO).Trim()
                 rest = Regex.Replace(rest, "\bPRIMARY\s+KEY\b", "", RO)
                 outParts.Add(name & " INTEGER PRIMARY KEY AUTOINCREMENT " & rest.Trim())
             Else
@@ -663,7 +686,15 @@ Public Class SqlEngine
             End If
         Next
         If identityCol IsNot Nothing Then
-            outParts.RemoveAll(Function(p) Regex.IsMatch(p, "^(CONSTRAINT\s+\S+\s+)?PRIMARY\s+KEY\s*\(\s*\[?" & Regex.Escape(identityCol) & "\]?\s*(ASC|DESC)?\s*\)\s*$", RO))
+            Dim n = outParts.RemoveAll(Function(p) Regex.IsMatch(p, "^(CONSTRAINT\s+\S+\s+)?PRIMARY\s+KEY\s*\(\s*\[?" & Regex.Escape(identityCol) & "\]?\s*(ASC|DESC)?\s*\)\s*$", RO))
+            If outParts.Exists(Function(p) Regex.IsMatch(p, "^(CONSTRAINT\s+\S+\s+)?PRIMARY\s+KEY\b", RO) OrElse
+                                   (Not p.Contains("AUTOINCREMENT") AndAlso Regex.IsMatch(p, "\bPRIMARY\s+KEY\b", RO) AndAlso Not Regex.IsMatch(p, "^(CONSTRAINT|UNIQUE|FOREIGN|CHECK)\b", RO))) Then
+                ' The primary key is another column: the identity column is filled from the rowid by a trigger.
+                Dim i = outParts.FindIndex(Function(p) p.Contains("AUTOINCREMENT"))
+                outParts(i) = identityDef
+                _afterCreate = "CREATE TRIGGER [__identity_" & table & "] AFTER INSERT ON [" & table & "] WHEN NEW.[" & identityCol &
+                    "] IS NULL BEGIN UPDATE [" & table & "] SET [" & identityCol & "] = NEW.rowid WHERE rowid = NEW.rowid; END"
+            End If
         End If
         Return sql.Substring(0, open + 1) & vbLf & "  " & String.Join("," & vbLf & "  ", outParts) & vbLf & ")"
     End Function
