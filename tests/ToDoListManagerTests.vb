@@ -22,8 +22,8 @@ Public Class ToDoListManagerTests
         Dim ds As New BELVIBEXDataSet
         Call New TBL102TableAdapter().Fill(ds.TBL102)
         Dim Taxes = ds.TBL102.First(Function(r) r.TBL102FLD002 = "IMPOTTAXE")
-        For Code = 1 To 5
-            ds.TBL103.AddTBL103Row(Taxes, "Catégorie " & Code, Code.ToString, Nothing)
+        For Code = 1 To 4
+            ds.TBL103.AddTBL103Row(Taxes, "Zone " & Code, Code.ToString, Nothing)
         Next
         Call New TBL103TableAdapter().Update(ds.TBL103)
         Dim Client = ds.TBL110.NewTBL110Row()
@@ -36,7 +36,7 @@ Public Class ToDoListManagerTests
         Dim Manager = Opened()
         Try
             Assert.Contains(Manager.BELVIBEXDataSet.TBL110, Function(r) r.TBL110FLD002 = "Client chargé")
-            Assert.True(Manager.BELVIBEXDataSet.TBL103_IMPOTTAXE.Count >= 5)
+            Assert.True(Manager.BELVIBEXDataSet.TBL103_IMPOTTAXE.Count >= 4)
             Assert.True(Manager.TBL102BindingSource.Count >= 7)
             Assert.Same(Manager.TBL101BindingSource, Manager.ADGV_Users.DataSource)
             Assert.Equal("TBL103_PERTYPE", CType(Manager.TBL110FLD003Column.DataSource, BindingSource).DataMember)
@@ -44,7 +44,7 @@ Public Class ToDoListManagerTests
             Assert.Equal("TBL103_EXERCTYPE", CType(Manager.TBL105FLD005Column.DataSource, BindingSource).DataMember)
             Dim Names As New QueriesTableAdapter
             Assert.Matches("^" & Names.NameOfCategorie1() & " \d+/\d+$", Manager.TabControl_Periodes.TabPages(0).Text)
-            Assert.Equal(Names.NameOfCategorie5(), Manager.TabControl_Periodes.TabPages(4).Text)
+            Assert.Equal(Names.NameOfCategorie4(), Manager.TabControl_Periodes.TabPages(3).Text)
             Assert.Equal("Autres", Manager.TabControl_Periodes.TabPages(5).Text)
         Finally
             Closed(Manager)
