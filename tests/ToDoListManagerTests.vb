@@ -51,22 +51,23 @@ Public Class ToDoListManagerTests
         End Try
     End Sub
 
-    <Fact(Skip:="Mono 6.8's DataGridView adds a pending row to each grid's list when the grid is bound while empty; see the report")>
+    <Fact>
     Public Sub NewPeriodRow_GetsTheWindowsUserAndTheServerClock()
         Dim Manager = Opened()
         Try
             Dim Grid = Manager.ADGV_Periodes
+            Grid.Focus()
             Grid.CurrentCell = Grid.Rows(Grid.Rows.Count - 1).Cells("TBL114FLD002Column")
-            Dim Row = Grid.CurrentRow
-            Assert.Equal(Environment.UserName, Row.Cells("TBL114FLD003Column").Value)
-            Dim Stamp = CDate(Row.Cells("TBL114FLD004Column").Value)
+            Dim Row As DataRowView = CType(Grid.DataSource, BindingSource).Current
+            Assert.Equal(Environment.UserName, Row("TBL114FLD003"))
+            Dim Stamp = CDate(Row("TBL114FLD004"))
             Assert.True(Math.Abs((Stamp - Date.Now).TotalMinutes) < 5)
         Finally
             Closed(Manager)
         End Try
     End Sub
 
-    <Fact(Skip:="Mono 6.8's DataGridView adds a pending row to each grid's list when the grid is bound while empty; see the report")>
+    <Fact>
     Public Sub Enregistrer_SendsNewAndChangedRowsToTheDatabase()
         Dim Manager = Opened()
         Dim Name = "Client " & Guid.NewGuid().ToString("N").Substring(0, 8)

@@ -11,5 +11,61 @@ Namespace Zuby.ADGV
         Public Property FilterStringChangedInvokeBeforeDatasourceUpdate As Boolean = True
 
         Public Property SortStringChangedInvokeBeforeDatasourceUpdate As Boolean = True
+
+        Private RowsToRebuild As Boolean
+
+        ''' <summary>
+        ''' Mono's grid takes any move onto the row for new records for a user starting a record: when
+        ''' it follows its list (a list filled after an empty start, whose rows it puts behind that
+        ''' row, or a detail list emptied for another master record), it adds an empty record that
+        ''' later stops the save. Only a user in the grid starts a record here; a move of the list
+        ''' rebuilds the rows from the list once it is over. Mono's grid never asks for the default
+        ''' values of a new record either: they are asked for here, as Windows Forms does.
+        ''' </summary>
+        Protected Overrides Sub OnUserAddedRow(e As System.Windows.Forms.DataGridViewRowEventArgs)
+            If DataSource Is Nothing OrElse (ContainsFocus AndAlso Records.Count <= e.Row.Index) Then
+                MyBase.OnUserAddedRow(e)
+                If CurrentRow IsNot Nothing Then OnDefaultValuesNeeded(New System.Windows.Forms.DataGridViewRowEventArgs(CurrentRow))
+            ElseIf IsHandleCreated Then
+                BeginInvoke(New System.Action(AddressOf Records.Refresh))
+            Else
+                RowsToRebuild = True
+            End If
+        End Sub
+
+        Protected Overrides Sub OnHandleCreated(e As System.EventArgs)
+            MyBase.OnHandleCreated(e)
+            If RowsToRebuild AndAlso DataSource IsNot Nothing Then
+                RowsToRebuild = False
+                BeginInvoke(New System.Action(AddressOf Records.Refresh))
+            End If
+        End Sub
+
+        ''' <summary>
+        ''' Mono's combo cells show the stored value: the caption that the column's list gives that
+        ''' value is shown instead, as Windows Forms does.
+        ''' </summary>
+        Protected Overrides Sub OnCellFormatting(e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+            Dim Combo = TryCast(Columns(e.ColumnIndex), System.Windows.Forms.DataGridViewComboBoxColumn)
+            If Combo IsNot Nothing AndAlso Combo.DataSource IsNot Nothing AndAlso Combo.DisplayMember <> "" AndAlso e.Value IsNot Nothing Then
+                Dim List As System.Windows.Forms.CurrencyManager = CType(BindingContext(Combo.DataSource, ""), System.Windows.Forms.CurrencyManager)
+                Dim ValueOf = List.GetItemProperties().Find(Combo.ValueMember, True)
+                Dim CaptionOf = List.GetItemProperties().Find(Combo.DisplayMember, True)
+                For Each Item As Object In List.List
+                    If ValueOf IsNot Nothing AndAlso CaptionOf IsNot Nothing AndAlso Object.Equals(ValueOf.GetValue(Item), e.Value) Then
+                        e.Value = CaptionOf.GetValue(Item)
+                        e.FormattingApplied = True
+                        Exit For
+                    End If
+                Next
+            End If
+            MyBase.OnCellFormatting(e)
+        End Sub
+
+        Private ReadOnly Property Records As System.Windows.Forms.CurrencyManager
+            Get
+                Return CType(BindingContext(DataSource, DataMember), System.Windows.Forms.CurrencyManager)
+            End Get
+        End Property
     End Class
 End Namespace
