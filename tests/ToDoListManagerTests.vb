@@ -1,6 +1,3 @@
-Imports belviBex
-Imports belviBex.BELVIBEXDataSetTableAdapters
-
 ' Dossiers Manager (belvibex_ToDoListManager), the main window of the start, against the database
 ' (the SQL Server stand-in started by tests/run).
 Public Class ToDoListManagerTests
@@ -104,5 +101,27 @@ Public Class ToDoListManagerTests
         Finally
             Closed(Manager)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub TestMenu_AsksTheExerciseYearWithTheCurrentOne()
+        Dim Manager = Opened()
+        Dim Asked As String = Nothing
+        Try
+            Using Answer As New Timer With {.Interval = 100}
+                AddHandler Answer.Tick, Sub()
+                                            For Each Box In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot Manager).ToList
+                                                Asked = String.Join(" ", Box.Controls.Cast(Of Control).Select(Function(c) c.Text))
+                                                Box.AcceptButton.PerformClick()
+                                            Next
+                                        End Sub
+                Answer.Start()
+                Manager.TestToolStripMenuItem.PerformClick()
+            End Using
+        Finally
+            Closed(Manager)
+        End Try
+        Assert.Contains("Exercice :", Asked)
+        Assert.Contains(Year(Now).ToString, Asked)
     End Sub
 End Class
