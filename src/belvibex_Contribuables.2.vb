@@ -47,8 +47,8 @@ Partial Public Class belvibex_Contribuables
         ' With no file, the grid stays empty and nothing is decrypted.
         If My.Computer.FileSystem.FileExists(belvibex_Public.xlmDataBaseData_Contribuables) = True Then
             Contribuables.ReadXml(belvibex_Public.xlmDataBaseData_Contribuables)
-            ' Runs right after ReadXml: the current record (under Mono, the grid's pending new row)
-            ' is removed before decrypting when it has no IF_Num, and the grid is bound afresh.
+            ' Runs right after ReadXml: when the current record has no IF_Num, it is removed through
+            ' the binding source before decrypting, and the grid is bound afresh.
             If Len(ContribuablesBindingSource.Current("IF_Num").ToString) = 0 Then ContribuablesBindingSource.RemoveCurrent() : ContribuablesBindingSource.ResetBindings(True)
 
             ' From here on the table holds decrypted passwords in memory.
