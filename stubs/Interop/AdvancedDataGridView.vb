@@ -26,19 +26,19 @@ Namespace Zuby.ADGV
             If DataSource Is Nothing OrElse (ContainsFocus AndAlso Records.Count <= e.Row.Index) Then
                 MyBase.OnUserAddedRow(e)
                 If CurrentRow IsNot Nothing Then OnDefaultValuesNeeded(New System.Windows.Forms.DataGridViewRowEventArgs(CurrentRow))
-            ElseIf IsHandleCreated Then
-                BeginInvoke(New System.Action(AddressOf Records.Refresh))
             Else
-                RowsToRebuild = True
+                RebuildRows()
             End If
+        End Sub
+
+        Private Sub RebuildRows()
+            RowsToRebuild = Not IsHandleCreated
+            If IsHandleCreated Then BeginInvoke(New System.Action(AddressOf Records.Refresh))
         End Sub
 
         Protected Overrides Sub OnHandleCreated(e As System.EventArgs)
             MyBase.OnHandleCreated(e)
-            If RowsToRebuild AndAlso DataSource IsNot Nothing Then
-                RowsToRebuild = False
-                BeginInvoke(New System.Action(AddressOf Records.Refresh))
-            End If
+            If RowsToRebuild AndAlso DataSource IsNot Nothing Then RebuildRows()
         End Sub
 
         ''' <summary>
@@ -51,8 +51,8 @@ Namespace Zuby.ADGV
                 Dim List As System.Windows.Forms.CurrencyManager = CType(BindingContext(Combo.DataSource, ""), System.Windows.Forms.CurrencyManager)
                 Dim ValueOf = List.GetItemProperties().Find(Combo.ValueMember, True)
                 Dim CaptionOf = List.GetItemProperties().Find(Combo.DisplayMember, True)
-                For Each Item As Object In List.List
-                    If ValueOf IsNot Nothing AndAlso CaptionOf IsNot Nothing AndAlso Object.Equals(ValueOf.GetValue(Item), e.Value) Then
+                For Each Item As Object In If(ValueOf Is Nothing OrElse CaptionOf Is Nothing, New Object() {}, List.List)
+                    If Object.Equals(ValueOf.GetValue(Item), e.Value) Then
                         e.Value = CaptionOf.GetValue(Item)
                         e.FormattingApplied = True
                         Exit For
