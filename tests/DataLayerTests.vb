@@ -57,4 +57,15 @@ Public Class DataLayerTests
         Dim now = CDate(New belviBex.BELVIBEXDataSetTableAdapters.TBL000TableAdapter().GetData.Item(0).Item(1))
         Assert.True(Math.Abs((now - Date.Now).TotalMinutes) < 5)
     End Sub
+
+    <Fact>
+    Public Sub Month_SecondWithTheSameLabel_RefusedByTheDatabase()
+        Dim ta As New belviBex.BELVIBEXDataSetTableAdapters.TBL001TableAdapter
+        Dim first As New belviBex.BELVIBEXDataSet
+        first.TBL001.AddTBL001Row("13/2026", #1/1/2026#, #1/31/2026#, 2026, 1, 1)
+        Assert.Equal(1, ta.Update(first.TBL001))
+        Dim second As New belviBex.BELVIBEXDataSet
+        second.TBL001.AddTBL001Row("13/2026", #2/1/2026#, #2/28/2026#, 2026, 1, 1)
+        Assert.Throws(Of System.Data.SqlClient.SqlException)(Sub() ta.Update(second.TBL001))
+    End Sub
 End Class
