@@ -132,7 +132,8 @@ Public Class SqlEngine
         Return s
     End Function
 
-    ' Dates written as literals in the script are stored in the one form that parameters use.
+    ' Dates written as text (in the script or by an INSERT or UPDATE) are stored in the one form that parameters use,
+    ' as SQL Server stores a datetime whatever text gave it.
     Private Sub NormalizeDates()
         Dim tables As New List(Of String)
         Using cmd As New SqliteCommand("SELECT name FROM sqlite_master WHERE type='table' AND name NOT LIKE 'sqlite%'", _conn)
@@ -280,6 +281,7 @@ Public Class SqlEngine
             End Using
         End Using
         If res.Columns Is Nothing AndAlso res.HasCount Then res.RowCount = Changes()
+        If Not schemaMode AndAlso (first = "INSERT" OrElse first = "UPDATE") Then NormalizeDates()
         If _afterCreate IsNot Nothing Then
             Dim a = _afterCreate : _afterCreate = Nothing
             Exec(a)
