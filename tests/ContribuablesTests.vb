@@ -110,9 +110,48 @@ Public Class ContribuablesTests
     End Sub
 
     <Fact>
-    Public Sub XmlFile_CallsTheWindowsExplorerWhichMonoCannotFind()
-        Using Form = Opened()
-            Assert.Throws(Of FileNotFoundException)(Sub() Form.BindingNavigatorAccessXmlFile.PerformClick())
+    Public Sub Open_DropsAFirstRecordWithoutIF()
+        Dim Data As New belviBex.Contribuales
+        Data.Tables("Contribuables").Rows.Add("", "Personne Physique")
+        Data.Tables("Contribuables").Rows.Add("456", "Personne Morale", "Atlas SARL")
+        Data.WriteXml(belviBex.xlmDataBaseData_Contribuables)
+        Dim Form = belviBex.My.MyProject.Forms.belvibex_Contribuables
+        Answering("OK", Sub() Form.Show())
+        Using Form
+            Assert.Equal(1, Form.ContribuablesBindingSource.Count)
+            Assert.Equal("456", Form.DataGridView1.Rows(0).Cells("IFNumDataGridViewTextBoxColumn1").Value)
         End Using
+    End Sub
+
+    <Runtime.InteropServices.DllImport("libc")>
+    Private Shared Function dup(Descriptor As Integer) As Integer
+    End Function
+
+    <Runtime.InteropServices.DllImport("libc")>
+    Private Shared Function dup2(Descriptor As Integer, Into As Integer) As Integer
+    End Function
+
+    ''' <summary>
+    ''' The explorer stand-in (on PATH) writes to the standard output that it gets from the program:
+    ''' a file here while the button is clicked.
+    ''' </summary>
+    <Fact>
+    Public Sub XmlFile_ShowsTheFolderInTheExplorerStandIn()
+        Dim Shown As String = Path.GetTempFileName
+        Using Form = Opened(), Output As New FileStream(Shown, FileMode.Create)
+            Dim Standard As Integer = dup(1)
+            dup2(Output.SafeFileHandle.DangerousGetHandle.ToInt32, 1)
+            Try
+                Form.BindingNavigatorAccessXmlFile.PerformClick()
+            Finally
+                dup2(Standard, 1)
+            End Try
+        End Using
+        Dim Started = Now
+        While Not File.ReadAllText(Shown).Contains("> " & belviBex.xlmDataBaseData_Contribuables) AndAlso Now < Started.AddSeconds(20)
+            Threading.Thread.Sleep(100)
+        End While
+        Assert.Contains(Directory.GetCurrentDirectory & vbLf & "  ", File.ReadAllText(Shown))
+        Assert.Contains("> " & belviBex.xlmDataBaseData_Contribuables & vbLf, File.ReadAllText(Shown))
     End Sub
 End Class
