@@ -56,6 +56,17 @@ Public Class LicencesTests
     End Sub
 
     <Fact>
+    Public Sub TypedKey_IsSavedWhenTheProgramEnds()
+        Using Form As New belvibex_Gestion_Licences
+            Messages(Sub() Form.Show())
+            Form.TextBox_BELVIBEX_SIMPLIS_LFMN_Licence.Text = "K-LFMN-7"
+        End Using
+        GetType(ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnShutdown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(belviBex.My.MyProject.Application, Nothing)
+        belviBex.My.MySettings.Default.Reload()
+        Assert.Equal("K-LFMN-7", belviBex.My.MySettings.Default.BELVIBEX_SIMPLIS_LFMN_Licence)
+    End Sub
+
+    <Fact>
     Public Sub WithoutMachineId_LicencesAreNotSupportedAndFormCloses()
         MachineId(Nothing)
         Using Form As New belvibex_Gestion_Licences
