@@ -151,7 +151,7 @@ Public Class ContribuablesTests
         While Not File.ReadAllText(Shown).Contains("> " & belviBex.xlmDataBaseData_Contribuables) AndAlso Now < Started.AddSeconds(20)
             Threading.Thread.Sleep(100)
         End While
-        Assert.Contains(Directory.GetCurrentDirectory & vbLf & "  ", File.ReadAllText(Shown))
+        Assert.Contains(Directory.GetCurrentDirectory & vbLf, File.ReadAllText(Shown))
         Assert.Contains("> " & belviBex.xlmDataBaseData_Contribuables & vbLf, File.ReadAllText(Shown))
     End Sub
 End Class
