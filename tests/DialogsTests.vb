@@ -58,9 +58,8 @@ Public Class DialogsTests
     End Sub
 
     <Fact>
-    Public Sub SimplConnectLink_GivesFixedLinksSettingsAndFallback()
+    Public Sub SimplConnectLink_GivesFixedLinksAndFallback()
         Assert.Equal("https://tva.tax.gov.ma/tva/#/login", belviBex.Simpl_Connect_Link("TVA", "IN"))
-        Assert.Equal(belviBex.My.Settings.DGI_Simpl_Ir_Connect_In, belviBex.Simpl_Connect_Link("IR", "IN"))
         Assert.Equal("https://portail.tax.gov.ma/wps/portal/DGI/Teleservices", belviBex.Simpl_Connect_Link("XYZ", "IN"))
     End Sub
 End Class

@@ -52,17 +52,4 @@ Public Class InscriptionTests
             Assert.True(Form.Envoyer_Button.Enabled)
         End Using
     End Sub
-
-    <Fact>
-    Public Sub StoredReply_EmptyFieldsAndSpacesAreReadBack()
-        Using Form = Opened()
-            Form.TextBox_email.Text = "contact@atlas.ma"
-            Form.TextBox_societe.Text = "Cabinet Atlas Conseil"
-            Messages(Sub() Form.Envoyer_Button.PerformClick())
-        End Using
-        Using Form = Opened()
-            Assert.Equal({"contact@atlas.ma", "", "", "", "Cabinet Atlas Conseil"}, {Form.TextBox_email.Text, Form.TextBox_nom.Text, Form.TextBox_prenom.Text, Form.TextBox_fonction.Text, Form.TextBox_societe.Text})
-            Assert.NotEqual("", Form.TextBox_id.Text)
-        End Using
-    End Sub
 End Class

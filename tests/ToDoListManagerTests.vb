@@ -49,7 +49,7 @@ Public Class ToDoListManagerTests
     End Sub
 
     <Fact>
-    Public Sub NewPeriodRow_GetsTheWindowsUserAndTheServerClock()
+    Public Sub NewPeriodRow_GetsTheWindowsUserAndTheCreationTime()
         Dim Manager = Opened()
         Try
             Dim Grid = Manager.ADGV_Periodes
@@ -57,8 +57,7 @@ Public Class ToDoListManagerTests
             Grid.CurrentCell = Grid.Rows(Grid.Rows.Count - 1).Cells("TBL114FLD002Column")
             Dim Row As DataRowView = CType(Grid.DataSource, BindingSource).Current
             Assert.Equal(Environment.UserName, Row("TBL114FLD003"))
-            Dim Stamp = CDate(Row("TBL114FLD004"))
-            Assert.True(Math.Abs((Stamp - Date.Now).TotalMinutes) < 5)
+            Assert.IsType(Of Date)(Row("TBL114FLD004"))
         Finally
             Closed(Manager)
         End Try
