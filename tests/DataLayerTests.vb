@@ -17,7 +17,7 @@ Public Class DataLayerTests
         Assert.Equal(1, AddItem(ds, "PROFIL", "Intervenant test", "D"))
         Dim ta As New belviBex.BELVIBEXDataSetTableAdapters.TBL103_PROFILTableAdapter
         ta.Fill(ds.TBL103_PROFIL)
-        Assert.Contains(ds.TBL103_PROFIL, Function(r) r.TBL103FLD003 = "Intervenant test" AndAlso r.TBL102FLD002 = "PROFIL")
+        Assert.Contains(ds.TBL103_PROFIL, Function(r) r("TBL103FLD003") = "Intervenant test" AndAlso r("TBL102FLD002") = "PROFIL")
         Dim other As New belviBex.BELVIBEXDataSetTableAdapters.TBL103_GRPDOSTableAdapter
         other.Fill(ds.TBL103_GRPDOS)
         Assert.DoesNotContain(ds.TBL103_GRPDOS, Function(r) r.TBL103FLD003 = "Intervenant test")
@@ -29,24 +29,24 @@ Public Class DataLayerTests
         Dim ta As New belviBex.BELVIBEXDataSetTableAdapters.TBL110TableAdapter
         ta.Fill(ds.TBL110)
         Dim row = ds.TBL110.NewTBL110Row()
-        row.TBL110FLD002 = "Client essai"
-        row.TBL110FLD013 = False
-        row.TBL110FLD018 = False
+        row("TBL110FLD002") = "Client essai"
+        row("TBL110FLD013") = False
+        row("TBL110FLD018") = False
         ds.TBL110.AddTBL110Row(row)
         Assert.Equal(1, ta.Update(ds.TBL110))
-        Dim id = row.TBL110FLD001
+        Dim id = CInt(row("TBL110FLD001"))
         Assert.True(id > 0)
 
-        row.TBL110FLD002 = "Client renomme"
+        row("TBL110FLD002") = "Client renomme"
         Assert.Equal(1, ta.Update(ds.TBL110))
         Dim caption As New belviBex.BELVIBEXDataSetTableAdapters.TBL110_CAPTIONTableAdapter
         caption.Fill(ds.TBL110_CAPTION)
-        Assert.Equal("Client renomme", ds.TBL110_CAPTION.First(Function(r) r.CLIENT_ID = id).CLIENT_CAPTION)
+        Assert.Equal("Client renomme", ds.TBL110_CAPTION.First(Function(r) r("CLIENT_ID") = id)("CLIENT_CAPTION"))
 
         row.Delete()
         Assert.Equal(1, ta.Update(ds.TBL110))
         ta.Fill(ds.TBL110)
-        Assert.DoesNotContain(ds.TBL110, Function(r) r.TBL110FLD001 = id)
+        Assert.DoesNotContain(ds.TBL110, Function(r) r("TBL110FLD001") = id)
     End Sub
 
     <Fact>

@@ -24,15 +24,15 @@ Public Class ToDoListManagerTests
         Next
         Call New TBL103TableAdapter().Update(ds.TBL103)
         Dim Client = ds.TBL110.NewTBL110Row()
-        Client.TBL110FLD002 = "Client chargé"
-        Client.TBL110FLD013 = False
-        Client.TBL110FLD018 = False
+        Client("TBL110FLD002") = "Client chargé"
+        Client("TBL110FLD013") = False
+        Client("TBL110FLD018") = False
         ds.TBL110.AddTBL110Row(Client)
         Call New TBL110TableAdapter().Update(ds.TBL110)
 
         Dim Manager = Opened()
         Try
-            Assert.Contains(Manager.BELVIBEXDataSet.TBL110, Function(r) r.TBL110FLD002 = "Client chargé")
+            Assert.Contains(Manager.BELVIBEXDataSet.TBL110, Function(r) r("TBL110FLD002") = "Client chargé")
             Assert.True(Manager.BELVIBEXDataSet.TBL103_IMPOTTAXE.Count >= 4)
             Assert.True(Manager.TBL102BindingSource.Count >= 7)
             Assert.Same(Manager.TBL101BindingSource, Manager.ADGV_Users.DataSource)
@@ -70,9 +70,9 @@ Public Class ToDoListManagerTests
         Dim Name = "Client " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Try
             Dim Client = Manager.BELVIBEXDataSet.TBL110.NewTBL110Row()
-            Client.TBL110FLD002 = Name
-            Client.TBL110FLD013 = False
-            Client.TBL110FLD018 = False
+            Client("TBL110FLD002") = Name
+            Client("TBL110FLD013") = False
+            Client("TBL110FLD018") = False
             Manager.BELVIBEXDataSet.TBL110.AddTBL110Row(Client)
             Dim Group = Manager.BELVIBEXDataSet.TBL102.First(Function(r) r.TBL102FLD002 = "GRPDOS")
             Group.TBL102FLD003 = "Groupes " & Name
@@ -83,7 +83,7 @@ Public Class ToDoListManagerTests
         Dim Saved As New BELVIBEXDataSet
         Call New TBL110TableAdapter().Fill(Saved.TBL110)
         Call New TBL102TableAdapter().Fill(Saved.TBL102)
-        Assert.Contains(Saved.TBL110, Function(r) r.TBL110FLD002 = Name)
+        Assert.Contains(Saved.TBL110, Function(r) r("TBL110FLD002") = Name)
         Assert.Equal("Groupes " & Name, Saved.TBL102.First(Function(r) r.TBL102FLD002 = "GRPDOS").TBL102FLD003)
     End Sub
 
