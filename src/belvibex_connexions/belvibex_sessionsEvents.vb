@@ -27,14 +27,6 @@ Namespace belvibex_connexions
             MyBase.New(exception, cancelled, userState)
             Me.results = results
         End Sub
-        
-        '''<remarks/>
-        Public ReadOnly Property Result() As Boolean
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),Boolean)
-            End Get
-        End Property
     End Class
     
     '''<remarks/>
@@ -54,14 +46,6 @@ Namespace belvibex_connexions
             MyBase.New(exception, cancelled, userState)
             Me.results = results
         End Sub
-        
-        '''<remarks/>
-        Public ReadOnly Property Result() As Boolean
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),Boolean)
-            End Get
-        End Property
     End Class
     
     '''<remarks/>
@@ -81,14 +65,6 @@ Namespace belvibex_connexions
             MyBase.New(exception, cancelled, userState)
             Me.results = results
         End Sub
-        
-        '''<remarks/>
-        Public ReadOnly Property Result() As Integer
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),Integer)
-            End Get
-        End Property
     End Class
     
     '''<remarks/>
@@ -108,14 +84,6 @@ Namespace belvibex_connexions
             MyBase.New(exception, cancelled, userState)
             Me.results = results
         End Sub
-        
-        '''<remarks/>
-        Public ReadOnly Property Result() As Boolean
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),Boolean)
-            End Get
-        End Property
     End Class
     
     '''<remarks/>
@@ -135,14 +103,6 @@ Namespace belvibex_connexions
             MyBase.New(exception, cancelled, userState)
             Me.results = results
         End Sub
-        
-        '''<remarks/>
-        Public ReadOnly Property Result() As String
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),String)
-            End Get
-        End Property
     End Class
     
     '''<remarks/>
@@ -162,14 +122,6 @@ Namespace belvibex_connexions
             MyBase.New(exception, cancelled, userState)
             Me.results = results
         End Sub
-        
-        '''<remarks/>
-        Public ReadOnly Property Result() As String
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),String)
-            End Get
-        End Property
     End Class
     
     '''<remarks/>
@@ -189,14 +141,6 @@ Namespace belvibex_connexions
             MyBase.New(exception, cancelled, userState)
             Me.results = results
         End Sub
-        
-        '''<remarks/>
-        Public ReadOnly Property Result() As String
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),String)
-            End Get
-        End Property
     End Class
     
     '''<remarks/>
@@ -216,14 +160,6 @@ Namespace belvibex_connexions
             MyBase.New(exception, cancelled, userState)
             Me.results = results
         End Sub
-        
-        '''<remarks/>
-        Public ReadOnly Property Result() As Integer
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),Integer)
-            End Get
-        End Property
     End Class
     
     '''<remarks/>
@@ -243,14 +179,6 @@ Namespace belvibex_connexions
             MyBase.New(exception, cancelled, userState)
             Me.results = results
         End Sub
-        
-        '''<remarks/>
-        Public ReadOnly Property Result() As String
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),String)
-            End Get
-        End Property
     End Class
     
     '''<remarks/>
@@ -270,14 +198,6 @@ Namespace belvibex_connexions
             MyBase.New(exception, cancelled, userState)
             Me.results = results
         End Sub
-        
-        '''<remarks/>
-        Public ReadOnly Property Result() As Boolean
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),Boolean)
-            End Get
-        End Property
     End Class
     
     '''<remarks/>
@@ -297,14 +217,6 @@ Namespace belvibex_connexions
             MyBase.New(exception, cancelled, userState)
             Me.results = results
         End Sub
-        
-        '''<remarks/>
-        Public ReadOnly Property Result() As Boolean
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),Boolean)
-            End Get
-        End Property
     End Class
     
 End Namespace
