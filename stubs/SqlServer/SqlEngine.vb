@@ -1,9 +1,8 @@
 ' Stand-in for SQL Server: the SQL side (T-SQL rewritten for SQLite, run through Mono.Data.Sqlite).
 ' Development and test aid only; this is not the real product.
-' Rewritten: GO batches and statements without ';', [dbo]./dbo. prefixes, N'..' literals, IDENTITY columns,
-' SCOPE_IDENTITY()/@@IDENTITY, CAST(0x.. AS datetime), (max), TOP n, COLLATE, ON [PRIMARY], WITH (...) options,
-' ALTER TABLE .. DEFAULT .. FOR, scalar CREATE FUNCTION (inlined at each dbo.F(..) call); GETDATE(), ISNULL, LEN,
-' NEWID, YEAR/MONTH/DAY are SQLite functions. SET, USE, EXEC (schema only) and the like are ignored.
+' Rewritten: GO batches, [dbo]./dbo. prefixes, N'..' literals, IDENTITY columns, SCOPE_IDENTITY()/@@IDENTITY,
+' (max), ON [PRIMARY], WITH (...) options, CLUSTERED, scalar CREATE FUNCTION (inlined at each dbo.F(..) call);
+' GETDATE() is a SQLite function. SET, USE, EXEC (schema only) and the like are ignored.
 Option Strict On
 
 ' How a result column is sent on the wire.
@@ -11,12 +10,7 @@ Public Enum ColKind
     Int
     Bit
     DateTime
-    DateTime2
-    DateOnly
     Float
-    DecimalNum
-    Money
-    Guid
     NVarChar
     VarBinary
 End Enum
@@ -25,8 +19,6 @@ Public Class ColumnInfo
     Public Name As String
     Public Kind As ColKind
     Public Size As Integer          ' Int/Float: bytes; NVarChar: max bytes or -1 for (max)
-    Public Precision As Byte = 18
-    Public Scale As Byte = 0
 End Class
 
 Public Class StatementResult
@@ -48,7 +40,6 @@ Public Class SqlEngine
     Private ReadOnly _conn As SqliteConnection
     Private ReadOnly _functions As New Dictionary(Of String, UserFunction)(StringComparer.OrdinalIgnoreCase)
     Private _afterCreate As String
-    Private ReadOnly _defaults As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
     Public Const DateFormat As String = "yyyy-MM-dd HH:mm:ss.fff"
 
     Private Class UserFunction
@@ -61,10 +52,7 @@ Public Class SqlEngine
         If isNew AndAlso String.IsNullOrEmpty(schemaPath) Then
             Throw New ArgumentException("database file " & dbPath & " does not exist: give --schema PATH to create it")
         End If
-        For Each t In {GetType(FnGetDate), GetType(FnGetUtcDate), GetType(FnNewId), GetType(FnIsNull), GetType(FnLen),
-                       GetType(FnYear), GetType(FnMonth), GetType(FnDay)}
-            SqliteFunction.RegisterFunction(t)
-        Next
+        SqliteFunction.RegisterFunction(GetType(FnGetDate))
         _conn = New SqliteConnection("Data Source=" & dbPath)
         _conn.Open()
         Exec("CREATE TABLE IF NOT EXISTS __standin_functions (name TEXT PRIMARY KEY, params TEXT, body TEXT)")
@@ -102,13 +90,6 @@ Public Class SqlEngine
         For Each batch In SplitGo(StripComments(script))
             stmts.AddRange(SplitStatements(batch))
         Next
-        ' ALTER TABLE t ADD CONSTRAINT c DEFAULT (x) FOR [col]: folded into the CREATE TABLE.
-        Dim rxDef As New Regex("^ALTER\s+TABLE\s+(?<t>\S+)\s+ADD\s+(CONSTRAINT\s+\S+\s+)?DEFAULT\s+(?<e>.*)\s+FOR\s+(?<c>\S+)\s*$",
-                               RegexOptions.IgnoreCase Or RegexOptions.Singleline)
-        For Each s In stmts
-            Dim m = rxDef.Match(Rewrite(s))
-            If m.Success Then _defaults(Unq(m.Groups("t").Value) & "." & Unq(m.Groups("c").Value)) = m.Groups("e").Value
-        Next
         Exec("BEGIN")
         For Each s In stmts
             Try
@@ -117,7 +98,6 @@ Public Class SqlEngine
                 Console.WriteLine("schema: skipped statement (" & ex.Message.Replace(vbLf, " ") & "): " & Left1(s))
             End Try
         Next
-        NormalizeDates()
         Exec("COMMIT")
     End Sub
 
@@ -131,50 +111,6 @@ Public Class SqlEngine
         If s.StartsWith("[") AndAlso s.EndsWith("]") Then s = s.Substring(1, s.Length - 2)
         Return s
     End Function
-
-    ' Dates written as literals in the script are stored in the one form that parameters use.
-    Private Sub NormalizeDates()
-        Dim tables As New List(Of String)
-        Using cmd As New SqliteCommand("SELECT name FROM sqlite_master WHERE type='table' AND name NOT LIKE 'sqlite%'", _conn)
-            Using r = cmd.ExecuteReader()
-                While r.Read() : tables.Add(r.GetString(0)) : End While
-            End Using
-        End Using
-        For Each t In tables
-            Dim cols As New List(Of String)
-            Using cmd As New SqliteCommand("PRAGMA table_info([" & t & "])", _conn)
-                Using r = cmd.ExecuteReader()
-                    While r.Read()
-                        Dim ty = Convert.ToString(r.GetValue(2)).ToLowerInvariant().Replace("[", "").Replace("]", "").Trim()
-                        If ty.Contains("date") Then cols.Add(If(ty = "date", "D", "T") & Convert.ToString(r.GetValue(1)))
-                    End While
-                End Using
-            End Using
-            For Each dc In cols
-                Dim c = dc.Substring(1), dateOnly = dc(0) = "D"c
-                Dim upd As New List(Of KeyValuePair(Of Long, String))
-                Using cmd As New SqliteCommand("SELECT rowid, CAST([" & c & "] AS TEXT) FROM [" & t & "] WHERE [" & c & "] IS NOT NULL", _conn)
-                    Using r = cmd.ExecuteReader()
-                        While r.Read()
-                            Dim s = r.GetString(1)
-                            Dim d As Date
-                            If Date.TryParse(s, CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then
-                                Dim canon = If(dateOnly, d.ToString("yyyy-MM-dd", CultureInfo.InvariantCulture), FormatDate(RoundDateTime(d)))
-                                If canon <> s Then upd.Add(New KeyValuePair(Of Long, String)(r.GetInt64(0), canon))
-                            End If
-                        End While
-                    End Using
-                End Using
-                For Each kv In upd
-                    Using cmd As New SqliteCommand("UPDATE [" & t & "] SET [" & c & "] = @v WHERE rowid = @r", _conn)
-                        cmd.Parameters.AddWithValue("@v", kv.Value)
-                        cmd.Parameters.AddWithValue("@r", kv.Key)
-                        cmd.ExecuteNonQuery()
-                    End Using
-                Next
-            Next
-        Next
-    End Sub
 
     ' ---------------------------------------------------------------- batches
     ' Runs a batch; results of the statements that ran are returned, the first failure stops it.
@@ -201,16 +137,6 @@ Public Class SqlEngine
         End SyncLock
         Return results
     End Function
-
-    Public Sub ExecuteRaw(sql As String)
-        SyncLock Me
-            Try
-                Exec(sql)
-            Catch ex As Exception
-                Console.WriteLine(sql & ": " & ex.Message)
-            End Try
-        End SyncLock
-    End Sub
 
     Private Shared ReadOnly RxSkip As New Regex("^(SET|USE|PRINT|GO|CREATE\s+DATABASE|ALTER\s+DATABASE|DBCC|GRANT|DENY|REVOKE|CHECKPOINT)\b", RegexOptions.IgnoreCase)
     Private Shared ReadOnly RxSchemaSkip As New Regex("^(IF|EXEC|EXECUTE|DECLARE|CREATE\s+(PROC|PROCEDURE|TRIGGER|USER|LOGIN|ROLE|SCHEMA|TYPE)|ALTER\s+(AUTHORIZATION|ROLE|USER|LOGIN|SCHEMA)|ALTER\s+TABLE\s+\S+\s+(WITH\s+(NO)?CHECK|(NO)?CHECK\s|ADD\s+(CONSTRAINT\s+\S+\s+)?(DEFAULT|FOREIGN|CHECK|PRIMARY|UNIQUE)))", RegexOptions.IgnoreCase)
@@ -313,29 +239,13 @@ Public Class SqlEngine
         Dim m = Regex.Match(d, "^([a-z_0-9 ]+?)\s*(\(\s*(\d+)\s*(,\s*(\d+)\s*)?\))?$")
         Dim baseT = If(m.Success, m.Groups(1).Value.Trim(), d)
         Dim a1 = If(m.Success AndAlso m.Groups(3).Success, CInt(Math.Min(Long.Parse(m.Groups(3).Value), Integer.MaxValue)), -1)
-        Dim a2 = If(m.Success AndAlso m.Groups(5).Success, Integer.Parse(m.Groups(5).Value), -1)
         Select Case baseT
-            Case "bigint" : c.Kind = ColKind.Int : c.Size = 8
             Case "int", "integer" : c.Kind = ColKind.Int : c.Size = 4
-            Case "smallint" : c.Kind = ColKind.Int : c.Size = 2
-            Case "tinyint" : c.Kind = ColKind.Int : c.Size = 1
-            Case "bit", "boolean" : c.Kind = ColKind.Bit
-            Case "datetime", "smalldatetime" : c.Kind = ColKind.DateTime
-            Case "datetime2" : c.Kind = ColKind.DateTime2
-            Case "date" : c.Kind = ColKind.DateOnly
-            Case "float", "double" : c.Kind = ColKind.Float : c.Size = 8
-            Case "real" : c.Kind = ColKind.Float : c.Size = 4
-            Case "decimal", "numeric"
-                c.Kind = ColKind.DecimalNum
-                c.Precision = CByte(If(a1 > 0, Math.Min(a1, 38), 18))
-                c.Scale = CByte(If(a2 >= 0, Math.Min(a2, c.Precision), 0))
-            Case "money", "smallmoney" : c.Kind = ColKind.Money
-            Case "uniqueidentifier" : c.Kind = ColKind.Guid
-            Case "nvarchar", "varchar", "nchar", "char", "character", "nvarchar2", "sysname"
+            Case "bit" : c.Kind = ColKind.Bit
+            Case "datetime" : c.Kind = ColKind.DateTime
+            Case "nvarchar"
                 c.Kind = ColKind.NVarChar : c.Size = If(a1 > 0 AndAlso a1 <= 4000, a1 * 2, -1)
-            Case "ntext", "text", "xml", "time", "clob"
-                c.Kind = ColKind.NVarChar : c.Size = -1
-            Case "varbinary", "binary", "image", "timestamp", "rowversion", "blob"
+            Case "varbinary"
                 c.Kind = ColKind.VarBinary
             Case Else
                 TypeFromValues(c, rows, idx)
@@ -366,8 +276,6 @@ Public Class SqlEngine
             c.Kind = ColKind.Int : c.Size = If(allInt32, 4, 8)
         ElseIf TypeOf first Is Double OrElse TypeOf first Is Single Then
             c.Kind = ColKind.Float : c.Size = 8
-        ElseIf TypeOf first Is Decimal Then
-            c.Kind = ColKind.DecimalNum : c.Precision = 38 : c.Scale = 10
         ElseIf TypeOf first Is Boolean Then
             c.Kind = ColKind.Bit
         ElseIf TypeOf first Is Date Then
@@ -427,9 +335,7 @@ Public Class SqlEngine
         Return res
     End Function
 
-    Private Shared ReadOnly RxLineStart As New Regex("^(INSERT|UPDATE|DELETE|CREATE|ALTER|DROP|PRINT|USE|EXEC|EXECUTE|DECLARE|TRUNCATE|COMMIT|ROLLBACK|BEGIN\s+TRAN|SELECT|SET\s+(NOCOUNT|ANSI_\w+|QUOTED_IDENTIFIER|IDENTITY_INSERT|XACT_ABORT|DATEFORMAT|LANGUAGE|ARITHABORT|CONCAT_NULL_YIELDS_NULL|NUMERIC_ROUNDABORT|TRANSACTION|FMTONLY|NO_BROWSETABLE|TEXTSIZE|LOCK_TIMEOUT|IMPLICIT_TRANSACTIONS|DATEFIRST|STATISTICS|ROWCOUNT))\b", RegexOptions.IgnoreCase)
-
-    ' Splits a batch at ';' and, as T-SQL allows, where a new statement begins on a new line.
+    ' Splits a batch at ';'.
     Private Shared Function SplitStatements(batch As String) As List(Of String)
         Dim res As New List(Of String)
         If Regex.IsMatch(batch, "^\s*(CREATE|ALTER)\s+(FUNCTION|PROC|PROCEDURE|TRIGGER)\b", RegexOptions.IgnoreCase) Then
@@ -437,20 +343,9 @@ Public Class SqlEngine
         End If
         Dim sb As New StringBuilder()
         Dim depth = 0
-        Dim atLineStart = True
         Dim i = 0
         While i < batch.Length
             Dim ch = batch(i)
-            If atLineStart AndAlso depth = 0 AndAlso Not Char.IsWhiteSpace(ch) Then
-                atLineStart = False
-                Dim cur = sb.ToString().Trim()
-                If cur <> "" Then
-                    Dim m = RxLineStart.Match(batch.Substring(i, Math.Min(80, batch.Length - i)))
-                    If m.Success AndAlso NewStatementHere(cur, m.Groups(1).Value) Then
-                        res.Add(cur) : sb.Clear()
-                    End If
-                End If
-            End If
             If ch = "'"c OrElse ch = "["c OrElse ch = """"c Then
                 Dim close = If(ch = "["c, "]"c, ch)
                 Dim j = i + 1
@@ -473,26 +368,11 @@ Public Class SqlEngine
                 sb.Clear() : i += 1 : depth = 0
                 Continue While
             End If
-            If ch = vbLf(0) Then atLineStart = True
             sb.Append(ch)
             i += 1
         End While
         If sb.ToString().Trim() <> "" Then res.Add(sb.ToString().Trim())
         Return res
-    End Function
-
-    Private Shared Function NewStatementHere(cur As String, kw As String) As Boolean
-        Dim k = kw.ToUpperInvariant()
-        Dim lastWord = Regex.Match(cur, "(\w+)\W*$").Groups(1).Value.ToUpperInvariant()
-        Dim firstWord = Regex.Match(cur, "^\w+").Value.ToUpperInvariant()
-        If k = "SELECT" Then
-            If {"UNION", "ALL", "EXCEPT", "INTERSECT", "AS", "EXISTS", "IN"}.Contains(lastWord) Then Return False
-            If firstWord = "INSERT" AndAlso Not Regex.IsMatch(cur, "\bVALUES\b", RegexOptions.IgnoreCase) Then Return False
-            If firstWord = "CREATE" AndAlso Regex.IsMatch(cur, "^CREATE\s+VIEW", RegexOptions.IgnoreCase) AndAlso Not Regex.IsMatch(cur, "\bSELECT\b", RegexOptions.IgnoreCase) Then Return False
-            Return True
-        End If
-        If (k = "UPDATE" OrElse k = "DELETE") AndAlso lastWord = "ON" Then Return False
-        Return True
     End Function
 
     ' Replaces string literals by markers so that the rewrites below never touch them.
@@ -543,29 +423,13 @@ Public Class SqlEngine
         s = SubstituteFunctions(s)
         s = Regex.Replace(s, "(\[dbo\]|\bdbo)\s*\.\s*(?=[\[\w])", "", RO)
         s = Regex.Replace(s, "\bSCOPE_IDENTITY\s*\(\s*\)|@@IDENTITY\b", "last_insert_rowid()", RO)
-        s = Regex.Replace(s, "\bCAST\s*\(\s*0x([0-9A-F]{16})\s+AS\s+\[?(small)?datetime\]?\s*\)", AddressOf HexDate, RO)
         s = Regex.Replace(s, "\(\s*max\s*\)", "(2147483647)", RO)
-        s = Regex.Replace(s, "\bTOP\s*\(\s*100\s*\)\s*PERCENT\b|\bTOP\s+100\s+PERCENT\b", "", RO)
-        s = Regex.Replace(s, "\bCOLLATE\s+\w+", "", RO)
-        s = Regex.Replace(s, "\bNOT\s+FOR\s+REPLICATION\b|\bROWGUIDCOL\b|\bWITH\s*\(\s*NOLOCK\s*\)", "", RO)
         s = Regex.Replace(s, "\bWITH\s*\(\s*(PAD_INDEX|STATISTICS_NORECOMPUTE|IGNORE_DUP_KEY|ALLOW_ROW_LOCKS|ALLOW_PAGE_LOCKS|FILLFACTOR|DATA_COMPRESSION|OPTIMIZE_FOR_SEQUENTIAL_KEY|SORT_IN_TEMPDB|DROP_EXISTING|ONLINE)\b[^)]*\)", "", RO)
         s = Regex.Replace(s, "\b(TEXTIMAGE_ON|ON)\s+(\[PRIMARY\]|PRIMARY\b)", "", RO)
         s = Regex.Replace(s, "\b(NON)?CLUSTERED\b", "", RO)
         s = Regex.Replace(s, "^\s*INSERT\s+(?!INTO\b)", "INSERT INTO ", RO)
         s = Regex.Replace(s, "(?<!@)@\w+", Function(m) m.Value.ToLowerInvariant())
-        Dim top = Regex.Match(s, "^\s*SELECT\s+(DISTINCT\s+)?TOP\s*(\(\s*(\d+)\s*\)|(\d+))", RO)
-        If top.Success Then
-            Dim n = If(top.Groups(3).Success, top.Groups(3).Value, top.Groups(4).Value)
-            s = "SELECT " & top.Groups(1).Value & s.Substring(top.Length) & " LIMIT " & n
-        End If
         Return Regex.Replace(s, ChrW(1) & "(\d+)" & ChrW(2), Function(m) strings(Integer.Parse(m.Groups(1).Value)))
-    End Function
-
-    Private Shared Function HexDate(m As Match) As String
-        Dim hex = m.Groups(1).Value
-        Dim days = Integer.Parse(hex.Substring(0, 8), NumberStyles.HexNumber)
-        Dim ticks = UInteger.Parse(hex.Substring(8, 8), NumberStyles.HexNumber)
-        Return "'" & FormatDate(Tds.DateFromSqlDateTime(days, ticks)) & "'"
     End Function
 
     ' dbo.F(args) -> (body of F with its parameters replaced by the arguments)
@@ -640,8 +504,7 @@ Public Class SqlEngine
         LoadFunctions()
     End Sub
 
-    ' IDENTITY(1,1) -> INTEGER PRIMARY KEY AUTOINCREMENT (dropping a separate primary key on it),
-    ' [type] -> type, and defaults given later by ALTER TABLE ... DEFAULT ... FOR.
+    ' IDENTITY(1,1) -> INTEGER PRIMARY KEY AUTOINCREMENT (dropping a separate primary key on it), [type] -> type.
     Private Function RewriteCreateTable(sql As String) As String
         Dim open = sql.IndexOf("("c)
         Dim close = sql.LastIndexOf(")"c)
@@ -673,10 +536,6 @@ Public Class SqlEngine
                 rest = Regex.Replace(rest, "\bPRIMARY\s+KEY\b", "", RO)
                 outParts.Add(name & " INTEGER PRIMARY KEY AUTOINCREMENT " & rest.Trim())
             Else
-                Dim def As String = Nothing
-                If _defaults.TryGetValue(table & "." & Unq(name), def) AndAlso Not Regex.IsMatch(rest, "\bDEFAULT\b", RO) Then
-                    rest &= " DEFAULT (" & def & ")"
-                End If
                 outParts.Add(name & " " & ty & " " & rest.Trim())
             End If
         Next
@@ -720,71 +579,5 @@ Public Class FnGetDate
     Inherits SqliteFunction
     Public Overrides Function Invoke(args() As Object) As Object
         Return SqlEngine.FormatDate(SqlEngine.RoundDateTime(Date.Now))
-    End Function
-End Class
-
-<SqliteFunction(Name:="GETUTCDATE", Arguments:=0, FuncType:=FunctionType.Scalar)>
-Public Class FnGetUtcDate
-    Inherits SqliteFunction
-    Public Overrides Function Invoke(args() As Object) As Object
-        Return SqlEngine.FormatDate(SqlEngine.RoundDateTime(Date.UtcNow))
-    End Function
-End Class
-
-<SqliteFunction(Name:="NEWID", Arguments:=0, FuncType:=FunctionType.Scalar)>
-Public Class FnNewId
-    Inherits SqliteFunction
-    Public Overrides Function Invoke(args() As Object) As Object
-        Return Guid.NewGuid().ToString("D").ToUpperInvariant()
-    End Function
-End Class
-
-<SqliteFunction(Name:="ISNULL", Arguments:=2, FuncType:=FunctionType.Scalar)>
-Public Class FnIsNull
-    Inherits SqliteFunction
-    Public Overrides Function Invoke(args() As Object) As Object
-        Return If(args(0) Is Nothing OrElse TypeOf args(0) Is DBNull, args(1), args(0))
-    End Function
-End Class
-
-<SqliteFunction(Name:="LEN", Arguments:=1, FuncType:=FunctionType.Scalar)>
-Public Class FnLen
-    Inherits SqliteFunction
-    Public Overrides Function Invoke(args() As Object) As Object
-        If args(0) Is Nothing OrElse TypeOf args(0) Is DBNull Then Return DBNull.Value
-        Return CLng(Convert.ToString(args(0), CultureInfo.InvariantCulture).TrimEnd(" "c).Length)
-    End Function
-End Class
-
-Public MustInherit Class FnDatePart
-    Inherits SqliteFunction
-    Protected MustOverride Function Part(d As Date) As Long
-    Public Overrides Function Invoke(args() As Object) As Object
-        If args(0) Is Nothing OrElse TypeOf args(0) Is DBNull Then Return DBNull.Value
-        Return Part(SqlEngine.ToDate(args(0)))
-    End Function
-End Class
-
-<SqliteFunction(Name:="YEAR", Arguments:=1, FuncType:=FunctionType.Scalar)>
-Public Class FnYear
-    Inherits FnDatePart
-    Protected Overrides Function Part(d As Date) As Long
-        Return d.Year
-    End Function
-End Class
-
-<SqliteFunction(Name:="MONTH", Arguments:=1, FuncType:=FunctionType.Scalar)>
-Public Class FnMonth
-    Inherits FnDatePart
-    Protected Overrides Function Part(d As Date) As Long
-        Return d.Month
-    End Function
-End Class
-
-<SqliteFunction(Name:="DAY", Arguments:=1, FuncType:=FunctionType.Scalar)>
-Public Class FnDay
-    Inherits FnDatePart
-    Protected Overrides Function Part(d As Date) As Long
-        Return d.Day
     End Function
 End Class

@@ -5,7 +5,7 @@ Option Strict On
 Public Class Tds
     ' packet types
     Private Const PktSqlBatch As Byte = 1, PktRpc As Byte = 3, PktReply As Byte = 4, PktAttention As Byte = 6
-    Private Const PktTransMgr As Byte = 14, PktLogin7 As Byte = 16, PktPrelogin As Byte = 18
+    Private Const PktLogin7 As Byte = 16, PktPrelogin As Byte = 18
     ' DONE status bits
     Private Const DoneFinal As UShort = 0, DoneMore As UShort = 1, DoneError As UShort = 2, DoneCount As UShort = &H10, DoneAttn As UShort = &H20
     ' SQL_Latin1_General_CP1_CI_AS
@@ -17,8 +17,6 @@ Public Class Tds
     Private ReadOnly _engine As SqlEngine
     Private _packetSize As Integer = 4096
     Private _database As String = "BELVIBEX"
-    Private _inTransaction As Boolean
-    Private _txnId As Long = 0
 
     Public Sub New(client As TcpClient, engine As SqlEngine)
         _client = client
@@ -38,7 +36,6 @@ Public Class Tds
                     Case PktLogin7 : HandleLogin(msg)
                     Case PktSqlBatch : HandleBatch(msg)
                     Case PktRpc : HandleRpc(msg)
-                    Case PktTransMgr : HandleTransaction(msg)
                     Case PktAttention
                         Dim w As New TokenWriter : w.Done(&HFD, DoneAttn, 0, 0) : Send(w)
                     Case Else
@@ -50,7 +47,6 @@ Public Class Tds
         Catch ex As Exception
             Console.WriteLine("connection error: " & ex.ToString())
         Finally
-            If _inTransaction Then _engine.ExecuteRaw("ROLLBACK")
             _client.Close()
         End Try
     End Sub
@@ -236,36 +232,6 @@ Public Class Tds
         Send(w)
     End Sub
 
-    ' TM_BEGIN_XACT = 5, TM_COMMIT_XACT = 7, TM_ROLLBACK_XACT = 8
-    Private Sub HandleTransaction(msg As Byte())
-        Dim p = SkipAllHeaders(msg)
-        Dim req = BitConverter.ToUInt16(msg, p)
-        Dim w As New TokenWriter
-        Select Case req
-            Case 5
-                _engine.ExecuteRaw("BEGIN")
-                _inTransaction = True
-                _txnId += 1
-                w.EnvChangeBytes(8, BitConverter.GetBytes(_txnId), New Byte() {})
-            Case 7, 8
-                _engine.ExecuteRaw(If(req = 7, "COMMIT", "ROLLBACK"))
-                _inTransaction = False
-                w.EnvChangeBytes(CByte(If(req = 7, 9, 10)), New Byte() {}, BitConverter.GetBytes(_txnId))
-                ' "commit/rollback and begin a new one" flag
-                If msg.Length > p + 2 Then
-                    Dim nameLen = msg(p + 2)
-                    Dim flagPos = p + 3 + nameLen * 2
-                    If flagPos < msg.Length AndAlso (msg(flagPos) And 1) <> 0 Then
-                        _engine.ExecuteRaw("BEGIN") : _inTransaction = True : _txnId += 1
-                        w.EnvChangeBytes(8, BitConverter.GetBytes(_txnId), New Byte() {})
-                    End If
-                End If
-            Case Else
-        End Select
-        w.Done(&HFD, DoneFinal, 0, 0)
-        Send(w)
-    End Sub
-
     ' ---------------------------------------------------------------- helpers used by both sides
     Public Shared Function DateFromSqlDateTime(days As Integer, ticks300 As UInteger) As Date
         Dim ms = Math.Round(ticks300 * 10.0 / 3.0)
@@ -347,11 +313,9 @@ Public Class TdsReader
             Case &H3E : Pos += 8 : Return BitConverter.ToDouble(_d, Pos - 8)
             Case &H3D : Return DateValue(8)
             Case &H3A : Return DateValue(4)
-            Case &H3C : Return MoneyValue(8)
-            Case &H7A : Return MoneyValue(4)
         End Select
         Select Case t
-            Case &H26, &H68, &H6D, &H6E, &H6F, &H24                           ' INTN BITN FLTN MONEYN DATETIMN GUID
+            Case &H26, &H68, &H6D, &H6F                                       ' INTN BITN FLTN DATETIMN
                 B() ' max length
                 Dim n = B()
                 If n = 0 Then Return DBNull.Value
@@ -368,41 +332,8 @@ Public Class TdsReader
                     Case &H6D
                         If n = 4 Then Pos += 4 : Return CDbl(BitConverter.ToSingle(_d, Pos - 4))
                         Pos += 8 : Return BitConverter.ToDouble(_d, Pos - 8)
-                    Case &H6E : Return MoneyValue(n)
-                    Case &H6F : Return DateValue(n)
-                    Case Else : Return New Guid(Bytes(16)).ToString("D").ToUpperInvariant()
+                    Case Else : Return DateValue(n)
                 End Select
-            Case &H6A, &H6C                                                   ' DECIMALN NUMERICN
-                B() : B()
-                Dim scale = B()
-                Dim n = B()
-                If n = 0 Then Return DBNull.Value
-                Dim sign = B()
-                Dim mag = Bytes(n - 1)
-                Dim parts(3) As Integer
-                For i = 0 To Math.Min(mag.Length, 12) - 1
-                    parts(i \ 4) = parts(i \ 4) Or (CInt(mag(i)) << (8 * (i Mod 4)))
-                Next
-                Return CDbl(New Decimal(parts(0), parts(1), parts(2), sign = 0, scale))
-            Case &H28                                                         ' DATEN
-                Dim n = B()
-                If n = 0 Then Return DBNull.Value
-                Return New Date(1, 1, 1).AddDays(CDbl(ULE(3))).ToString("yyyy-MM-dd", CultureInfo.InvariantCulture)
-            Case &H29, &H2A, &H2B                                             ' TIMEN DATETIME2N DATETIMEOFFSETN
-                Dim scale = B()
-                Dim n = B()
-                If n = 0 Then Return DBNull.Value
-                Dim tlen = If(scale <= 2, 3, If(scale <= 4, 4, 5))
-                Dim units = ULE(tlen)
-                Dim ticks = CLng(units) * CLng(Math.Pow(10, 7 - scale))
-                If t = &H29 Then Return New TimeSpan(ticks).ToString()
-                Dim d = New Date(1, 1, 1).AddDays(CDbl(ULE(3))).AddTicks(ticks)
-                If t = &H2B Then
-                    Pos += 2
-                    Dim off = BitConverter.ToInt16(_d, Pos - 2)
-                    Return New DateTimeOffset(d, TimeSpan.Zero).ToOffset(TimeSpan.FromMinutes(off)).ToString("yyyy-MM-dd HH:mm:ss.fffffff zzz", CultureInfo.InvariantCulture)
-                End If
-                Return d.ToString("yyyy-MM-dd HH:mm:ss.fffffff", CultureInfo.InvariantCulture)
             Case &HE7, &HEF, &HA7, &HAF, &HA5, &HAD                           ' (N)VARCHAR (N)CHAR VARBINARY BINARY
                 Dim maxLen = U16()
                 If t <> &HA5 AndAlso t <> &HAD Then Pos += 5 ' collation
@@ -416,14 +347,6 @@ Public Class TdsReader
                 If data Is Nothing Then Return DBNull.Value
                 If t = &HA5 OrElse t = &HAD Then Return data
                 Return If(t = &HE7 OrElse t = &HEF, Encoding.Unicode.GetString(data), Ansi().GetString(data))
-            Case &H63, &H23, &H22                                             ' NTEXT TEXT IMAGE
-                I32()
-                If t <> &H22 Then Pos += 5
-                Dim n = I32()
-                If n = -1 Then Return DBNull.Value
-                Dim data = Bytes(n)
-                If t = &H22 Then Return data
-                Return If(t = &H63, Encoding.Unicode.GetString(data), Ansi().GetString(data))
             Case Else
                 Throw New SqlStandInException("parameter type 0x" & t.ToString("X2") & " is not supported by the SQL Server stand-in")
         End Select
@@ -437,13 +360,6 @@ Public Class TdsReader
         Dim dd = I32()
         Dim tt = CUInt(ULE(4))
         Return SqlEngine.FormatDate(Tds.DateFromSqlDateTime(dd, tt))
-    End Function
-
-    Private Function MoneyValue(n As Integer) As Object
-        If n = 4 Then Return I32() / 10000.0
-        Dim hi = CLng(I32())
-        Dim lo = CLng(CUInt(ULE(4)))
-        Return CDbl(CDec((hi << 32) Or lo) / 10000D)
     End Function
 End Class
 
@@ -510,25 +426,13 @@ Public Class TokenWriter
                 Case ColKind.Int : B(&H26) : B(c.Size)
                 Case ColKind.Bit : B(&H68) : B(1)
                 Case ColKind.DateTime : B(&H6F) : B(8)
-                Case ColKind.DateTime2 : B(&H2A) : B(7)
-                Case ColKind.DateOnly : B(&H28)
                 Case ColKind.Float : B(&H6D) : B(c.Size)
-                Case ColKind.DecimalNum : B(&H6A) : B(DecLen(c.Precision)) : B(c.Precision) : B(c.Scale)
-                Case ColKind.Money : B(&H6E) : B(8)
-                Case ColKind.Guid : B(&H24) : B(16)
                 Case ColKind.NVarChar : B(&HE7) : U16(If(c.Size > 0, c.Size, &HFFFF)) : Bytes(Tds.Collation)
                 Case ColKind.VarBinary : B(&HA5) : U16(&HFFFF)
             End Select
             BVarChar(If(c.Name, ""))
         Next
     End Sub
-
-    Private Shared Function DecLen(p As Integer) As Integer
-        If p <= 9 Then Return 5
-        If p <= 19 Then Return 9
-        If p <= 28 Then Return 13
-        Return 17
-    End Function
 
     Private Shared Function IsNull(v As Object) As Boolean
         Return v Is Nothing OrElse TypeOf v Is DBNull
@@ -579,32 +483,9 @@ Public Class TokenWriter
                     Dim days As Integer, t As UInteger
                     Tds.SqlDateTimeFromDate(SqlEngine.ToDate(v), days, t)
                     B(8) : I32(days) : I32(CInt(t))
-                Case ColKind.DateTime2
-                    Dim d = SqlEngine.ToDate(v)
-                    B(8)
-                    Bytes(BitConverter.GetBytes(d.TimeOfDay.Ticks).Take(5).ToArray())
-                    Bytes(BitConverter.GetBytes(CInt((d.Date - New Date(1, 1, 1)).TotalDays)).Take(3).ToArray())
-                Case ColKind.DateOnly
-                    Dim d = SqlEngine.ToDate(v)
-                    B(3) : Bytes(BitConverter.GetBytes(CInt((d.Date - New Date(1, 1, 1)).TotalDays)).Take(3).ToArray())
                 Case ColKind.Float
                     Dim dv = If(TypeOf v Is Boolean, If(CBool(v), 1.0, 0.0), Convert.ToDouble(v, CultureInfo.InvariantCulture))
                     If c.Size = 4 Then B(4) : Bytes(BitConverter.GetBytes(CSng(dv))) Else B(8) : Bytes(BitConverter.GetBytes(dv))
-                Case ColKind.DecimalNum
-                    Dim dv = Math.Round(Convert.ToDecimal(v, CultureInfo.InvariantCulture), c.Scale, MidpointRounding.AwayFromZero)
-                    Dim scaled = Decimal.Truncate(Math.Abs(dv) * CDec(Math.Pow(10, c.Scale)))
-                    Dim bits = Decimal.GetBits(scaled)
-                    Dim len = DecLen(c.Precision)
-                    B(len) : B(If(dv < 0, 0, 1))
-                    Dim mag(15) As Byte
-                    For k = 0 To 2 : Buffer.BlockCopy(BitConverter.GetBytes(bits(k)), 0, mag, k * 4, 4) : Next
-                    Bytes(mag.Take(len - 1).ToArray())
-                Case ColKind.Money
-                    Dim m = CLng(Math.Round(Convert.ToDecimal(v, CultureInfo.InvariantCulture) * 10000D))
-                    B(8) : I32(CInt(m >> 32)) : I32(CInt(m And &HFFFFFFFFL))
-                Case ColKind.Guid
-                    Dim g = If(TypeOf v Is Byte() AndAlso CType(v, Byte()).Length = 16, New Guid(CType(v, Byte())), New Guid(ToText(v)))
-                    B(16) : Bytes(g.ToByteArray())
                 Case ColKind.NVarChar
                     Dim data = Encoding.Unicode.GetBytes(ToText(v))
                     If c.Size > 0 Then U16(data.Length) : Bytes(data) Else Plp(data)
