@@ -1,7 +1,7 @@
 ' Stand-in for SQL Server: the SQL side (T-SQL rewritten for SQLite, run through Mono.Data.Sqlite).
 ' Development and test aid only; this is not the real product.
 ' Rewritten: GO batches, [dbo]./dbo. prefixes, N'..' literals, IDENTITY columns, SCOPE_IDENTITY()/@@IDENTITY,
-' (max), ON [PRIMARY], WITH (...) options, CLUSTERED, scalar CREATE FUNCTION (inlined at each dbo.F(..) call);
+' (max), scalar CREATE FUNCTION (inlined at each dbo.F(..) call);
 ' GETDATE() is a SQLite function. SET, USE, EXEC (schema only) and the like are ignored.
 Option Strict On
 
@@ -39,7 +39,6 @@ End Class
 Public Class SqlEngine
     Private ReadOnly _conn As SqliteConnection
     Private ReadOnly _functions As New Dictionary(Of String, UserFunction)(StringComparer.OrdinalIgnoreCase)
-    Private _afterCreate As String
     Public Const DateFormat As String = "yyyy-MM-dd HH:mm:ss.fff"
 
     Private Class UserFunction
@@ -188,7 +187,6 @@ Public Class SqlEngine
 
     Private Function ExecuteStatement(raw As String, params As Dictionary(Of String, Object), schemaMode As Boolean) As StatementResult
         Dim sql = Rewrite(raw).Trim()
-        _afterCreate = Nothing
         If sql = "" OrElse RxSkip.IsMatch(sql) Then Return Nothing
         If schemaMode AndAlso RxSchemaSkip.IsMatch(sql) Then
             If Not Regex.IsMatch(sql, "^ALTER\s+TABLE", RegexOptions.IgnoreCase) Then Console.WriteLine("schema: not supported, skipped: " & Left1(sql))
@@ -252,10 +250,6 @@ Public Class SqlEngine
         End Using
         If res.Columns Is Nothing AndAlso res.HasCount Then res.RowCount = Changes()
         If Not schemaMode AndAlso (first = "INSERT" OrElse first = "UPDATE") Then NormalizeDates()
-        If _afterCreate IsNot Nothing Then
-            Dim a = _afterCreate : _afterCreate = Nothing
-            Exec(a)
-        End If
         Return res
     End Function
 
@@ -470,9 +464,6 @@ Public Class SqlEngine
         s = Regex.Replace(s, "(\[dbo\]|\bdbo)\s*\.\s*(?=[\[\w])", "", RO)
         s = Regex.Replace(s, "\bSCOPE_IDENTITY\s*\(\s*\)|@@IDENTITY\b", "last_insert_rowid()", RO)
         s = Regex.Replace(s, "\(\s*max\s*\)", "(2147483647)", RO)
-        s = Regex.Replace(s, "\bWITH\s*\(\s*(PAD_INDEX|STATISTICS_NORECOMPUTE|IGNORE_DUP_KEY|ALLOW_ROW_LOCKS|ALLOW_PAGE_LOCKS|FILLFACTOR|DATA_COMPRESSION|OPTIMIZE_FOR_SEQUENTIAL_KEY|SORT_IN_TEMPDB|DROP_EXISTING|ONLINE)\b[^)]*\)", "", RO)
-        s = Regex.Replace(s, "\b(TEXTIMAGE_ON|ON)\s+(\[PRIMARY\]|PRIMARY\b)", "", RO)
-        s = Regex.Replace(s, "\b(NON)?CLUSTERED\b", "", RO)
         s = Regex.Replace(s, "^\s*INSERT\s+(?!INTO\b)", "INSERT INTO ", RO)
         s = Regex.Replace(s, "(?<!@)@\w+", Function(m) m.Value.ToLowerInvariant())
         Return Regex.Replace(s, ChrW(1) & "(\d+)" & ChrW(2), Function(m) strings(Integer.Parse(m.Groups(1).Value)))
@@ -555,7 +546,6 @@ Public Class SqlEngine
         Dim open = sql.IndexOf("("c)
         Dim close = sql.LastIndexOf(")"c)
         If open < 0 OrElse close < open Then Return sql
-        Dim table = Unq(Regex.Match(sql.Substring(0, open), "TABLE\s+(?<t>.+?)\s*$", RO).Groups("t").Value)
         Dim parts As New List(Of String)
         Dim depth = 0, start = open + 1
         For i = open + 1 To close - 1
@@ -566,7 +556,6 @@ Public Class SqlEngine
         Next
         parts.Add(sql.Substring(start, close - start).Trim())
         Dim identityCol As String = Nothing
-        Dim identityDef As String = Nothing
         Dim outParts As New List(Of String)
         For Each p In parts
             If Regex.IsMatch(p, "^(CONSTRAINT|PRIMARY|UNIQUE|FOREIGN|CHECK|INDEX)\b", RO) Then
@@ -578,7 +567,6 @@ Public Class SqlEngine
             If Regex.IsMatch(rest, "\bIDENTITY\b", RO) Then
                 identityCol = Unq(name)
                 rest = Regex.Replace(rest, "\bIDENTITY\s*(\(\s*-?\d+\s*,\s*-?\d+\s*\))?", "", RO)
-                identityDef = name & " " & ty & " " & Regex.Replace(rest, "\bNOT\s+NULL\b", "", RO).Trim()
                 rest = Regex.Replace(rest, "\bPRIMARY\s+KEY\b", "", RO)
                 outParts.Add(name & " INTEGER PRIMARY KEY AUTOINCREMENT " & rest.Trim())
             Else
@@ -586,15 +574,7 @@ Public Class SqlEngine
             End If
         Next
         If identityCol IsNot Nothing Then
-            Dim n = outParts.RemoveAll(Function(p) Regex.IsMatch(p, "^(CONSTRAINT\s+\S+\s+)?PRIMARY\s+KEY\s*\(\s*\[?" & Regex.Escape(identityCol) & "\]?\s*(ASC|DESC)?\s*\)\s*$", RO))
-            If outParts.Exists(Function(p) Regex.IsMatch(p, "^(CONSTRAINT\s+\S+\s+)?PRIMARY\s+KEY\b", RO) OrElse
-                                   (Not p.Contains("AUTOINCREMENT") AndAlso Regex.IsMatch(p, "\bPRIMARY\s+KEY\b", RO) AndAlso Not Regex.IsMatch(p, "^(CONSTRAINT|UNIQUE|FOREIGN|CHECK)\b", RO))) Then
-                ' The primary key is another column: the identity column is filled from the rowid by a trigger.
-                Dim i = outParts.FindIndex(Function(p) p.Contains("AUTOINCREMENT"))
-                outParts(i) = identityDef
-                _afterCreate = "CREATE TRIGGER [__identity_" & table & "] AFTER INSERT ON [" & table & "] WHEN NEW.[" & identityCol &
-                    "] IS NULL BEGIN UPDATE [" & table & "] SET [" & identityCol & "] = NEW.rowid WHERE rowid = NEW.rowid; END"
-            End If
+            outParts.RemoveAll(Function(p) Regex.IsMatch(p, "^(CONSTRAINT\s+\S+\s+)?PRIMARY\s+KEY\s*\(\s*\[?" & Regex.Escape(identityCol) & "\]?\s*(ASC|DESC)?\s*\)\s*$", RO))
         End If
         Return sql.Substring(0, open + 1) & vbLf & "  " & String.Join("," & vbLf & "  ", outParts) & vbLf & ")"
     End Function
