@@ -784,8 +784,9 @@ Partial Class belvibex_ToDoListManager
         '
         'FKTBL114TBL116C1OBindingSource
         '
-        Me.FKTBL114TBL116C1OBindingSource.DataMember = "FK_TBL114_TBL116C1O"
+        ' DataSource first: Mono's BindingSource drops a relation DataMember given before its DataSource.
         Me.FKTBL114TBL116C1OBindingSource.DataSource = Me.TBL114BindingSource
+        Me.FKTBL114TBL116C1OBindingSource.DataMember = "FK_TBL114_TBL116C1O"
         '
         'Label7
         '

@@ -293,8 +293,9 @@ Partial Class belvibex_ToDoListManager
         '
         'FKTBL114TBL116C1CBindingSource
         '
-        Me.FKTBL114TBL116C1CBindingSource.DataMember = "FK_TBL114_TBL116C1C"
+        ' DataSource first: Mono's BindingSource drops a relation DataMember given before its DataSource.
         Me.FKTBL114TBL116C1CBindingSource.DataSource = Me.TBL114BindingSource
+        Me.FKTBL114TBL116C1CBindingSource.DataMember = "FK_TBL114_TBL116C1C"
         '
         'TabPage_Periodes_Item2
         '
@@ -871,8 +872,9 @@ Partial Class belvibex_ToDoListManager
         '
         'FKTBL110TBL120BindingSource
         '
-        Me.FKTBL110TBL120BindingSource.DataMember = "FK_TBL110_TBL120"
+        ' DataSource first: Mono's BindingSource drops a relation DataMember given before its DataSource.
         Me.FKTBL110TBL120BindingSource.DataSource = Me.TBL110BindingSource
+        Me.FKTBL110TBL120BindingSource.DataMember = "FK_TBL110_TBL120"
         '
         'Label4
         '
@@ -1090,8 +1092,9 @@ Partial Class belvibex_ToDoListManager
         '
         'FKTBL110TBL113BindingSource
         '
-        Me.FKTBL110TBL113BindingSource.DataMember = "FK_TBL110_TBL113"
+        ' DataSource first: Mono's BindingSource drops a relation DataMember given before its DataSource.
         Me.FKTBL110TBL113BindingSource.DataSource = Me.TBL110BindingSource
+        Me.FKTBL110TBL113BindingSource.DataMember = "FK_TBL110_TBL113"
         '
         'TabPage_Tasks
         '

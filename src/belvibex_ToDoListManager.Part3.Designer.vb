@@ -381,8 +381,9 @@ Partial Class belvibex_ToDoListManager
         '
         'FKTBL105TBL106BindingSource
         '
-        Me.FKTBL105TBL106BindingSource.DataMember = "FK_TBL105_TBL106"
+        ' DataSource first: Mono's BindingSource drops a relation DataMember given before its DataSource.
         Me.FKTBL105TBL106BindingSource.DataSource = Me.TBL105BindingSource
+        Me.FKTBL105TBL106BindingSource.DataMember = "FK_TBL105_TBL106"
         '
         'TabPage2
         '
@@ -635,8 +636,9 @@ Partial Class belvibex_ToDoListManager
         '
         'FKTBL102TBL103BindingSource
         '
-        Me.FKTBL102TBL103BindingSource.DataMember = "FK_TBL102_TBL103"
+        ' DataSource first: Mono's BindingSource drops a relation DataMember given before its DataSource.
         Me.FKTBL102TBL103BindingSource.DataSource = Me.TBL102BindingSource
+        Me.FKTBL102TBL103BindingSource.DataMember = "FK_TBL102_TBL103"
         '
         'TBL103PERFIXEBindingSource
         '

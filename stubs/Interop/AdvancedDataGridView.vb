@@ -47,7 +47,7 @@ Namespace Zuby.ADGV
         ''' </summary>
         Protected Overrides Sub OnCellFormatting(e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
             Dim Combo = TryCast(Columns(e.ColumnIndex), System.Windows.Forms.DataGridViewComboBoxColumn)
-            If Combo IsNot Nothing AndAlso Combo.DataSource IsNot Nothing AndAlso Combo.DisplayMember <> "" AndAlso e.Value IsNot Nothing Then
+            If Combo IsNot Nothing AndAlso Combo.DataSource IsNot Nothing AndAlso Combo.DisplayMember <> "" AndAlso Combo.ValueMember <> "" AndAlso e.Value IsNot Nothing Then
                 Dim List As System.Windows.Forms.CurrencyManager = CType(BindingContext(Combo.DataSource, ""), System.Windows.Forms.CurrencyManager)
                 Dim ValueOf = List.GetItemProperties().Find(Combo.ValueMember, True)
                 Dim CaptionOf = List.GetItemProperties().Find(Combo.DisplayMember, True)
@@ -61,6 +61,27 @@ Namespace Zuby.ADGV
             End If
             MyBase.OnCellFormatting(e)
         End Sub
+
+        ''' <summary>
+        ''' Mono's grid finds each column's field in the list once, when it binds; a detail list (its
+        ''' DataMember a relation) gets its fields only once its master is filled, so the grid binds
+        ''' again when the fields of its list change.
+        ''' </summary>
+        Protected Overrides Sub OnDataSourceChanged(e As System.EventArgs)
+            MyBase.OnDataSourceChanged(e)
+            Dim Source = TryCast(DataSource, System.Windows.Forms.BindingSource)
+            If Source IsNot Nothing Then AddHandler Source.CurrencyManager.MetaDataChanged, Sub() OnBindingContextChanged(System.EventArgs.Empty)
+        End Sub
+
+        ''' <summary>
+        ''' When a detail list changes for another master record, Mono's grid rebuilds its rows while the
+        ''' list's position still points past the end of the new list, and moving there throws: the grid
+        ''' waits for the list to set its position.
+        ''' </summary>
+        Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
+            If rowIndex >= 0 AndAlso DataSource IsNot Nothing AndAlso Records.Position >= Records.Count Then Return False
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        End Function
 
         Private ReadOnly Property Records As System.Windows.Forms.CurrencyManager
             Get
