@@ -12,33 +12,94 @@ Namespace Zuby.ADGV
 
         Public Property SortStringChangedInvokeBeforeDatasourceUpdate As Boolean = True
 
-        Private RowsToRebuild As Boolean
-
         ''' <summary>
-        ''' Mono's grid takes any move onto the row for new records for a user starting a record: when
-        ''' it follows its list (a list filled after an empty start, whose rows it puts behind that
-        ''' row, or a detail list emptied for another master record), it adds an empty record that
-        ''' later stops the save. Only a user in the grid starts a record here; a move of the list
-        ''' rebuilds the rows from the list once it is over. Mono's grid never asks for the default
-        ''' values of a new record either: they are asked for here, as Windows Forms does.
+        ''' Mono's grid starts a record on any move onto the row for new records, also when it follows
+        ''' its list or a deleted row, and then loses it or ends the program (its own new-record steps
+        ''' remove rows under the current cell). Here a bound grid starts the record when the user
+        ''' begins to edit that row, through its list, and asks for the record's default values, which
+        ''' Mono's grid never does.
         ''' </summary>
         Protected Overrides Sub OnUserAddedRow(e As System.Windows.Forms.DataGridViewRowEventArgs)
-            If DataSource Is Nothing OrElse (ContainsFocus AndAlso Records.Count <= e.Row.Index) Then
-                MyBase.OnUserAddedRow(e)
-                If CurrentRow IsNot Nothing Then OnDefaultValuesNeeded(New System.Windows.Forms.DataGridViewRowEventArgs(CurrentRow))
+            If DataSource Is Nothing Then MyBase.OnUserAddedRow(e)
+        End Sub
+
+        Protected Overrides Sub OnCellBeginEdit(e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+            If DataSource Is Nothing OrElse e.RowIndex < Records.Count Then
+                MyBase.OnCellBeginEdit(e)
             Else
-                RebuildRows()
+                e.Cancel = True
+                Records.AddNew()
+                OnDefaultValuesNeeded(New System.Windows.Forms.DataGridViewRowEventArgs(CurrentRow))
+                BeginEdit(True)
             End If
         End Sub
 
-        Private Sub RebuildRows()
-            RowsToRebuild = Not IsHandleCreated
-            If IsHandleCreated Then BeginInvoke(New System.Action(AddressOf Records.Refresh))
+        ''' <summary>
+        ''' Mono's Form.Validate does nothing, so a save would miss the value still being edited in the
+        ''' current cell: the grid passes each edited value to its record as it changes.
+        ''' </summary>
+        Protected Overrides Sub OnEditingControlShowing(e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs)
+            MyBase.OnEditingControlShowing(e)
+            Dim Combo = TryCast(e.Control, System.Windows.Forms.ComboBox)
+            If Combo IsNot Nothing AndAlso Combo.ValueMember <> "" Then
+                Combo.SelectedIndex = -1
+                If Not IsDBNull(CurrentCell.Value) AndAlso CurrentCell.Value IsNot Nothing Then Combo.SelectedValue = CurrentCell.Value
+                RemoveHandler Combo.SelectedIndexChanged, AddressOf CommitValue
+                AddHandler Combo.SelectedIndexChanged, AddressOf CommitValue
+            End If
+            RemoveHandler e.Control.TextChanged, AddressOf CommitValue
+            AddHandler e.Control.TextChanged, AddressOf CommitValue
         End Sub
 
-        Protected Overrides Sub OnHandleCreated(e As System.EventArgs)
-            MyBase.OnHandleCreated(e)
-            If RowsToRebuild AndAlso DataSource IsNot Nothing Then RebuildRows()
+        Protected Overrides Sub OnCellContentClick(e As System.Windows.Forms.DataGridViewCellEventArgs)
+            MyBase.OnCellContentClick(e)
+            CommitValue(Me, e)
+        End Sub
+
+        Private Sub CommitValue(sender As Object, e As System.EventArgs)
+            Dim Combo = TryCast(EditingControl, System.Windows.Forms.ComboBox)
+            If Not IsCurrentCellInEditMode OrElse (EditingControl IsNot Nothing AndAlso Not EditingControl.Visible) Then Return
+            If Combo Is Nothing OrElse Combo.ValueMember = "" Then
+                CommitEdit(System.Windows.Forms.DataGridViewDataErrorContexts.Commit)
+            ElseIf Combo.SelectedValue IsNot Nothing Then
+                CurrentCell.Value = Combo.SelectedValue
+            End If
+        End Sub
+
+        ''' <summary>
+        ''' Mono's combo cells take the caption shown for the value to store, so a choice in a list with a
+        ''' ValueMember never commits and its cell can't be left: the grid stores the chosen value and
+        ''' closes the edit itself before leaving the cell.
+        ''' </summary>
+        Private Sub EndComboEdit()
+            Dim Combo = TryCast(EditingControl, System.Windows.Forms.ComboBox)
+            If IsCurrentCellInEditMode AndAlso Combo IsNot Nothing AndAlso Combo.ValueMember <> "" Then CancelEdit()
+        End Sub
+
+        ''' <summary>
+        ''' F4 and Alt+Down open the list of a combo cell in edit, as in Windows Forms (Mono's grid moves
+        ''' down a row on Alt+Down), and the keys go to that list while it is open.
+        ''' </summary>
+        Protected Overrides Function ProcessDataGridViewKey(e As System.Windows.Forms.KeyEventArgs) As Boolean
+            Dim Combo = TryCast(EditingControl, System.Windows.Forms.ComboBox)
+            If IsCurrentCellInEditMode AndAlso Combo IsNot Nothing AndAlso Combo.Visible Then
+                If Combo.DroppedDown Then Return False
+                If e.KeyCode = System.Windows.Forms.Keys.F4 OrElse (e.Alt AndAlso e.KeyCode = System.Windows.Forms.Keys.Down) Then
+                    Combo.DroppedDown = True
+                    Return True
+                End If
+            End If
+            Return MyBase.ProcessDataGridViewKey(e)
+        End Function
+
+        Protected Overrides Sub OnMouseDown(e As System.Windows.Forms.MouseEventArgs)
+            EndComboEdit()
+            MyBase.OnMouseDown(e)
+        End Sub
+
+        Protected Overrides Sub OnLeave(e As System.EventArgs)
+            EndComboEdit()
+            MyBase.OnLeave(e)
         End Sub
 
         ''' <summary>
@@ -76,11 +137,33 @@ Namespace Zuby.ADGV
         ''' <summary>
         ''' When a detail list changes for another master record, Mono's grid rebuilds its rows while the
         ''' list's position still points past the end of the new list, and moving there throws: the grid
-        ''' waits for the list to set its position.
+        ''' waits for the list to set its position. Moving onto the row for new records, Mono's grid sets
+        ''' the list's position to its last record, whose move then takes the current cell there: the
+        ''' grid goes through the last record first.
         ''' </summary>
         Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
-            If rowIndex >= 0 AndAlso DataSource IsNot Nothing AndAlso Records.Position >= Records.Count Then Return False
+            EndComboEdit()
+            If rowIndex >= 0 AndAlso DataSource IsNot Nothing Then
+                If Records.Position >= Records.Count Then Return False
+                If rowIndex <> Records.Position AndAlso Records.Position >= 0 AndAlso Not EndRecord() Then Return False
+                If rowIndex >= Records.Count AndAlso Records.Count > 0 AndAlso Records.Position <> Records.Count - 1 AndAlso Not MyBase.SetCurrentCellAddressCore(columnIndex, Records.Count - 1, setAnchorCellAddress, validateCurrentCell, False) Then Return False
+            End If
             Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        End Function
+
+        ''' <summary>
+        ''' Leaving a record ends its edit: when the record breaks a rule of its table, Windows Forms raises
+        ''' DataError and stays on the record, where Mono's grid ends the program.
+        ''' </summary>
+        Private Function EndRecord() As Boolean
+            Try
+                If IsCurrentCellInEditMode AndAlso Not EndEdit() Then Return False
+                Records.EndCurrentEdit()
+                Return True
+            Catch ex As System.Data.DataException
+                OnDataError(True, New System.Windows.Forms.DataGridViewDataErrorEventArgs(ex, CurrentCellAddress.X, Records.Position, System.Windows.Forms.DataGridViewDataErrorContexts.Commit))
+                Return False
+            End Try
         End Function
 
         Private ReadOnly Property Records As System.Windows.Forms.CurrencyManager
