@@ -78,7 +78,8 @@ Namespace Zuby.ADGV
 
         ''' <summary>
         ''' F4 and Alt+Down open the list of a combo cell in edit, as in Windows Forms (Mono's grid moves
-        ''' down a row on Alt+Down), and the keys go to that list while it is open.
+        ''' down a row on Alt+Down), and the keys go to that list while it is open. Escape out of edit
+        ''' drops a new record not yet committed, as in Windows Forms.
         ''' </summary>
         Protected Overrides Function ProcessDataGridViewKey(e As System.Windows.Forms.KeyEventArgs) As Boolean
             Dim Combo = TryCast(EditingControl, System.Windows.Forms.ComboBox)
@@ -88,6 +89,11 @@ Namespace Zuby.ADGV
                     Combo.DroppedDown = True
                     Return True
                 End If
+            End If
+            Dim Record = TryCast(If(DataSource IsNot Nothing AndAlso Records.Position >= 0, Records.Current, Nothing), System.Data.DataRowView)
+            If e.KeyCode = System.Windows.Forms.Keys.Escape AndAlso Not IsCurrentCellInEditMode AndAlso Record IsNot Nothing AndAlso Record.IsNew Then
+                Records.CancelCurrentEdit()
+                Return True
             End If
             Return MyBase.ProcessDataGridViewKey(e)
         End Function
@@ -132,6 +138,21 @@ Namespace Zuby.ADGV
             MyBase.OnDataSourceChanged(e)
             Dim Source = TryCast(DataSource, System.Windows.Forms.BindingSource)
             If Source IsNot Nothing Then AddHandler Source.CurrencyManager.MetaDataChanged, Sub() OnBindingContextChanged(System.EventArgs.Empty)
+        End Sub
+
+        ''' <summary>
+        ''' A DataView raises ItemAdded a second time when its new record is committed; Windows Forms'
+        ''' currency manager drops it, Mono's passes it on and its grid shows one blank row too many:
+        ''' the grid drops that row.
+        ''' </summary>
+        Protected Overrides Sub OnDataBindingComplete(e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs)
+            MyBase.OnDataBindingComplete(e)
+            RemoveHandler Records.ListChanged, AddressOf DropExtraRow
+            AddHandler Records.ListChanged, AddressOf DropExtraRow
+        End Sub
+
+        Private Sub DropExtraRow(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
+            If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso Rows.Count > Records.Count + If(NewRowIndex >= 0, 1, 0) Then Rows.RemoveAt(Records.Count)
         End Sub
 
         ''' <summary>
