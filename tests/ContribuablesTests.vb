@@ -101,6 +101,22 @@ Public Class ContribuablesTests
     End Sub
 
     <Fact>
+    Public Sub NewTaxpayerTypedInTheNewRow_AndADeletedOne_AreSavedWithoutAnEmptyRecord()
+        Using Form = Opened()
+            Dim Grid = Form.DataGridView1
+            Grid.Focus()
+            Grid.CurrentCell = Grid.Rows(1).Cells(1)
+            Form.BindingNavigatorDeleteItem.PerformClick()
+            Grid.CurrentCell = Grid.Rows(Grid.NewRowIndex).Cells("IFNumDataGridViewTextBoxColumn1")
+            Grid.BeginEdit(True)
+            Grid.EditingControl.Text = "789"
+            Grid.CurrentCell = Grid.Rows(0).Cells(1)
+            Form.BindingNavigatorSave.PerformClick()
+        End Using
+        Assert.Equal({"123", "789"}, Saved.Rows.Cast(Of DataRow).Select(Function(R) R("IF_Num").ToString))
+    End Sub
+
+    <Fact>
     Public Sub Close_AsksToSaveAfterAnEditAndSavesOnYes()
         Dim Form = Opened()
         Form.DataGridView1.Rows(0).Cells("VilleDataGridViewTextBoxColumn1").Value = "Rabat"

@@ -40,7 +40,7 @@ Public Class ToDoListManagerTests
             Assert.Equal("TBL103FLD003", Manager.TBL110FLD003Column.DisplayMember)
             Assert.Equal("TBL103_EXERCTYPE", CType(Manager.TBL105FLD005Column.DataSource, BindingSource).DataMember)
             Dim Names As New QueriesTableAdapter
-            Assert.Matches("^" & Names.NameOfCategorie1() & " \d+/\d+$", Manager.TabControl_Periodes.TabPages(0).Text)
+            Assert.Matches("^" & Names.NameOfCategorie1() & " -?\d+/-?\d+$", Manager.TabControl_Periodes.TabPages(0).Text)
             Assert.Equal(Names.NameOfCategorie4(), Manager.TabControl_Periodes.TabPages(3).Text)
             Assert.Equal("Autres", Manager.TabControl_Periodes.TabPages(5).Text)
         Finally
@@ -55,6 +55,7 @@ Public Class ToDoListManagerTests
             Dim Grid = Manager.ADGV_Periodes
             Grid.Focus()
             Grid.CurrentCell = Grid.Rows(Grid.Rows.Count - 1).Cells("TBL114FLD002Column")
+            Grid.BeginEdit(True)
             Dim Row As DataRowView = CType(Grid.DataSource, BindingSource).Current
             Assert.Equal(Environment.UserName, Row("TBL114FLD003"))
             Dim Stamp = CDate(Row("TBL114FLD004"))
@@ -62,6 +63,101 @@ Public Class ToDoListManagerTests
         Finally
             Closed(Manager)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub PeriodTasks_FollowTheSelectedPeriodAndTheFirstTabCountsThem()
+        Dim ds As New BELVIBEXDataSet
+        Call New TBL102TableAdapter().Fill(ds.TBL102)
+        ds.TBL103.AddTBL103Row(ds.TBL102.First(Function(r) r.TBL102FLD002 = "IMPOTTAXE"), "Taxe 1", "1", Nothing)
+        Call New TBL103TableAdapter().Update(ds.TBL103)
+        For Each Period In {"Janvier", "Février"}
+            Dim Row = ds.TBL114.NewTBL114Row()
+            Row.TBL114FLD001 = ds.TBL114.Count + 1
+            Row.TBL114FLD002 = Period
+            Row.TBL114FLD005 = False
+            ds.TBL114.AddTBL114Row(Row)
+        Next
+        Call New TBL114TableAdapter().Update(ds.TBL114)
+        Using Connection = New TBL114TableAdapter().Connection
+            Connection.Open()
+            For Each Task In {"Tâche A", "Tâche B", "Tâche close"}
+                Dim Insert As New SqlClient.SqlCommand("INSERT INTO TBL116 (TBL116FLD001, TBL116FLD002, TBL116FLD006, TBL116FLD016, TBL116FLD019, TBL116FLD025) VALUES (1, 1, @Task, 0, @Closed, 1)", Connection)
+                Insert.Parameters.AddWithValue("@Task", Task)
+                Insert.Parameters.AddWithValue("@Closed", Task = "Tâche close")
+                Insert.ExecuteNonQuery()
+            Next
+        End Using
+
+        Dim Manager = Opened()
+        Try
+            Assert.Equal(New QueriesTableAdapter().NameOfCategorie1() & " 1/3", Manager.TabControl_Periodes.TabPages(0).Text)
+            Manager.ADGV_Periodes.CurrentCell = Manager.ADGV_Periodes.Rows(1).Cells("TBL114FLD002Column")
+            Assert.Equal(0, Manager.FKTBL114TBL116C1OBindingSource.Count)
+            Manager.ADGV_Periodes.CurrentCell = Manager.ADGV_Periodes.Rows(0).Cells("TBL114FLD002Column")
+            Assert.Equal({"Tâche A", "Tâche B"}, Enumerable.Range(0, Manager.FKTBL114TBL116C1OBindingSource.Count).Select(Function(i) Manager.ADGV_Periodes_C1O.Rows(i).Cells("TBL116FLD006C1OColumn").Value))
+        Finally
+            Closed(Manager)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NewClients_StartedInTheNewRowWithTheTypeChosenInItsList_AreSaved()
+        Dim ds As New BELVIBEXDataSet
+        Call New TBL102TableAdapter().Fill(ds.TBL102)
+        Dim Quarterly = ds.TBL103.AddTBL103Row(ds.TBL102.First(Function(r) r.TBL102FLD002 = "PERTYPE"), "Trimestriel", "T", Nothing)
+        Call New TBL103TableAdapter().Update(ds.TBL103)
+        Dim Names = {"Client Nord", "Client Sud"}
+        Dim Manager = Opened()
+        Try
+            Dim Grid = Manager.ADGV_Clients
+            Grid.Focus()
+            For Each Name In Names
+                Grid.CurrentCell = Grid.Rows(Grid.NewRowIndex).Cells("TBL110FLD002Column")
+                Grid.BeginEdit(True)
+                Grid.EditingControl.Text = Name
+                Grid.CurrentCell = Grid.CurrentRow.Cells("TBL110FLD003Column")
+                Grid.BeginEdit(True)
+                CType(Grid.EditingControl, ComboBox).SelectedValue = Quarterly.TBL103FLD002
+                Grid.CurrentRow.Cells("TBL110FLD013Column").Value = False
+                Grid.CurrentRow.Cells("TBL110FLD018Column").Value = False
+            Next
+            Manager.ToDoList_MenuStrip_Enregistrer.PerformClick()
+        Finally
+            Closed(Manager)
+        End Try
+        Dim Saved As New BELVIBEXDataSet
+        Call New TBL110TableAdapter().Fill(Saved.TBL110)
+        For Each Name In Names
+            Dim Client = Saved.TBL110.Single(Function(r) r.TBL110FLD002 = Name)
+            Assert.Equal(Quarterly.TBL103FLD002, Client.TBL110FLD003)
+            Assert.Equal(Environment.UserName, Client.TBL110FLD016)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub DeletedPeriod_IsGoneFromTheDatabaseAfterEnregistrer()
+        Dim ds As New BELVIBEXDataSet
+        Dim Period = ds.TBL114.NewTBL114Row()
+        Period.TBL114FLD001 = 12
+        Period.TBL114FLD002 = "Décembre"
+        Period.TBL114FLD005 = False
+        ds.TBL114.AddTBL114Row(Period)
+        Call New TBL114TableAdapter().Update(ds.TBL114)
+        Dim Manager = Opened()
+        Try
+            Dim Grid = Manager.ADGV_Periodes
+            Grid.Focus()
+            Grid.CurrentCell = Grid.Rows.Cast(Of DataGridViewRow).First(Function(r) Equals(r.Cells("TBL114FLD002Column").Value, "Décembre")).Cells("TBL114FLD002Column")
+            Manager.TBL114BindingSource.RemoveCurrent()
+            Grid.CurrentCell = Grid.Rows(0).Cells("TBL114FLD002Column")
+            Manager.ToDoList_MenuStrip_Enregistrer.PerformClick()
+        Finally
+            Closed(Manager)
+        End Try
+        Dim Saved As New BELVIBEXDataSet
+        Call New TBL114TableAdapter().Fill(Saved.TBL114)
+        Assert.DoesNotContain(Saved.TBL114, Function(r) r.TBL114FLD001 = 12)
     End Sub
 
     <Fact>

@@ -24,6 +24,7 @@ Namespace Zuby.ADGV
         End Sub
 
         Protected Overrides Sub OnCellBeginEdit(e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+            EditingControlShown = False
             If DataSource Is Nothing OrElse e.RowIndex < Records.Count Then
                 MyBase.OnCellBeginEdit(e)
             Else
@@ -49,6 +50,7 @@ Namespace Zuby.ADGV
             End If
             RemoveHandler e.Control.TextChanged, AddressOf CommitValue
             AddHandler e.Control.TextChanged, AddressOf CommitValue
+            EditingControlShown = True
         End Sub
 
         Protected Overrides Sub OnCellContentClick(e As System.Windows.Forms.DataGridViewCellEventArgs)
@@ -57,8 +59,8 @@ Namespace Zuby.ADGV
         End Sub
 
         Private Sub CommitValue(sender As Object, e As System.EventArgs)
-            Dim Combo = TryCast(EditingControl, System.Windows.Forms.ComboBox)
-            If Not IsCurrentCellInEditMode OrElse (EditingControl IsNot Nothing AndAlso Not EditingControl.Visible) Then Return
+            Dim Combo = TryCast(sender, System.Windows.Forms.ComboBox)
+            If Not IsCurrentCellInEditMode OrElse (sender Is EditingControl AndAlso Not EditingControlShown) Then Return
             If Combo Is Nothing OrElse Combo.ValueMember = "" Then
                 CommitEdit(System.Windows.Forms.DataGridViewDataErrorContexts.Commit)
             ElseIf Combo.SelectedValue IsNot Nothing Then
@@ -186,6 +188,8 @@ Namespace Zuby.ADGV
                 Return False
             End Try
         End Function
+
+        Private EditingControlShown As Boolean
 
         Private ReadOnly Property Records As System.Windows.Forms.CurrencyManager
             Get
