@@ -1,6 +1,7 @@
 ' Stand-in for Zuby.ADGV.AdvancedDataGridView, which no package registry serves here. It is a plain
 ' DataGridView with the three settings that the forms' designer files give; its filter and sort menus
-' are not rebuilt.
+' are not rebuilt. It also makes up for the faults of Mono's DataGridView that the forms meet, each
+' told where it is handled.
 Namespace Zuby.ADGV
 
     Public Class AdvancedDataGridView
@@ -55,7 +56,7 @@ Namespace Zuby.ADGV
 
         Protected Overrides Sub OnCellContentClick(e As System.Windows.Forms.DataGridViewCellEventArgs)
             MyBase.OnCellContentClick(e)
-            CommitValue(Me, e)
+            If TypeOf CurrentCell Is System.Windows.Forms.DataGridViewCheckBoxCell Then CommitValue(Me, e)
         End Sub
 
         Private Sub CommitValue(sender As Object, e As System.EventArgs)
