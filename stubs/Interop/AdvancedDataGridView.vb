@@ -31,6 +31,7 @@ Namespace Zuby.ADGV
             Else
                 e.Cancel = True
                 Records.AddNew()
+                Touched = False
                 OnDefaultValuesNeeded(New System.Windows.Forms.DataGridViewRowEventArgs(CurrentRow))
                 BeginEdit(True)
             End If
@@ -63,9 +64,10 @@ Namespace Zuby.ADGV
             Dim Combo = TryCast(sender, System.Windows.Forms.ComboBox)
             If Not IsCurrentCellInEditMode OrElse (sender Is EditingControl AndAlso Not EditingControlShown) Then Return
             If Combo Is Nothing OrElse Combo.ValueMember = "" Then
-                CommitEdit(System.Windows.Forms.DataGridViewDataErrorContexts.Commit)
+                Touched = CommitEdit(System.Windows.Forms.DataGridViewDataErrorContexts.Commit) OrElse Touched
             ElseIf Combo.SelectedValue IsNot Nothing Then
                 CurrentCell.Value = Combo.SelectedValue
+                Touched = True
             End If
         End Sub
 
@@ -93,8 +95,7 @@ Namespace Zuby.ADGV
                     Return True
                 End If
             End If
-            Dim Record = TryCast(If(DataSource IsNot Nothing AndAlso Records.Position >= 0, Records.Current, Nothing), System.Data.DataRowView)
-            If e.KeyCode = System.Windows.Forms.Keys.Escape AndAlso Not IsCurrentCellInEditMode AndAlso Record IsNot Nothing AndAlso Record.IsNew Then
+            If e.KeyCode = System.Windows.Forms.Keys.Escape AndAlso Not IsCurrentCellInEditMode AndAlso NewRecord IsNot Nothing Then
                 Records.CancelCurrentEdit()
                 Return True
             End If
@@ -163,12 +164,19 @@ Namespace Zuby.ADGV
         ''' list's position still points past the end of the new list, and moving there throws: the grid
         ''' waits for the list to set its position. Moving onto the row for new records, Mono's grid sets
         ''' the list's position to its last record, whose move then takes the current cell there: the
-        ''' grid goes through the last record first.
+        ''' grid goes through the last record first. A new record left with no value edited is dropped, as
+        ''' in Windows Forms; a move below it then ends where the grid puts the current cell.
         ''' </summary>
         Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
             EndComboEdit()
             If rowIndex >= 0 AndAlso DataSource IsNot Nothing Then
                 If Records.Position >= Records.Count Then Return False
+                If rowIndex <> Records.Position AndAlso NewRecord IsNot Nothing AndAlso Not Touched Then
+                    Dim Dropped = Records.Position
+                    CancelEdit()
+                    Records.CancelCurrentEdit()
+                    If rowIndex >= Dropped Then Return False
+                End If
                 If rowIndex <> Records.Position AndAlso Records.Position >= 0 AndAlso Not EndRecord() Then Return False
                 If rowIndex >= Records.Count AndAlso Records.Count > 0 AndAlso Records.Position <> Records.Count - 1 AndAlso Not MyBase.SetCurrentCellAddressCore(columnIndex, Records.Count - 1, setAnchorCellAddress, validateCurrentCell, False) Then Return False
             End If
@@ -191,6 +199,15 @@ Namespace Zuby.ADGV
         End Function
 
         Private EditingControlShown As Boolean
+
+        Private Touched As Boolean
+
+        Private ReadOnly Property NewRecord As System.Data.DataRowView
+            Get
+                Dim Record = TryCast(If(DataSource IsNot Nothing AndAlso Records.Position >= 0, Records.Current, Nothing), System.Data.DataRowView)
+                Return If(Record IsNot Nothing AndAlso Record.IsNew, Record, Nothing)
+            End Get
+        End Property
 
         Private ReadOnly Property Records As System.Windows.Forms.CurrencyManager
             Get
