@@ -169,7 +169,7 @@ Namespace Zuby.ADGV
         ''' </summary>
         Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
             EndComboEdit()
-            If rowIndex >= 0 AndAlso DataSource IsNot Nothing Then
+            If rowIndex >= 0 AndAlso DataSource IsNot Nothing AndAlso BindingContext IsNot Nothing Then
                 If Records.Position >= Records.Count Then Return False
                 If rowIndex <> Records.Position AndAlso NewRecord IsNot Nothing AndAlso Not Touched Then
                     Dim Dropped = Records.Position
