@@ -128,9 +128,9 @@ Public Class ToDoListManagerTests
         Dim Saved As New BELVIBEXDataSet
         Call New TBL110TableAdapter().Fill(Saved.TBL110)
         For Each Name In Names
-            Dim Client = Saved.TBL110.Single(Function(r) r.TBL110FLD002 = Name)
-            Assert.Equal(Quarterly.TBL103FLD002, Client.TBL110FLD003)
-            Assert.Equal(Environment.UserName, Client.TBL110FLD016)
+            Dim Client = Saved.TBL110.Single(Function(r) r("TBL110FLD002") = Name)
+            Assert.Equal(Quarterly.TBL103FLD002, Client("TBL110FLD003"))
+            Assert.Equal(Environment.UserName, Client("TBL110FLD016"))
         Next
     End Sub
 
