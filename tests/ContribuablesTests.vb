@@ -3,29 +3,6 @@ Public Class ContribuablesTests
     Private Const Dossiers As String = "C:\Users\Public\belviBex\Dossiers\"
 
     ''' <summary>
-    ''' Runs Action while a timer answers each message box with the button named Answer (the first
-    ''' button when it has none), and returns the boxes' texts.
-    ''' </summary>
-    Private Shared Function Answering(Answer As String, Action As Action) As List(Of String)
-        Dim Texts As New List(Of String)
-        Dim Clock As New Timer With {.Interval = 100}
-        AddHandler Clock.Tick, Sub()
-                                   For Each Box As Form In Application.OpenForms.Cast(Of Form).Where(Function(F) F.GetType.Name = "MessageBoxForm").ToList
-                                       Texts.Add(Box.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box))
-                                       Dim Buttons = Box.Controls.OfType(Of Button)()
-                                       If Buttons.Any(Function(B) B.Text.Replace("&", "") = Answer) Then Buttons.First(Function(B) B.Text.Replace("&", "") = Answer).PerformClick() Else Buttons.First.PerformClick()
-                                   Next
-                               End Sub
-        Clock.Start()
-        Try
-            Action()
-        Finally
-            Clock.Dispose()
-        End Try
-        Return Texts
-    End Function
-
-    ''' <summary>
     ''' Writes the taxpayers file with "00123" (no company name, folder "BelviBex") and "456"
     ''' (folder "/data/decl"), both without password, then opens the form as the start does
     ''' (its Load's machine id lookup shows a message box under Mono).
@@ -38,7 +15,7 @@ Public Class ContribuablesTests
         Data.WriteXml(belviBex.xlmDataBaseData_Contribuables)
         belviBex.IsDatasetModified_Contribuables = False
         Dim Form = belviBex.My.MyProject.Forms.belvibex_Contribuables
-        Answering("OK", Sub() Form.Show())
+        Messages(Sub() Form.Show())
         Return Form
     End Function
 
@@ -83,7 +60,7 @@ Public Class ContribuablesTests
         Assert.DoesNotContain("motdepasse", File.ReadAllText(belviBex.xlmDataBaseData_Contribuables))
         ' The file just written is read again (Opened() would rewrite it).
         Dim Form2 = belviBex.My.MyProject.Forms.belvibex_Contribuables
-        Answering("OK", Sub() Form2.Show())
+        Messages(Sub() Form2.Show())
         Using Form2
             Assert.Equal("motdepasse", Form2.DataGridView1.Rows(1).Cells("PasswordDataGridViewTextBoxColumn1").Value)
         End Using
@@ -120,7 +97,7 @@ Public Class ContribuablesTests
     Public Sub Close_AsksToSaveAfterAnEditAndSavesOnYes()
         Dim Form = Opened()
         Form.DataGridView1.Rows(0).Cells("VilleDataGridViewTextBoxColumn1").Value = "Rabat"
-        Assert.Equal({"Enregistrer les modifications ?"}, Answering("Yes", Sub() Form.BindingNavigatorClose.PerformClick()))
+        Assert.Equal({"Enregistrer les modifications ?"}, Messages(Sub() Form.BindingNavigatorClose.PerformClick(), "Yes"))
         Assert.True(Form.IsDisposed)
         Assert.Equal("Rabat", Saved.Rows(0)("Ville"))
     End Sub
@@ -132,7 +109,7 @@ Public Class ContribuablesTests
         Data.Tables("Contribuables").Rows.Add("456", "Personne Morale", "Atlas SARL")
         Data.WriteXml(belviBex.xlmDataBaseData_Contribuables)
         Dim Form = belviBex.My.MyProject.Forms.belvibex_Contribuables
-        Answering("OK", Sub() Form.Show())
+        Messages(Sub() Form.Show())
         Using Form
             Assert.Equal(1, Form.ContribuablesBindingSource.Count)
             Assert.Equal("456", Form.DataGridView1.Rows(0).Cells("IFNumDataGridViewTextBoxColumn1").Value)

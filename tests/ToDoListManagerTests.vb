@@ -203,16 +203,7 @@ Public Class ToDoListManagerTests
         Dim Manager = Opened()
         Dim Asked As String = Nothing
         Try
-            Using Answer As New Timer With {.Interval = 100}
-                AddHandler Answer.Tick, Sub()
-                                            For Each Box In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot Manager).ToList
-                                                Asked = String.Join(" ", Box.Controls.Cast(Of Control).Select(Function(c) c.Text))
-                                                Box.AcceptButton.PerformClick()
-                                            Next
-                                        End Sub
-                Answer.Start()
-                Manager.TestToolStripMenuItem.PerformClick()
-            End Using
+            Asked = Messages(Sub() Manager.TestToolStripMenuItem.PerformClick()).Single
         Finally
             Closed(Manager)
         End Try
