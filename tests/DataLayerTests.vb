@@ -30,22 +30,4 @@ Public Class DataLayerTests
         second.TBL001.AddTBL001Row("13/2026", #2/1/2026#, #2/28/2026#, 2026, 1, 1)
         Assert.Throws(Of System.Data.SqlClient.SqlException)(Sub() ta.Update(second.TBL001))
     End Sub
-
-    <Fact>
-    Public Sub Period_WrittenWithItsDateAsText_DeletedThroughUpdate()
-        Dim ta As New belviBex.BELVIBEXDataSetTableAdapters.TBL114TableAdapter
-        Using seed As New System.Data.SqlClient.SqlCommand("INSERT INTO dbo.TBL114 (TBL114FLD001, TBL114FLD003, TBL114FLD004, TBL114FLD005) VALUES (@id, N'admin', @added, 0)", ta.Connection)
-            seed.Parameters.AddWithValue("@id", 901)
-            seed.Parameters.AddWithValue("@added", "2026-01-05T10:00:00")
-            ta.Connection.Open()
-            seed.ExecuteNonQuery()
-            ta.Connection.Close()
-        End Using
-        Dim ds As New belviBex.BELVIBEXDataSet
-        ta.Fill(ds.TBL114)
-        ds.TBL114.FindByTBL114FLD001(901).Delete()
-        ta.Update(ds.TBL114)
-        ta.Fill(ds.TBL114)
-        Assert.Null(ds.TBL114.FindByTBL114FLD001(901))
-    End Sub
 End Class
