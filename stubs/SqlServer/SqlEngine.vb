@@ -111,47 +111,36 @@ Public Class SqlEngine
         Return s
     End Function
 
-    ' Dates written as text (in the script or by an INSERT or UPDATE) are stored in the one form that parameters use,
+    ' Dates written as text by an INSERT or UPDATE are stored in the one form that parameters use,
     ' as SQL Server stores a datetime whatever text gave it.
-    Private Sub NormalizeDates()
-        Dim tables As New List(Of String)
-        Using cmd As New SqliteCommand("SELECT name FROM sqlite_master WHERE type='table' AND name NOT LIKE 'sqlite%'", _conn)
+    Private Sub NormalizeDates(t As String)
+        Dim cols As New List(Of String)
+        Using cmd As New SqliteCommand("PRAGMA table_info([" & t & "])", _conn)
             Using r = cmd.ExecuteReader()
-                While r.Read() : tables.Add(r.GetString(0)) : End While
+                While r.Read()
+                    If Convert.ToString(r.GetValue(2)).ToLowerInvariant().Contains("date") Then cols.Add(Convert.ToString(r.GetValue(1)))
+                End While
             End Using
         End Using
-        For Each t In tables
-            Dim cols As New List(Of String)
-            Using cmd As New SqliteCommand("PRAGMA table_info([" & t & "])", _conn)
+        For Each c In cols
+            Dim upd As New List(Of KeyValuePair(Of Long, String))
+            Using cmd As New SqliteCommand("SELECT rowid, CAST([" & c & "] AS TEXT) FROM [" & t & "] WHERE [" & c & "] IS NOT NULL", _conn)
                 Using r = cmd.ExecuteReader()
                     While r.Read()
-                        Dim ty = Convert.ToString(r.GetValue(2)).ToLowerInvariant().Replace("[", "").Replace("]", "").Trim()
-                        If ty.Contains("date") Then cols.Add(If(ty = "date", "D", "T") & Convert.ToString(r.GetValue(1)))
+                        Dim s = r.GetString(1)
+                        Dim d As Date
+                        If Date.TryParse(s, CultureInfo.InvariantCulture, DateTimeStyles.None, d) AndAlso FormatDate(RoundDateTime(d)) <> s Then
+                            upd.Add(New KeyValuePair(Of Long, String)(r.GetInt64(0), FormatDate(RoundDateTime(d))))
+                        End If
                     End While
                 End Using
             End Using
-            For Each dc In cols
-                Dim c = dc.Substring(1), dateOnly = dc(0) = "D"c
-                Dim upd As New List(Of KeyValuePair(Of Long, String))
-                Using cmd As New SqliteCommand("SELECT rowid, CAST([" & c & "] AS TEXT) FROM [" & t & "] WHERE [" & c & "] IS NOT NULL", _conn)
-                    Using r = cmd.ExecuteReader()
-                        While r.Read()
-                            Dim s = r.GetString(1)
-                            Dim d As Date
-                            If Date.TryParse(s, CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then
-                                Dim canon = If(dateOnly, d.ToString("yyyy-MM-dd", CultureInfo.InvariantCulture), FormatDate(RoundDateTime(d)))
-                                If canon <> s Then upd.Add(New KeyValuePair(Of Long, String)(r.GetInt64(0), canon))
-                            End If
-                        End While
-                    End Using
+            For Each kv In upd
+                Using cmd As New SqliteCommand("UPDATE [" & t & "] SET [" & c & "] = @v WHERE rowid = @r", _conn)
+                    cmd.Parameters.AddWithValue("@v", kv.Value)
+                    cmd.Parameters.AddWithValue("@r", kv.Key)
+                    cmd.ExecuteNonQuery()
                 End Using
-                For Each kv In upd
-                    Using cmd As New SqliteCommand("UPDATE [" & t & "] SET [" & c & "] = @v WHERE rowid = @r", _conn)
-                        cmd.Parameters.AddWithValue("@v", kv.Value)
-                        cmd.Parameters.AddWithValue("@r", kv.Key)
-                        cmd.ExecuteNonQuery()
-                    End Using
-                Next
             Next
         Next
     End Sub
@@ -249,7 +238,7 @@ Public Class SqlEngine
             End Using
         End Using
         If res.Columns Is Nothing AndAlso res.HasCount Then res.RowCount = Changes()
-        If Not schemaMode AndAlso (first = "INSERT" OrElse first = "UPDATE") Then NormalizeDates()
+        If Not schemaMode AndAlso (first = "INSERT" OrElse first = "UPDATE") Then NormalizeDates(Unq(Regex.Match(sql, "^(INSERT\s+INTO|UPDATE)\s+(?<t>\[[^\]]+\]|\w+)", RO).Groups("t").Value))
         Return res
     End Function
 
