@@ -598,7 +598,6 @@ Partial Class belvibex_ToDoListManager
         Me.TBL114FLD001Column.HeaderText = "Mois"
         Me.TBL114FLD001Column.MinimumWidth = 22
         Me.TBL114FLD001Column.Name = "TBL114FLD001Column"
-        Me.TBL114FLD001Column.ReadOnly = True
         Me.TBL114FLD001Column.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.TBL114FLD001Column.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Programmatic
         Me.TBL114FLD001Column.ValueMember = "MOIS_ID"

@@ -56,14 +56,19 @@ Public Class LicencesTests
     End Sub
 
     <Fact>
-    Public Sub TypedKey_IsSavedWhenTheProgramEnds()
+    Public Sub TypedKeyAndDefaults_AreSavedWhenTheProgramEnds()
+        For Each Stored In IO.Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", IO.SearchOption.AllDirectories)
+            IO.File.Delete(Stored)
+        Next
+        belviBex.My.MySettings.Default.Reload()
         Using Form As New belvibex_Gestion_Licences
             Messages(Sub() Form.Show())
             Form.TextBox_BELVIBEX_SIMPLIS_LFMN_Licence.Text = "K-LFMN-7"
         End Using
         GetType(ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnShutdown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(belviBex.My.MyProject.Application, Nothing)
-        belviBex.My.MySettings.Default.Reload()
-        Assert.Equal("K-LFMN-7", belviBex.My.MySettings.Default.BELVIBEX_SIMPLIS_LFMN_Licence)
+        Dim Read As New belviBex.My.MySettings
+        Assert.Equal("K-LFMN-7", Read.BELVIBEX_SIMPLIS_LFMN_Licence)
+        Assert.Equal("0", Read.BELVIBEX_SIMPLIS_DPAPSA_Licence_nungs)
     End Sub
 
     <Fact>

@@ -49,19 +49,28 @@ Public Class ToDoListManagerTests
     End Sub
 
     <Fact>
-    Public Sub NewPeriodRow_GetsTheWindowsUserAndTheCreationTime()
+    Public Sub NewPeriod_WithItsMonthChosenInTheMoisCell_IsSavedWithTheUserAndTheServerTime()
+        Dim Months As New BELVIBEXDataSet
+        Months.TBL001.AddTBL001Row("Jan 2026", #1/1/2026#, #1/31/2026#, 2026, 1, 1)
+        Dim February = Months.TBL001.AddTBL001Row("Fev 2026", #2/1/2026#, #2/28/2026#, 2026, 1, 1)
+        Call New TBL001TableAdapter().Update(Months.TBL001)
         Dim Manager = Opened()
         Try
             Dim Grid = Manager.ADGV_Periodes
             Grid.Focus()
-            Grid.CurrentCell = Grid.Rows(Grid.Rows.Count - 1).Cells("TBL114FLD002Column")
+            Grid.CurrentCell = Grid.Rows(Grid.NewRowIndex).Cells("TBL114FLD001Column")
             Grid.BeginEdit(True)
-            Dim Row As DataRowView = CType(Grid.DataSource, BindingSource).Current
-            Assert.Equal(Environment.UserName, Row("TBL114FLD003"))
-            Assert.IsType(Of Date)(Row("TBL114FLD004"))
+            CType(Grid.EditingControl, ComboBox).SelectedValue = February("MOIS_ID")
+            Grid.CurrentRow.Cells("TBL114FLD005Column").Value = True
+            Manager.ToDoList_MenuStrip_Enregistrer.PerformClick()
         Finally
             Closed(Manager)
         End Try
+        Dim Saved As New BELVIBEXDataSet
+        Call New TBL114TableAdapter().Fill(Saved.TBL114)
+        Dim Period = Saved.TBL114.Single(Function(r) r.TBL114FLD001 = February("MOIS_ID"))
+        Assert.Equal(Environment.UserName, Period("TBL114FLD003"))
+        Assert.IsType(Of Date)(Period("TBL114FLD004"))
     End Sub
 
     <Fact>
@@ -72,7 +81,7 @@ Public Class ToDoListManagerTests
         Call New TBL103TableAdapter().Update(ds.TBL103)
         For Each Period In {"Janvier", "Février"}
             Dim Row = ds.TBL114.NewTBL114Row()
-            Row.TBL114FLD001 = ds.TBL114.Count + 1
+            Row.TBL114FLD001 = ds.TBL114.Count + 901
             Row.TBL114FLD002 = Period
             Row.TBL114FLD005 = False
             ds.TBL114.AddTBL114Row(Row)
@@ -81,7 +90,7 @@ Public Class ToDoListManagerTests
         Using Connection = New TBL114TableAdapter().Connection
             Connection.Open()
             For Each Task In {"Tâche A", "Tâche B", "Tâche close"}
-                Dim Insert As New SqlClient.SqlCommand("INSERT INTO TBL116 (TBL116FLD001, TBL116FLD002, TBL116FLD006, TBL116FLD016, TBL116FLD019, TBL116FLD025) VALUES (1, 1, @Task, 0, @Closed, 1)", Connection)
+                Dim Insert As New SqlClient.SqlCommand("INSERT INTO TBL116 (TBL116FLD001, TBL116FLD002, TBL116FLD006, TBL116FLD016, TBL116FLD019, TBL116FLD025) VALUES (1, 901, @Task, 0, @Closed, 1)", Connection)
                 Insert.Parameters.AddWithValue("@Task", Task)
                 Insert.Parameters.AddWithValue("@Closed", Task = "Tâche close")
                 Insert.ExecuteNonQuery()
