@@ -74,7 +74,7 @@ Public Class ToDoListManagerTests
     End Sub
 
     <Fact>
-    Public Sub PeriodTasks_FollowTheSelectedPeriodAndTheFirstTabCountsThem()
+    Public Sub PeriodTasks_FollowTheSelectedPeriodAreCountedAndPaintedWithoutDocument_AndANewOneIsStamped()
         Dim ds As New BELVIBEXDataSet
         Call New TBL102TableAdapter().Fill(ds.TBL102)
         ds.TBL103.AddTBL103Row(ds.TBL102.First(Function(r) r.TBL102FLD002 = "IMPOTTAXE"), "Taxe 1", "1", Nothing)
@@ -104,6 +104,16 @@ Public Class ToDoListManagerTests
             Assert.Equal(0, Manager.FKTBL114TBL116C1OBindingSource.Count)
             Manager.ADGV_Periodes.CurrentCell = Manager.ADGV_Periodes.Rows(0).Cells("TBL114FLD002Column")
             Assert.Equal({"Tâche A", "Tâche B"}, Enumerable.Range(0, Manager.FKTBL114TBL116C1OBindingSource.Count).Select(Function(i) Manager.ADGV_Periodes_C1O.Rows(i).Cells("TBL116FLD006C1OColumn").Value))
+            ' At this size the Document column is in view, and painted.
+            Manager.Size = New Drawing.Size(2580, 1660)
+            Application.DoEvents()
+            Dim Tasks = Manager.ADGV_Periodes_C1O
+            Tasks.Focus()
+            Tasks.CurrentCell = Tasks.Rows(Tasks.NewRowIndex).Cells("TBL116FLD006C1OColumn")
+            Tasks.BeginEdit(True)
+            Tasks.EditingControl.Text = "Tâche nouvelle"
+            Application.DoEvents()
+            Assert.Equal(Environment.UserName, Tasks.CurrentRow.Cells("TBL116FLD015C1OColumn").Value)
         Finally
             Closed(Manager)
         End Try

@@ -113,6 +113,8 @@ Namespace Zuby.ADGV
         End Sub
 
         ''' <summary>
+        ''' Mono's image cells try to convert a DBNull value to an image, which throws while the grid
+        ''' paints: such a cell shows its style's null value instead, as in Windows Forms.
         ''' Mono's combo cells show the stored value: the caption that the column's list gives that
         ''' value is shown instead, as Windows Forms does.
         ''' </summary>
@@ -129,6 +131,10 @@ Namespace Zuby.ADGV
                         Exit For
                     End If
                 Next
+            End If
+            If TypeOf Columns(e.ColumnIndex) Is System.Windows.Forms.DataGridViewImageColumn AndAlso IsDBNull(e.Value) Then
+                e.Value = TryCast(e.CellStyle.NullValue, System.Drawing.Image)
+                e.FormattingApplied = True
             End If
             MyBase.OnCellFormatting(e)
         End Sub
