@@ -154,6 +154,85 @@ Public Class ToDoListManagerTests
     End Sub
 
     <Fact>
+    Public Sub NewClientBreakingARule_HoldsTheGrid_SoARowHeaderClickedAndDeleteRemoveNoOtherClient()
+        Dim ds As New BELVIBEXDataSet
+        For Each Name In {"Client tenu", "Client gardé"}
+            Dim Client = ds.TBL110.NewTBL110Row()
+            Client("TBL110FLD002") = Name
+            Client("TBL110FLD013") = False
+            Client("TBL110FLD018") = False
+            ds.TBL110.AddTBL110Row(Client)
+        Next
+        Call New TBL110TableAdapter().Update(ds.TBL110)
+        Dim Manager = Opened()
+        Try
+            Manager.TabControl_Main.SelectedIndex = 1
+            Application.DoEvents()
+            Dim Grid = Manager.ADGV_Clients
+            Dim RowOf = Function(Name As String) Grid.Rows.Cast(Of DataGridViewRow).First(Function(r) Equals(r.Cells("TBL110FLD002Column").Value, Name)).Index
+            Dim Press = Sub(Row As Integer, X As Integer)
+                            Dim Mouse As New MouseEventArgs(MouseButtons.Left, 1, X, Grid.GetRowDisplayRectangle(Row, False).Y + 5, 0)
+                            For Each Handler In {"OnMouseDown", "OnMouseUp"}
+                                GetType(DataGridView).GetMethod(Handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {Mouse})
+                            Next
+                        End Sub
+            Grid.Focus()
+            Grid.CurrentCell = Grid.Rows(Grid.NewRowIndex).Cells("TBL110FLD002Column")
+            Grid.BeginEdit(True)
+            Grid.EditingControl.Text = "J4N"
+            Dim Held = Grid.CurrentCellAddress.Y
+            Press(RowOf("Client tenu"), Grid.GetCellDisplayRectangle(Grid.Columns("TBL110FLD002Column").Index, 0, False).X + 5)
+            Assert.Equal(Held, Grid.CurrentCellAddress.Y)
+            Press(RowOf("Client gardé"), Grid.RowHeadersWidth \ 2)
+            Assert.Equal(Held, Grid.CurrentCellAddress.Y)
+            GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {Keys.Delete})
+            Grid.CurrentRow.Cells("TBL110FLD013Column").Value = False
+            Grid.CurrentRow.Cells("TBL110FLD018Column").Value = False
+            Press(RowOf("Client tenu"), Grid.RowHeadersWidth \ 2)
+            Manager.ToDoList_MenuStrip_Enregistrer.PerformClick()
+        Finally
+            Closed(Manager)
+        End Try
+        Dim Saved As New BELVIBEXDataSet
+        Call New TBL110TableAdapter().Fill(Saved.TBL110)
+        Assert.Equal(3, Saved.TBL110.Where(Function(r) {"J4N", "Client tenu", "Client gardé"}.Contains(r("TBL110FLD002"))).Count)
+    End Sub
+
+    <Fact>
+    Public Sub ListItemsEnteredInOneGroup_ThenAnotherGroupPicked_AreSavedWithTheirGroups()
+        Dim ds As New BELVIBEXDataSet
+        Call New TBL102TableAdapter().Fill(ds.TBL102)
+        ds.TBL103.AddTBL103Row(ds.TBL102.First(Function(r) r.TBL102FLD002 = "PROFIL"), "Superviseur", "C", Nothing)
+        Call New TBL103TableAdapter().Update(ds.TBL103)
+        Dim Manager = Opened()
+        Try
+            Dim Groups = Manager.ADGV_Pardivers
+            Dim Items = Manager.ADGV_Pardivers_Liste
+            Groups.CurrentCell = Groups.Rows.Cast(Of DataGridViewRow).First(Function(r) Equals(r.Cells("TBL102FLD002Column").Value, "IMPOTTAXE")).Cells("TBL102FLD002Column")
+            Items.Focus()
+            For Each Item In {"IR", "IS"}
+                Items.CurrentCell = Items.Rows(Items.NewRowIndex).Cells("TBL103FLD003Column")
+                Items.BeginEdit(True)
+                Items.EditingControl.Text = Item
+                Items.CurrentCell = Items.CurrentRow.Cells("TBL103FLD004Column")
+                Items.BeginEdit(True)
+                Items.EditingControl.Text = "9"
+            Next
+            Items.CurrentCell = Items.Rows(Items.NewRowIndex).Cells("TBL103FLD003Column")
+            Groups.Focus()
+            Groups.CurrentCell = Groups.Rows.Cast(Of DataGridViewRow).First(Function(r) Equals(r.Cells("TBL102FLD002Column").Value, "PROFIL")).Cells("TBL102FLD002Column")
+            Assert.Equal("Superviseur", Items.Rows(0).Cells("TBL103FLD003Column").Value)
+            Manager.ToDoList_MenuStrip_Enregistrer.PerformClick()
+        Finally
+            Closed(Manager)
+        End Try
+        Dim Saved As New BELVIBEXDataSet
+        Call New TBL102TableAdapter().Fill(Saved.TBL102)
+        Call New TBL103TableAdapter().Fill(Saved.TBL103)
+        Assert.Equal({"IR", "IS"}, Saved.TBL102.First(Function(r) r.TBL102FLD002 = "IMPOTTAXE").GetChildRows("FK_TBL102_TBL103").Select(Function(r) r("TBL103FLD003")).Where(Function(Label) Label Like "I[RS]"))
+    End Sub
+
+    <Fact>
     Public Sub DeletedPeriod_IsGoneFromTheDatabaseAfterEnregistrer()
         Dim ds As New BELVIBEXDataSet
         Dim Period = ds.TBL114.NewTBL114Row()

@@ -102,8 +102,18 @@ Namespace Zuby.ADGV
             Return MyBase.ProcessDataGridViewKey(e)
         End Function
 
+        ''' <summary>
+        ''' Mono's grid selects a row whose header is clicked without moving the current cell there, so
+        ''' Delete could remove it while the grid stays on a record that breaks a rule: a click on another
+        ''' row moves the current cell there first, as in Windows Forms, and is dropped when it can't.
+        ''' </summary>
         Protected Overrides Sub OnMouseDown(e As System.Windows.Forms.MouseEventArgs)
             EndComboEdit()
+            Dim Hit = HitTest(e.X, e.Y)
+            If DataSource IsNot Nothing AndAlso Hit.RowIndex >= 0 AndAlso Hit.RowIndex <> CurrentCellAddress.Y AndAlso (Hit.Type = System.Windows.Forms.DataGridViewHitTestType.Cell OrElse Hit.Type = System.Windows.Forms.DataGridViewHitTestType.RowHeader) Then
+                Dim Column = If(Hit.ColumnIndex >= 0, Hit.ColumnIndex, If(CurrentCellAddress.X >= 0, CurrentCellAddress.X, Columns.GetFirstColumn(System.Windows.Forms.DataGridViewElementStates.Visible).Index))
+                If Not SetCurrentCellAddressCore(Column, Hit.RowIndex, True, True, True) Then Return
+            End If
             MyBase.OnMouseDown(e)
         End Sub
 
@@ -159,6 +169,23 @@ Namespace Zuby.ADGV
             MyBase.OnDataBindingComplete(e)
             RemoveHandler Records.ListChanged, AddressOf DropExtraRow
             AddHandler Records.ListChanged, AddressOf DropExtraRow
+            Dim Master = TryCast(TryCast(DataSource, System.Windows.Forms.BindingSource)?.DataSource, System.Windows.Forms.BindingSource)
+            If Master IsNot Nothing Then
+                RemoveHandler Master.CurrencyManager.CurrentChanged, AddressOf MasterMoving
+                AddHandler Master.CurrencyManager.CurrentChanged, AddressOf MasterMoving
+            End If
+        End Sub
+
+        ''' <summary>
+        ''' When its master record changes, Mono's grid rebuilds the rows of a detail list before the
+        ''' list's position is moved into the new list, and moving to an old position beyond its end
+        ''' throws: before the detail list changes, the grid ends its record (dropping one that breaks
+        ''' a rule, once DataError is raised) and goes to the first record.
+        ''' </summary>
+        Private Sub MasterMoving(sender As Object, e As System.EventArgs)
+            If Records.Position <= 0 Then Return
+            If Not EndRecord() Then Records.CancelCurrentEdit()
+            Records.Position = 0
         End Sub
 
         Private Sub DropExtraRow(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
