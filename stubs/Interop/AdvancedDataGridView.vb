@@ -105,14 +105,15 @@ Namespace Zuby.ADGV
         ''' <summary>
         ''' Mono's grid selects a row whose header is clicked without moving the current cell there, so
         ''' Delete could remove it while the grid stays on a record that breaks a rule: a click on another
-        ''' row moves the current cell there first, as in Windows Forms, and is dropped when it can't.
+        ''' row's header moves the current cell there first, as in Windows Forms, and is dropped when it
+        ''' can't.
         ''' </summary>
         Protected Overrides Sub OnMouseDown(e As System.Windows.Forms.MouseEventArgs)
             EndComboEdit()
             Dim Hit = HitTest(e.X, e.Y)
-            If DataSource IsNot Nothing AndAlso Hit.RowIndex >= 0 AndAlso Hit.RowIndex <> CurrentCellAddress.Y AndAlso (Hit.Type = System.Windows.Forms.DataGridViewHitTestType.Cell OrElse Hit.Type = System.Windows.Forms.DataGridViewHitTestType.RowHeader) Then
-                Dim Column = If(Hit.ColumnIndex >= 0, Hit.ColumnIndex, If(CurrentCellAddress.X >= 0, CurrentCellAddress.X, Columns.GetFirstColumn(System.Windows.Forms.DataGridViewElementStates.Visible).Index))
-                If Not SetCurrentCellAddressCore(Column, Hit.RowIndex, True, True, True) Then Return
+            If DataSource IsNot Nothing AndAlso Hit.Type = System.Windows.Forms.DataGridViewHitTestType.RowHeader AndAlso Hit.RowIndex <> CurrentCellAddress.Y Then
+                Dim Column = If(CurrentCellAddress.X >= 0, CurrentCellAddress.X, Columns.GetFirstColumn(System.Windows.Forms.DataGridViewElementStates.Visible).Index)
+                If Not SetCurrentCellAddressCore(Column, Hit.RowIndex, True, True, False) Then Return
             End If
             MyBase.OnMouseDown(e)
         End Sub
