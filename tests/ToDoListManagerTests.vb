@@ -154,6 +154,31 @@ Public Class ToDoListManagerTests
     End Sub
 
     <Fact>
+    Public Sub NewClient_StartedBySpaceOnACheckBoxOfTheNewRow_IsSavedWithThatBoxTicked()
+        Dim Manager = Opened()
+        Try
+            Dim Grid = Manager.ADGV_Clients
+            Dim Press = Sub(Key As Keys) GetType(DataGridView).GetMethod("ProcessDataGridViewKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {New KeyEventArgs(Key)})
+            Grid.Focus()
+            Grid.CurrentCell = Grid.Rows(Grid.NewRowIndex).Cells("TBL110FLD013Column")
+            Press(Keys.Space)
+            Assert.False(CType(Grid.Rows(Grid.NewRowIndex).Cells("TBL110FLD013Column"), DataGridViewCheckBoxCell).EditingCellValueChanged)
+            Grid.CurrentCell = Grid.CurrentRow.Cells("TBL110FLD018Column")
+            Press(Keys.Space)
+            Grid.CurrentCell = Grid.CurrentRow.Cells("TBL110FLD002Column")
+            Grid.BeginEdit(True)
+            Grid.EditingControl.Text = "J4 coche"
+            Manager.ToDoList_MenuStrip_Enregistrer.PerformClick()
+        Finally
+            Closed(Manager)
+        End Try
+        Dim Saved As New BELVIBEXDataSet
+        Call New TBL110TableAdapter().Fill(Saved.TBL110)
+        Dim Client = Saved.TBL110.Single(Function(r) r("TBL110FLD002") = "J4 coche")
+        Assert.Equal({True, True}, {CBool(Client("TBL110FLD013")), CBool(Client("TBL110FLD018"))})
+    End Sub
+
+    <Fact>
     Public Sub NewClientBreakingARule_HoldsTheGrid_SoARowHeaderClickedAndDeleteRemoveNoOtherClient()
         Dim ds As New BELVIBEXDataSet
         For Each Name In {"Client tenu", "Client gardé"}

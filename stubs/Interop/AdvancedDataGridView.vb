@@ -18,7 +18,8 @@ Namespace Zuby.ADGV
         ''' its list or a deleted row, and then loses it or ends the program (its own new-record steps
         ''' remove rows under the current cell). Here a bound grid starts the record when the user
         ''' begins to edit that row, through its list, and asks for the record's default values, which
-        ''' Mono's grid never does.
+        ''' Mono's grid never does. A click or Space on a check box of that row starts the record before
+        ''' the box is ticked, so that the tick lands in the record and not in the row for new records.
         ''' </summary>
         Protected Overrides Sub OnUserAddedRow(e As System.Windows.Forms.DataGridViewRowEventArgs)
             If DataSource Is Nothing Then MyBase.OnUserAddedRow(e)
@@ -56,6 +57,7 @@ Namespace Zuby.ADGV
         End Sub
 
         Protected Overrides Sub OnCellContentClick(e As System.Windows.Forms.DataGridViewCellEventArgs)
+            If DataSource IsNot Nothing AndAlso e.RowIndex = NewRowIndex AndAlso TypeOf CurrentCell Is System.Windows.Forms.DataGridViewCheckBoxCell Then BeginEdit(False)
             MyBase.OnCellContentClick(e)
             If TypeOf CurrentCell Is System.Windows.Forms.DataGridViewCheckBoxCell Then CommitValue(Me, e)
         End Sub
