@@ -24,8 +24,9 @@ Public Class belvibex_Inscription
                 If Not EstUnMailValide(TextBox_email.Text) Then
                     MsgBox(String.Format("email incorrect : {0}", TextBox_email.Text), MsgBoxStyle.Critical)
                 Else
-                    belvibex_user_a() 'Add user
-                    Me.Close()
+                    If belvibex_user_a() Then 'Add user
+                        Me.Close()
+                    End If
                 End If
             Else
                 MsgBox("Le champs adresse mail est vide.", MsgBoxStyle.Critical)
@@ -45,8 +46,9 @@ Public Class belvibex_Inscription
                     MsgBox(String.Format("email incorrect : {0}", TextBox_email.Text), MsgBoxStyle.Critical)
                     TextBox_email.Focus()
                 Else
-                    belvibex_user_u()
-                    Me.Close()
+                    If belvibex_user_u() Then
+                        Me.Close()
+                    End If
                 End If
             Else
                 MsgBox("Le champs adresse mail est vide.", MsgBoxStyle.Critical)
@@ -236,12 +238,13 @@ Public Class belvibex_Inscription
             ServicePointManager.Expect100Continue = True
             ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
             Dim session As New belvibex_sessions  '----------------------> connexion
-            ' If an exception is raised, the function returns the default 0, so the load treats
-            ' the machine as not registered.
+            ' If an exception is raised, the function returns the default 0 and registration is
+            ' disabled, so the load cannot offer a second registration.
             belvibex_user_v = session.belvibex_userv(string_ucsn, "SERVICE_KEY_PLACEHOLDER")
             session = Nothing
             Return belvibex_user_v  ' 0 = No user ; 1 = user
         Catch ex As Exception
+            Envoyer_Button.Enabled = False
             Dim st As StackTrace = New StackTrace(ex, True)
             MsgBox(ex.Message & vbCrLf & "Error in " & ProcedureId(System.Reflection.MethodBase.GetCurrentMethod().Name) & "/" & st.GetFrame(0).GetFileLineNumber.ToString)
         End Try
