@@ -879,7 +879,7 @@ Module belvibex_Public
     ''' <summary>
     ''' The shortcut file is ShortCutPath &amp; "\" &amp; ShortCutName &amp; ".lnk". Save writes
     ''' over an existing shortcut with the same name. WindowStyle 1 opens the target in a normal
-    ''' window. Errors are ignored.
+    ''' window. Returns True once saved, and False on any error.
     ''' </summary>
     Public Function CreateShortCut(TargetName As String, ShortCutPath As String, ShortCutName As String) As Boolean
         Try
@@ -890,6 +890,7 @@ Module belvibex_Public
             oShellLink.TargetPath = TargetName
             oShellLink.WindowStyle = 1
             oShellLink.Save()
+            CreateShortCut = True
         Catch ex As Exception
         End Try
     End Function
