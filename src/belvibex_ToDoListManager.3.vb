@@ -36,7 +36,8 @@ Partial Public Class belvibex_ToDoListManager
 
     ''' <summary>
     ''' Saves every table in one pass. Each block ends its binding source's pending edit, then sends
-    ''' that table's inserts, updates and deletes. Each has its own Try, so a failure in one table
+    ''' that table's inserts, updates and deletes; child tables send deletes before their parent and
+    ''' the rest after it. Each has its own Try, so a failure in one table
     ''' still lets the following tables be sent.
     ''' </summary>
     Private Sub ToDoList_MenuStrip_Enregistrer_Click(sender As Object, e As EventArgs) Handles ToDoList_MenuStrip_Enregistrer.Click
@@ -48,56 +49,89 @@ Partial Public Class belvibex_ToDoListManager
             Me.TBL101BindingSource.EndEdit()
             Me.TBL101TableAdapter.Update(Me.BELVIBEXDataSet.TBL101)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
-        ' Each table reached through an FK binding source is sent just before its parent table:
-        ' 103 before 102, 106 before 105, 113 and 120 before 110.
+        ' Each table reached through an FK binding source sends its deletes just before its parent
+        ' table and its other changes just after: 103 around 102, 106 around 105, 113 and 120 around 110.
         Try
             Me.FKTBL102TBL103BindingSource.EndEdit()
-            Me.TBL103TableAdapter.Update(Me.BELVIBEXDataSet.TBL103)
+            Me.TBL103TableAdapter.Update(Me.BELVIBEXDataSet.TBL103.Select("", "", DataViewRowState.Deleted))
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
         Try
             Me.TBL102BindingSource.EndEdit()
             Me.TBL102TableAdapter.Update(Me.BELVIBEXDataSet.TBL102)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+
+        Try
+            Me.TBL103TableAdapter.Update(Me.BELVIBEXDataSet.TBL103)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
         Try
             Me.FKTBL105TBL106BindingSource.EndEdit()
-            Me.TBL106TableAdapter.Update(Me.BELVIBEXDataSet.TBL106)
+            Me.TBL106TableAdapter.Update(Me.BELVIBEXDataSet.TBL106.Select("", "", DataViewRowState.Deleted))
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
         Try
             Me.TBL105BindingSource.EndEdit()
             Me.TBL105TableAdapter.Update(Me.BELVIBEXDataSet.TBL105)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+
+        Try
+            Me.TBL106TableAdapter.Update(Me.BELVIBEXDataSet.TBL106)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
         Try
             Me.FKTBL110TBL113BindingSource.EndEdit()
-            Me.TBL113TableAdapter.Update(Me.BELVIBEXDataSet.TBL113)
+            Me.TBL113TableAdapter.Update(Me.BELVIBEXDataSet.TBL113.Select("", "", DataViewRowState.Deleted))
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
         Try
             Me.FKTBL110TBL120BindingSource.EndEdit()
-            Me.TBL120TableAdapter.Update(Me.BELVIBEXDataSet.TBL120)
+            Me.TBL120TableAdapter.Update(Me.BELVIBEXDataSet.TBL120.Select("", "", DataViewRowState.Deleted))
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
         Try
             Me.TBL110BindingSource.EndEdit()
             Me.TBL110TableAdapter.Update(Me.BELVIBEXDataSet.TBL110)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+
+        Try
+            Me.TBL113TableAdapter.Update(Me.BELVIBEXDataSet.TBL113)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+
+        Try
+            Me.TBL120TableAdapter.Update(Me.BELVIBEXDataSet.TBL120)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
         Try
             Me.TBL114BindingSource.EndEdit()
             Me.TBL114TableAdapter.Update(Me.BELVIBEXDataSet.TBL114)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
 
@@ -118,7 +152,7 @@ Partial Public Class belvibex_ToDoListManager
         Dim ShadowPen As Pen
         Dim TabRect As Rectangle = TabControl_Periodes.GetTabRect(e.Index)
 
-        If e.State = DrawItemState.Selected Then
+        If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
             e.Graphics.FillRectangle(Brushes.White, TabRect)
             e.DrawFocusRectangle()
 
@@ -143,6 +177,7 @@ Partial Public Class belvibex_ToDoListManager
         tabCaptionFormat.LineAlignment = StringAlignment.Center
         e.Graphics.DrawString(TabControl_Periodes.TabPages(e.Index).Text, tabCaptionFont, TextBrush, tabCaptionRect, tabCaptionFormat)
         tabCaptionFormat.Dispose()
+        tabCaptionFont.Dispose()
     End Sub
 
     ''' <summary>
@@ -158,7 +193,7 @@ Partial Public Class belvibex_ToDoListManager
         Dim ShadowPen As Pen
         Dim TabRect As Rectangle = TabControl_Clients.GetTabRect(e.Index)
 
-        If e.State = DrawItemState.Selected Then
+        If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
             e.Graphics.FillRectangle(Brushes.White, TabRect)
             e.DrawFocusRectangle()
 
@@ -181,6 +216,7 @@ Partial Public Class belvibex_ToDoListManager
         tabCaptionFormat.LineAlignment = StringAlignment.Center
         e.Graphics.DrawString(TabControl_Clients.TabPages(e.Index).Text, tabCaptionFont, TextBrush, tabCaptionRect, tabCaptionFormat)
         tabCaptionFormat.Dispose()
+        tabCaptionFont.Dispose()
     End Sub
 
 
@@ -250,9 +286,9 @@ Partial Public Class belvibex_ToDoListManager
     Private Sub TestToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TestToolStripMenuItem.Click
         Dim Exercice As Integer
 
-        ' InputBox returns text and assigning it to an Integer converts it, so a non-numeric entry
-        ' or Cancel throws InvalidCastException. The current year is offered as the default.
-        Exercice = InputBox("Exercice :", "belviBex", Year(Now))
+        ' InputBox returns text, which is parsed into an Integer; a non-numeric entry or Cancel
+        ' leaves Exercice at 0. The current year is offered as the default.
+        Integer.TryParse(InputBox("Exercice :", "belviBex", Year(Now)), Exercice)
 
     End Sub
 
@@ -273,7 +309,7 @@ Partial Public Class belvibex_ToDoListManager
         Dim ShadowPen As Pen
         Dim TabRect As Rectangle = TabControl_Parameters.GetTabRect(e.Index)
 
-        If e.State = DrawItemState.Selected Then
+        If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
             e.Graphics.FillRectangle(Brushes.White, TabRect)
             e.DrawFocusRectangle()
 
@@ -296,6 +332,7 @@ Partial Public Class belvibex_ToDoListManager
         tabCaptionFormat.LineAlignment = StringAlignment.Center
         e.Graphics.DrawString(TabControl_Parameters.TabPages(e.Index).Text, tabCaptionFont, TextBrush, tabCaptionRect, tabCaptionFormat)
         tabCaptionFormat.Dispose()
+        tabCaptionFont.Dispose()
     End Sub
 
     Private Sub belvibex_ToDoListManager_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize

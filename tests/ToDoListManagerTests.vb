@@ -294,6 +294,8 @@ Public Class ToDoListManagerTests
             Manager.BELVIBEXDataSet.TBL110.AddTBL110Row(Client)
             Dim Group = Manager.BELVIBEXDataSet.TBL102.First(Function(r) r.TBL102FLD002 = "GRPDOS")
             Group.TBL102FLD003 = "Groupes " & Name
+            Dim NewGroup = Manager.BELVIBEXDataSet.TBL102.AddTBL102Row(Name, "Liste " & Name)
+            Manager.BELVIBEXDataSet.TBL103.AddTBL103Row(NewGroup, "Élément " & Name, "E", Nothing)
             Manager.ToDoList_MenuStrip_Enregistrer.PerformClick()
         Finally
             Closed(Manager)
@@ -301,8 +303,32 @@ Public Class ToDoListManagerTests
         Dim Saved As New BELVIBEXDataSet
         Call New TBL110TableAdapter().Fill(Saved.TBL110)
         Call New TBL102TableAdapter().Fill(Saved.TBL102)
+        Call New TBL103TableAdapter().Fill(Saved.TBL103)
         Assert.Contains(Saved.TBL110, Function(r) r("TBL110FLD002") = Name)
         Assert.Equal("Groupes " & Name, Saved.TBL102.First(Function(r) r.TBL102FLD002 = "GRPDOS").TBL102FLD003)
+        ' A new list and its new item, saved together: the item is sent after its list, under the list's id.
+        Assert.Equal({"Élément " & Name}, Saved.TBL102.Single(Function(r) r.TBL102FLD002 = Name).GetChildRows("FK_TBL102_TBL103").Select(Function(r) r("TBL103FLD003")))
+    End Sub
+
+    <Fact>
+    Public Sub Enregistrer_SaysWhyATableWasNotSaved()
+        Dim ds As New BELVIBEXDataSet
+        Dim Client = ds.TBL110.NewTBL110Row()
+        Client("TBL110FLD002") = "Client supprimé ailleurs"
+        Client("TBL110FLD013") = False
+        Client("TBL110FLD018") = False
+        ds.TBL110.AddTBL110Row(Client)
+        Dim Adapter As New TBL110TableAdapter
+        Adapter.Update(ds.TBL110)
+        Dim Manager = Opened()
+        Try
+            Client.Delete()
+            Adapter.Update(ds.TBL110)
+            Manager.BELVIBEXDataSet.TBL110.First(Function(r) r("TBL110FLD002") = "Client supprimé ailleurs")("TBL110FLD002") = "Client changé ici"
+            Assert.Single(Messages(Sub() Manager.ToDoList_MenuStrip_Enregistrer.PerformClick()))
+        Finally
+            Closed(Manager)
+        End Try
     End Sub
 
     <Fact>

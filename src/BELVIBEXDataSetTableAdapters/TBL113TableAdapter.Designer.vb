@@ -177,5 +177,12 @@ Namespace BELVIBEXDataSetTableAdapters
         Public Overloads Overridable Function Update(ByVal dataTable As BELVIBEXDataSet.TBL113DataTable) As Integer
             Return Me.Adapter.Update(dataTable)
         End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
     End Class
 End Namespace
