@@ -23,30 +23,30 @@ Partial Class belvibex_simpl_Popup
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(belvibex_simpl_Popup))
-        belvibex_simpl_Popup.WebBrowser2 = New System.Windows.Forms.WebBrowser()
+        Me.WebBrowser2 = New System.Windows.Forms.WebBrowser()
         Me.SuspendLayout()
         '
         'WebBrowser2
         '
-        belvibex_simpl_Popup.WebBrowser2.Dock = System.Windows.Forms.DockStyle.Fill
-        belvibex_simpl_Popup.WebBrowser2.Location = New System.Drawing.Point(0, 0)
-        belvibex_simpl_Popup.WebBrowser2.MinimumSize = New System.Drawing.Size(20, 20)
-        belvibex_simpl_Popup.WebBrowser2.Name = "WebBrowser2"
-        belvibex_simpl_Popup.WebBrowser2.ScriptErrorsSuppressed = True
-        belvibex_simpl_Popup.WebBrowser2.Size = New System.Drawing.Size(649, 346)
-        belvibex_simpl_Popup.WebBrowser2.TabIndex = 0
+        Me.WebBrowser2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.WebBrowser2.Location = New System.Drawing.Point(0, 0)
+        Me.WebBrowser2.MinimumSize = New System.Drawing.Size(20, 20)
+        Me.WebBrowser2.Name = "WebBrowser2"
+        Me.WebBrowser2.ScriptErrorsSuppressed = True
+        Me.WebBrowser2.Size = New System.Drawing.Size(649, 346)
+        Me.WebBrowser2.TabIndex = 0
         '
         'belvibex_simpl_Popup
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(649, 346)
-        Me.Controls.Add(belvibex_simpl_Popup.WebBrowser2)
+        Me.Controls.Add(Me.WebBrowser2)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "belvibex_simpl_Popup"
         Me.Text = "Direction Générale des Impôts"
         Me.ResumeLayout(False)
 
     End Sub
-    Public Shared WebBrowser2 As System.Windows.Forms.WebBrowser
+    Public WebBrowser2 As System.Windows.Forms.WebBrowser
 End Class
