@@ -1,4 +1,0 @@
-Partial Class belvibex_ToDoListManager
-    Inherits System.Windows.Forms.Form
-
-End Class
