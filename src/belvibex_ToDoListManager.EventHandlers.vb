@@ -37,8 +37,8 @@ Partial Public Class belvibex_ToDoListManager
     ''' <summary>
     ''' Saves every table in one pass. Each block ends its binding source's pending edit, then sends
     ''' that table's inserts, updates and deletes; child tables send deletes before their parent and
-    ''' the rest after it. Each has its own Try, so a failure in one table
-    ''' still lets the following tables be sent.
+    ''' the rest after it. Each has its own Try, which shows the failure's message, so a failure in one
+    ''' table still lets the following tables be sent.
     ''' </summary>
     Private Sub ToDoList_MenuStrip_Enregistrer_Click(sender As Object, e As EventArgs) Handles ToDoList_MenuStrip_Enregistrer.Click
         ' Validate commits the edit still open in the focused grid cell, so it reaches the DataSet
