@@ -15,8 +15,7 @@ Partial Public Class belvibex_Contribuables
 
         For Each DRow As DataRow In Contribuables.Contribuables.Rows
             If Len(Trim(DRow("RaisonSociale").ToString)) = 0 Then DRow("RaisonSociale") = DRow("Nom") & " " & DRow("Prenom")
-            If Microsoft.VisualBasic.Left(Trim(DRow("IF_Num").ToString), 1) = "0" Then DRow("IF_Num") = CType(Trim(DRow("IF_Num").ToString), Long).ToString
-            DRow("Password") = Encrypt(DRow("Password").ToString)
+            If Microsoft.VisualBasic.Left(Trim(DRow("IF_Num").ToString), 1) = "0" AndAlso IsNumeric(Trim(DRow("IF_Num").ToString)) Then DRow("IF_Num") = CType(Trim(DRow("IF_Num").ToString), Long).ToString
             Try
                 If Not Directory.Exists("C:\Users\Public\belviBex") Then Directory.CreateDirectory("C:\Users\Public\belviBex")
                 If Not Directory.Exists("C:\Users\Public\belviBex\Parameters") Then Directory.CreateDirectory("C:\Users\Public\belviBex\Parameters")
@@ -27,26 +26,32 @@ Partial Public Class belvibex_Contribuables
                     If Not Directory.Exists("C:\Users\Public\belviBex\Dossiers\IF_" & CType(Trim(DRow("IF_Num").ToString), Long).ToString & "\Reporting") Then Directory.CreateDirectory("C:\Users\Public\belviBex\Dossiers\IF_" & CType(Trim(DRow("IF_Num").ToString), Long).ToString & "\Reporting")
                     If Not Directory.Exists("C:\Users\Public\belviBex\Dossiers\IF_" & CType(Trim(DRow("IF_Num").ToString), Long).ToString & "\Recents") Then Directory.CreateDirectory("C:\Users\Public\belviBex\Dossiers\IF_" & CType(Trim(DRow("IF_Num").ToString), Long).ToString & "\Recents")
                 End If
+                If Len(Trim(DRow("Repertoire").ToString)) > 0 Then
+                    Dim fichier As String = "C:\Users\Public\belviBex\Dossiers\" & "IF_" & CType(Trim(DRow("IF_Num").ToString), Long).ToString() & "\Parameters\" & "fullpath_belvibex_declaration.cfg"
+                    If File.Exists(fichier) Then File.Delete(fichier)
+                    Dim FI As New StreamWriter(fichier, False)
+                    If CType(DRow("Repertoire").ToString.ToLower, String) = "belvibex" Then
+                        FI.Write("belvibex")
+                    Else
+                        FI.Write(DRow("Repertoire") & IIf(Microsoft.VisualBasic.Right(CType(DRow("Repertoire"), String), 1) <> "\", "\", ""))
+                    End If
+                    FI.Close()
+                End If
             Catch ex As Exception
             End Try
-            If Len(Trim(DRow("Repertoire").ToString)) > 0 Then
-                Dim fichier As String = "C:\Users\Public\belviBex\Dossiers\" & "IF_" & CType(Trim(DRow("IF_Num").ToString), Long).ToString() & "\Parameters\" & "fullpath_belvibex_declaration.cfg"
-                If File.Exists(fichier) Then File.Delete(fichier)
-                Dim FI As New StreamWriter(fichier, False)
-                If CType(DRow("Repertoire").ToString.ToLower, String) = "belvibex" Then
-                    FI.Write("belvibex")
-                Else
-                    FI.Write(DRow("Repertoire") & IIf(Microsoft.VisualBasic.Right(CType(DRow("Repertoire"), String), 1) <> "\", "\", ""))
-                End If
-                FI.Close()
-            End If
 
         Next
 
-        Contribuables.WriteXml(xlmDataBaseData_Contribuables)
         For Each DRow As DataRow In Contribuables.Contribuables.Rows
-            DRow("Password") = Decrypt(DRow("Password").ToString)
+            DRow("Password") = Encrypt(DRow("Password").ToString)
         Next
+        Try
+            Contribuables.WriteXml(xlmDataBaseData_Contribuables)
+        Finally
+            For Each DRow As DataRow In Contribuables.Contribuables.Rows
+                DRow("Password") = Decrypt(DRow("Password").ToString)
+            Next
+        End Try
         IsDatasetModified_Contribuables = False
     End Sub
     Private Sub BindingNavigatorClose_Click(sender As Object, e As EventArgs) Handles BindingNavigatorClose.Click
@@ -63,11 +68,13 @@ Partial Public Class belvibex_Contribuables
                         DRow("Password") = Encrypt(DRow("Password").ToString)
                     Next
 
-                    Contribuables.WriteXml(xlmDataBaseData_Contribuables)
-
-                    For Each DRow As DataRow In Contribuables.Contribuables.Rows
-                        DRow("Password") = Decrypt(DRow("Password").ToString)
-                    Next
+                    Try
+                        Contribuables.WriteXml(xlmDataBaseData_Contribuables)
+                    Finally
+                        For Each DRow As DataRow In Contribuables.Contribuables.Rows
+                            DRow("Password") = Decrypt(DRow("Password").ToString)
+                        Next
+                    End Try
                     Me.Close()
             End Select
         Else

@@ -39,10 +39,13 @@ Public Class ContribuablesTests
         Using Form = Opened()
             Form.DataGridView1.Rows(0).Cells("PasswordDataGridViewTextBoxColumn1").Value = "secret"
             Assert.True(belviBex.IsDatasetModified_Contribuables)
+            ' A folder given with an IF that is not a number: no IF folder to hold its cfg, the rest is saved.
+            Form.Contribuables.Contribuables.Rows.Add("0AB", "Personne Physique", "Autre")("Repertoire") = "/data/autre"
             Form.BindingNavigatorSave.PerformClick()
             Assert.False(belviBex.IsDatasetModified_Contribuables)
             Assert.Equal("secret", Form.DataGridView1.Rows(0).Cells("PasswordDataGridViewTextBoxColumn1").Value)
         End Using
+        Assert.Single(Saved.Select("IF_Num = '0AB'"))
         Dim First = Saved.Select("IF_Num = '123'").Single
         Assert.Equal("Alami Sara", First("RaisonSociale"))
         Assert.NotEqual("secret", First("Password"))
