@@ -53,7 +53,8 @@ Partial Public Class belvibex_ToDoListManager
         End Try
 
         ' Each table reached through an FK binding source sends its deletes just before its parent
-        ' table and its other changes just after: 103 around 102, 106 around 105, 113 and 120 around 110.
+        ' table and its other changes just after: 103 around 102, 106 around 105, 113 and 120 around 110,
+        ' the period tasks (116, C1O) around 114.
         Try
             Me.FKTBL102TBL103BindingSource.EndEdit()
             Me.TBL103TableAdapter.Update(Me.BELVIBEXDataSet.TBL103.Select("", "", DataViewRowState.Deleted))
@@ -128,8 +129,21 @@ Partial Public Class belvibex_ToDoListManager
         End Try
 
         Try
+            Me.FKTBL114TBL116C1OBindingSource.EndEdit()
+            Me.TBL116C1OTableAdapter.Update(Me.BELVIBEXDataSet.TBL116C1O.Select("", "", DataViewRowState.Deleted))
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+
+        Try
             Me.TBL114BindingSource.EndEdit()
             Me.TBL114TableAdapter.Update(Me.BELVIBEXDataSet.TBL114)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+
+        Try
+            Me.TBL116C1OTableAdapter.Update(Me.BELVIBEXDataSet.TBL116C1O)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

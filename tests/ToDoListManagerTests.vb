@@ -104,6 +104,13 @@ Public Class ToDoListManagerTests
             Assert.Equal(0, Manager.FKTBL114TBL116C1OBindingSource.Count)
             Manager.ADGV_Periodes.CurrentCell = Manager.ADGV_Periodes.Rows(0).Cells("TBL114FLD002Column")
             Assert.Equal({"Tâche A", "Tâche B"}, Enumerable.Range(0, Manager.FKTBL114TBL116C1OBindingSource.Count).Select(Function(i) Manager.ADGV_Periodes_C1O.Rows(i).Cells("TBL116FLD006C1OColumn").Value))
+            ' A task changed in the grid is sent by Enregistrer.
+            Manager.ADGV_Periodes_C1O.Rows(1).Cells("TBL116FLD006C1OColumn").Value = "Tâche B revue"
+            Manager.ToDoList_MenuStrip_Enregistrer.PerformClick()
+            Dim Saved As New BELVIBEXDataSet
+            Call New TBL114TableAdapter().Fill(Saved.TBL114)
+            Call New TBL116C1OTableAdapter().Fill(Saved.TBL116C1O)
+            Assert.Contains(Saved.TBL116C1O, Function(r) r("TBL116FLD006") = "Tâche B revue")
             ' At this size the Document column is in view, and painted.
             Manager.Size = New Drawing.Size(2580, 1660)
             Application.DoEvents()
